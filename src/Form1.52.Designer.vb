@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox69 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox70 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox10 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button47 As System.Windows.Forms.Button
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox84 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox85 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox86 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown26 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown27 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox32 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown30 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown31 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox89 As System.Windows.Forms.TextBox
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents Button124 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组两码合 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button125 As System.Windows.Forms.Button
+    Friend WithEvents Button126 As System.Windows.Forms.Button
+    Friend WithEvents Button127 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox81 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox82 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox83 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown22 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown23 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox30 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown24 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown25 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox88 As System.Windows.Forms.TextBox
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button120 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组不定位匹配3 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button121 As System.Windows.Forms.Button
+    Friend WithEvents Button122 As System.Windows.Forms.Button
+    Friend WithEvents Button123 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox78 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox79 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox80 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown18 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown19 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox28 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown20 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown21 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Button100 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组不定位匹配2 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button101 As System.Windows.Forms.Button
+    Friend WithEvents Button118 As System.Windows.Forms.Button
+    Friend WithEvents Button119 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox71 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox11 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox12 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button48 As System.Windows.Forms.Button
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox77 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox76 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox75 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown17 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox97 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox98 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown48 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown49 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox40 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+End Class

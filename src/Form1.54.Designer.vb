@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown50 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown51 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox93 As System.Windows.Forms.TextBox
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents Button140 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组两码合差进位 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button141 As System.Windows.Forms.Button
+    Friend WithEvents Button142 As System.Windows.Forms.Button
+    Friend WithEvents Button143 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox43 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox94 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox95 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown44 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown45 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox38 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown46 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown47 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox92 As System.Windows.Forms.TextBox
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Button136 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组两码合差不进位 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button137 As System.Windows.Forms.Button
+    Friend WithEvents Button138 As System.Windows.Forms.Button
+    Friend WithEvents Button139 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox42 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox91 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox92 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown40 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown41 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox36 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown42 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown43 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox91 As System.Windows.Forms.TextBox
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Button132 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组两码差进位 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button133 As System.Windows.Forms.Button
+    Friend WithEvents Button134 As System.Windows.Forms.Button
+End Class

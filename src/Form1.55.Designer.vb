@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button135 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox41 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox88 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox89 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown34 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown35 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox34 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown38 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown39 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox90 As System.Windows.Forms.TextBox
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents Button128 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组两码差不进位 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button129 As System.Windows.Forms.Button
+    Friend WithEvents Button130 As System.Windows.Forms.Button
+    Friend WithEvents Button131 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox72 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox13 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox14 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button52 As System.Windows.Forms.Button
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox36 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox73 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox22 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox23 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button53 As System.Windows.Forms.Button
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox37 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox74 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox24 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox25 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button54 As System.Windows.Forms.Button
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox46 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox58 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button114 As System.Windows.Forms.Button
+    Friend WithEvents Button115 As System.Windows.Forms.Button
+    Friend WithEvents Button112 As System.Windows.Forms.Button
+    Friend WithEvents Button113 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button111 As System.Windows.Forms.Button
+    Friend WithEvents Button110 As System.Windows.Forms.Button
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox29 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton55 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton56 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox30 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton57 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton58 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox34 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton59 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton60 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton43 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton44 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton45 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton46 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton47 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton48 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox99 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox100 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox101 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox102 As System.Windows.Forms.CheckBox
+End Class

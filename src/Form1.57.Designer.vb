@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox103 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown32 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown33 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox35 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox105 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox106 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox45 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown54 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown55 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Button145 As System.Windows.Forms.Button
+    Friend WithEvents Button146 As System.Windows.Forms.Button
+    Friend WithEvents Button147 As System.Windows.Forms.Button
+    Friend WithEvents Button148 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox57 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox104 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox43 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents TextBox61 As System.Windows.Forms.TextBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown52 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown53 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents TextBox62 As System.Windows.Forms.TextBox
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Button55 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组定位两码合匹配 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button116 As System.Windows.Forms.Button
+    Friend WithEvents Button117 As System.Windows.Forms.Button
+    Friend WithEvents Button144 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox36 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox37 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox42 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown64 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown65 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents dgv多组两码积段组 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button158 As System.Windows.Forms.Button
+    Friend WithEvents Button159 As System.Windows.Forms.Button
+    Friend WithEvents Button160 As System.Windows.Forms.Button
+    Friend WithEvents Button161 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox50 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox112 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox113 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown36 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown37 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label199 As System.Windows.Forms.Label
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown60 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown61 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents dgv多组两码差不进位段组 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Button157 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox49 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox109 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox110 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents dgv多组两码合段组 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox52 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button162 As System.Windows.Forms.Button
+    Friend WithEvents Button163 As System.Windows.Forms.Button
+    Friend WithEvents Button164 As System.Windows.Forms.Button
+    Friend WithEvents Button165 As System.Windows.Forms.Button
+End Class

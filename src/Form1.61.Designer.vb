@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox43 As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Panel39 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox131 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton131 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton132 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox122 As System.Windows.Forms.TextBox
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox124 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton117 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton118 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox115 As System.Windows.Forms.TextBox
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents Panel33 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox125 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton119 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton120 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox116 As System.Windows.Forms.TextBox
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents Panel34 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox126 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton121 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton122 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox117 As System.Windows.Forms.TextBox
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents Panel35 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox127 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton123 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton124 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox118 As System.Windows.Forms.TextBox
+    Friend WithEvents Label233 As System.Windows.Forms.Label
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox122 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton113 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton114 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox113 As System.Windows.Forms.TextBox
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox123 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton115 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton116 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox114 As System.Windows.Forms.TextBox
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox52 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton73 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton74 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox106 As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+End Class

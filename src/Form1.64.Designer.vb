@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn8 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn7 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn6 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox50 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents TextBox73 As System.Windows.Forms.TextBox
+    Friend WithEvents Label192 As System.Windows.Forms.Label
+    Friend WithEvents TextBox74 As System.Windows.Forms.TextBox
+    Friend WithEvents Label193 As System.Windows.Forms.Label
+    Friend WithEvents TextBox87 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox132 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox133 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown70 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown71 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown72 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown73 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents dgv多组两码差进位段组 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents Button57 As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents TextBox94 As System.Windows.Forms.TextBox
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Button58 As System.Windows.Forms.Button
+    Friend WithEvents TextBox77 As System.Windows.Forms.TextBox
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents TextBox82 As System.Windows.Forms.TextBox
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents TextBox83 As System.Windows.Forms.TextBox
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox134 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox135 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox136 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+End Class

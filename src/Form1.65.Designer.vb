@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown74 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown75 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox19 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown76 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown77 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox95 As System.Windows.Forms.TextBox
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Button43 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组两码合1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn20 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Button59 As System.Windows.Forms.Button
+    Friend WithEvents Button60 As System.Windows.Forms.Button
+    Friend WithEvents Button61 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox137 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox138 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox139 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown78 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown79 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox20 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown80 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown81 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox96 As System.Windows.Forms.TextBox
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Button62 As System.Windows.Forms.Button
+    Friend WithEvents dgv多组两码积匹配1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button63 As System.Windows.Forms.Button
+    Friend WithEvents Button64 As System.Windows.Forms.Button
+    Friend WithEvents Button65 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox96 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox93 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox90 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox87 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button66 As System.Windows.Forms.Button
+    Friend WithEvents Button68 As System.Windows.Forms.Button
+    Friend WithEvents Button67 As System.Windows.Forms.Button
+    Friend WithEvents Button73 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button181 As System.Windows.Forms.Button
+    Friend WithEvents Button180 As System.Windows.Forms.Button
+    Friend WithEvents Button186 As System.Windows.Forms.Button
+    Friend WithEvents Button185 As System.Windows.Forms.Button
+    Friend WithEvents Button184 As System.Windows.Forms.Button
+    Friend WithEvents Button183 As System.Windows.Forms.Button
+    Friend WithEvents Button189 As System.Windows.Forms.Button
+    Friend WithEvents Button190 As System.Windows.Forms.Button
+    Friend WithEvents Button188 As System.Windows.Forms.Button
+    Friend WithEvents Button187 As System.Windows.Forms.Button
+    Friend WithEvents Button192 As System.Windows.Forms.Button
+    Friend WithEvents Button194 As System.Windows.Forms.Button
+    Friend WithEvents Button193 As System.Windows.Forms.Button
+    Friend WithEvents Button191 As System.Windows.Forms.Button
+    Friend WithEvents Button199 As System.Windows.Forms.Button
+    Friend WithEvents Button200 As System.Windows.Forms.Button
+    Friend WithEvents Button198 As System.Windows.Forms.Button
+    Friend WithEvents Button197 As System.Windows.Forms.Button
+    Friend WithEvents Button195 As System.Windows.Forms.Button
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn19 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn17 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn4 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn3 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn2 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel38 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton129 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton130 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox97 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox44 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel40 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton133 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton134 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox98 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox59 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Panel41 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton135 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton136 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents TextBox99 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox111 As System.Windows.Forms.CheckBox
+    Friend WithEvents DataGridViewTextBoxColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn21 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage30 As System.Windows.Forms.TabPage
+    Friend WithEvents Button210 As System.Windows.Forms.Button
+    Friend WithEvents Button209 As System.Windows.Forms.Button
+    Friend WithEvents Button207 As System.Windows.Forms.Button
+    Friend WithEvents Button208 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox165 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton138 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton139 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button202 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv奖号 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button201 As System.Windows.Forms.Button
+    Friend WithEvents Button196 As System.Windows.Forms.Button
+    Friend WithEvents TabPage19 As System.Windows.Forms.TabPage
+    Friend WithEvents ComboBox56 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button278 As System.Windows.Forms.Button
+    Friend WithEvents Button274 As System.Windows.Forms.Button
+    Friend WithEvents Button276 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox113 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
+    Friend WithEvents Button275 As System.Windows.Forms.Button
+    Friend WithEvents Button206 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox59 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label489 As System.Windows.Forms.Label
+    Friend WithEvents Button347 As System.Windows.Forms.Button
+    Friend WithEvents Button346 As System.Windows.Forms.Button
+    Friend WithEvents Button272 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn22 As System.Windows.Forms.DataGridViewCheckBoxColumn
+End Class

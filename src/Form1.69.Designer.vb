@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button271 As System.Windows.Forms.Button
+    Friend WithEvents Label467 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown250 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown249 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox58 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label412 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown236 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown237 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label426 As System.Windows.Forms.Label
+    Friend WithEvents Label427 As System.Windows.Forms.Label
+    Friend WithEvents Button277 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox141 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown128 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown129 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox57 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox168 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label236 As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown90 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Button203 As System.Windows.Forms.Button
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown91 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown92 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label394 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown93 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown122 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown125 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabPage28 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label195 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown84 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown85 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents Button279 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox153 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label428 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown247 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown248 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label429 As System.Windows.Forms.Label
+    Friend WithEvents Label430 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox112 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox169 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label248 As System.Windows.Forms.Label
+End Class

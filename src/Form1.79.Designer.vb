@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button261 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox167 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label482 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown275 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown276 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label483 As System.Windows.Forms.Label
+    Friend WithEvents Label484 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox103 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox189 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label414 As System.Windows.Forms.Label
+    Friend WithEvents Label417 As System.Windows.Forms.Label
+    Friend WithEvents Label418 As System.Windows.Forms.Label
+    Friend WithEvents Label419 As System.Windows.Forms.Label
+    Friend WithEvents Label420 As System.Windows.Forms.Label
+    Friend WithEvents Label421 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown218 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown219 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label422 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown220 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown221 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown222 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown223 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label423 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown224 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label424 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox39 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label425 As System.Windows.Forms.Label
+    Friend WithEvents Label440 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown225 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button262 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox101 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox133 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox108 As System.Windows.Forms.GroupBox
+    Friend WithEvents DataGridView15 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn69 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn70 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn78 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn36 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Button259 As System.Windows.Forms.Button
+    Friend WithEvents Button260 As System.Windows.Forms.Button
+    Friend WithEvents Button374 As System.Windows.Forms.Button
+    Friend WithEvents Button375 As System.Windows.Forms.Button
+    Friend WithEvents Button389 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox52 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label451 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox126 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabControl17 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox131 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button400 As System.Windows.Forms.Button
+    Friend WithEvents Button398 As System.Windows.Forms.Button
+    Friend WithEvents dgv次数分类 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn80 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn81 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox109 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox134 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox110 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button399 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox54 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label506 As System.Windows.Forms.Label
+    Friend WithEvents Button393 As System.Windows.Forms.Button
+    Friend WithEvents Button394 As System.Windows.Forms.Button
+    Friend WithEvents Button395 As System.Windows.Forms.Button
+    Friend WithEvents dgv过滤条件 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button396 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox111 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox114 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label505 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox53 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label454 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown239 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown240 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label455 As System.Windows.Forms.Label
+    Friend WithEvents Label456 As System.Windows.Forms.Label
+    Friend WithEvents Button397 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox130 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label457 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown241 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown242 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label458 As System.Windows.Forms.Label
+    Friend WithEvents Label459 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox127 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabControl19 As System.Windows.Forms.TabControl
+    Friend WithEvents GroupBox130 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox140 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label460 As System.Windows.Forms.Label
+    Friend WithEvents Label461 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown243 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label462 As System.Windows.Forms.Label
+    Friend WithEvents Label485 As System.Windows.Forms.Label
+    Friend WithEvents Button270 As System.Windows.Forms.Button
+    Friend WithEvents Label486 As System.Windows.Forms.Label
+    Friend WithEvents Label487 As System.Windows.Forms.Label
+    Friend WithEvents Label488 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown244 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown245 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label504 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown246 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown277 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown278 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabPage27 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox136 As System.Windows.Forms.TextBox
+    Friend WithEvents Label507 As System.Windows.Forms.Label
+    Friend WithEvents Label508 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox178 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button383 As System.Windows.Forms.Button
+    Friend WithEvents Button382 As System.Windows.Forms.Button
+    Friend WithEvents TextBox135 As System.Windows.Forms.TextBox
+    Friend WithEvents Label509 As System.Windows.Forms.Label
+    Friend WithEvents Button376 As System.Windows.Forms.Button
+    Friend WithEvents TextBox137 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox128 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox138 As System.Windows.Forms.TextBox
+    Friend WithEvents Button377 As System.Windows.Forms.Button
+    Friend WithEvents Button378 As System.Windows.Forms.Button
+    Friend WithEvents Button379 As System.Windows.Forms.Button
+    Friend WithEvents Button380 As System.Windows.Forms.Button
+    Friend WithEvents Button381 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox129 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox139 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox132 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv过滤记录1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox115 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox142 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox143 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox72 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown132 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Button290 As System.Windows.Forms.Button
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents Label285 As System.Windows.Forms.Label
+    Friend WithEvents Label286 As System.Windows.Forms.Label
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown133 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown134 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label510 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown135 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown136 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown137 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents Button287 As System.Windows.Forms.Button
+    Friend WithEvents Button288 As System.Windows.Forms.Button
+    Friend WithEvents Button352 As System.Windows.Forms.Button
+    Friend WithEvents Button353 As System.Windows.Forms.Button
+    Friend WithEvents Button401 As System.Windows.Forms.Button
+    Friend WithEvents Label492 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown126 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown127 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox73 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label511 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView4 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn43 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn46 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn83 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn25 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn72 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn73 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn37 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents 帮助说明ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label512 As System.Windows.Forms.Label
+    Friend WithEvents Label513 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown279 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown280 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox79 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label322 As System.Windows.Forms.Label
+    Friend WithEvents Label323 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown110 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown111 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DataGridView8 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn55 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn56 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn84 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn29 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Label496 As System.Windows.Forms.Label
+    Friend WithEvents Button307 As System.Windows.Forms.Button
+    Friend WithEvents Button308 As System.Windows.Forms.Button
+    Friend WithEvents Button360 As System.Windows.Forms.Button
+    Friend WithEvents Button361 As System.Windows.Forms.Button
+    Friend WithEvents Button384 As System.Windows.Forms.Button
+    Friend WithEvents Label514 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown281 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown282 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox41 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label515 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox87 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label350 As System.Windows.Forms.Label
+    Friend WithEvents Label351 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown170 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown171 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DataGridView10 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn59 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn60 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn74 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn31 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Label497 As System.Windows.Forms.Label
+    Friend WithEvents Button317 As System.Windows.Forms.Button
+    Friend WithEvents Button318 As System.Windows.Forms.Button
+    Friend WithEvents Button364 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button365 As System.Windows.Forms.Button
+    Friend WithEvents Button385 As System.Windows.Forms.Button
+    Friend WithEvents Label516 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown283 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown284 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox31 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label517 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox91 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label364 As System.Windows.Forms.Label
+    Friend WithEvents Label365 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown180 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown181 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DataGridView11 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn61 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn62 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn75 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn32 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Label498 As System.Windows.Forms.Label
+    Friend WithEvents Button322 As System.Windows.Forms.Button
+    Friend WithEvents Button323 As System.Windows.Forms.Button
+    Friend WithEvents Button366 As System.Windows.Forms.Button
+    Friend WithEvents Button367 As System.Windows.Forms.Button
+    Friend WithEvents Button386 As System.Windows.Forms.Button
+    Friend WithEvents Label518 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown285 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown286 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox33 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label519 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox95 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label378 As System.Windows.Forms.Label
+    Friend WithEvents Label379 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown190 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown191 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DataGridView12 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn63 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn64 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn76 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn33 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Label499 As System.Windows.Forms.Label
+    Friend WithEvents Button327 As System.Windows.Forms.Button
+    Friend WithEvents Button328 As System.Windows.Forms.Button
+    Friend WithEvents Button368 As System.Windows.Forms.Button
+    Friend WithEvents Button369 As System.Windows.Forms.Button
+    Friend WithEvents Button387 As System.Windows.Forms.Button
+    Friend WithEvents Label520 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown287 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown288 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox35 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label521 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox99 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label380 As System.Windows.Forms.Label
+    Friend WithEvents Button333 As System.Windows.Forms.Button
+    Friend WithEvents Button334 As System.Windows.Forms.Button
+End Class

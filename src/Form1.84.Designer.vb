@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button370 As System.Windows.Forms.Button
+    Friend WithEvents Button371 As System.Windows.Forms.Button
+    Friend WithEvents Button388 As System.Windows.Forms.Button
+    Friend WithEvents Label381 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown200 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown201 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox51 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label500 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView13 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn65 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn66 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn77 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn34 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Label522 As System.Windows.Forms.Label
+    Friend WithEvents Label523 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown289 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown290 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label524 As System.Windows.Forms.Label
+    Friend WithEvents Label525 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown291 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown292 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label391 As System.Windows.Forms.Label
+    Friend WithEvents Label442 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown204 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown205 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label501 As System.Windows.Forms.Label
+    Friend WithEvents Label503 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown214 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown215 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label336 As System.Windows.Forms.Label
+    Friend WithEvents Label502 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown160 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown161 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label526 As System.Windows.Forms.Label
+    Friend WithEvents Label527 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown293 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown294 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label452 As System.Windows.Forms.Label
+    Friend WithEvents Label453 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown230 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown238 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label528 As System.Windows.Forms.Label
+    Friend WithEvents Label529 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown295 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown296 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button402 As System.Windows.Forms.Button
+    Friend WithEvents 注册须知ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 软件教程ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Column13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

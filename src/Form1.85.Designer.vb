@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox65 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button244 As System.Windows.Forms.Button
+    Friend WithEvents Button245 As System.Windows.Forms.Button
+    Friend WithEvents Button246 As System.Windows.Forms.Button
+    Friend WithEvents Button316 As System.Windows.Forms.Button
+    Friend WithEvents Button247 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox66 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button248 As System.Windows.Forms.Button
+    Friend WithEvents Button249 As System.Windows.Forms.Button
+    Friend WithEvents Button250 As System.Windows.Forms.Button
+    Friend WithEvents Button321 As System.Windows.Forms.Button
+    Friend WithEvents Button413 As System.Windows.Forms.Button
+    Friend WithEvents Button251 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox67 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button252 As System.Windows.Forms.Button
+    Friend WithEvents Button253 As System.Windows.Forms.Button
+    Friend WithEvents Button254 As System.Windows.Forms.Button
+    Friend WithEvents Button326 As System.Windows.Forms.Button
+    Friend WithEvents Button414 As System.Windows.Forms.Button
+    Friend WithEvents Button255 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox68 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button256 As System.Windows.Forms.Button
+    Friend WithEvents Button257 As System.Windows.Forms.Button
+    Friend WithEvents Button331 As System.Windows.Forms.Button
+    Friend WithEvents Button332 As System.Windows.Forms.Button
+    Friend WithEvents Button415 As System.Windows.Forms.Button
+    Friend WithEvents Button263 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox69 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button264 As System.Windows.Forms.Button
+    Friend WithEvents Button265 As System.Windows.Forms.Button
+    Friend WithEvents Button336 As System.Windows.Forms.Button
+    Friend WithEvents Button340 As System.Windows.Forms.Button
+    Friend WithEvents Button416 As System.Windows.Forms.Button
+    Friend WithEvents Button341 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox70 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button342 As System.Windows.Forms.Button
+    Friend WithEvents Button343 As System.Windows.Forms.Button
+    Friend WithEvents Button344 As System.Windows.Forms.Button
+    Friend WithEvents Button345 As System.Windows.Forms.Button
+    Friend WithEvents Button417 As System.Windows.Forms.Button
+    Friend WithEvents Button267 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox71 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button268 As System.Windows.Forms.Button
+    Friend WithEvents Button269 As System.Windows.Forms.Button
+    Friend WithEvents Button337 As System.Windows.Forms.Button
+    Friend WithEvents Button392 As System.Windows.Forms.Button
+    Friend WithEvents Button418 As System.Windows.Forms.Button
+    Friend WithEvents Button419 As System.Windows.Forms.Button
+    Friend WithEvents Button422 As System.Windows.Forms.Button
+    Friend WithEvents Button421 As System.Windows.Forms.Button
+    Friend WithEvents Button420 As System.Windows.Forms.Button
+    Friend WithEvents Button426 As System.Windows.Forms.Button
+    Friend WithEvents Button425 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents QQ_Button4 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox134 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown298 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox140 As System.Windows.Forms.TextBox
+    Friend WithEvents NumericUpDown297 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label532 As System.Windows.Forms.Label
+    Friend WithEvents Label531 As System.Windows.Forms.Label
+    Friend WithEvents TextBox144 As System.Windows.Forms.TextBox
+    Friend WithEvents Label535 As System.Windows.Forms.Label
+    Friend WithEvents TextBox145 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox143 As System.Windows.Forms.TextBox
+    Friend WithEvents Label536 As System.Windows.Forms.Label
+    Friend WithEvents Label537 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox133 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton142 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton141 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton140 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button445 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox137 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox141 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox147 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button447 As System.Windows.Forms.Button
+    Friend WithEvents TextBox147 As System.Windows.Forms.TextBox
+    Friend WithEvents Label534 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton143 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton144 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button448 As System.Windows.Forms.Button
+    Friend WithEvents Button449 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox148 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button450 As System.Windows.Forms.Button
+    Friend WithEvents Button451 As System.Windows.Forms.Button
+    Friend WithEvents Button452 As System.Windows.Forms.Button
+    Friend WithEvents Panel42 As System.Windows.Forms.Panel
+    Friend WithEvents Label530 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewCheckBoxColumn38 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn85 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NumericUpDown299 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown300 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label533 As System.Windows.Forms.Label
+    Friend WithEvents Label539 As System.Windows.Forms.Label
+    Friend WithEvents TabPage33 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox139 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button453 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox138 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button446 As System.Windows.Forms.Button
+    Friend WithEvents Button42 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox75 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label542 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton146 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton145 As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDown301 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label541 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox74 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label540 As System.Windows.Forms.Label
+    Friend WithEvents dgv条件提取 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn86 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn87 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NumericUpDown302 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label543 As System.Windows.Forms.Label
+    Friend WithEvents dgv提取结果 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn88 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn89 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button454 As System.Windows.Forms.Button
+    Friend WithEvents Button455 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox60 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabControl4 As System.Windows.Forms.TabControl
+    Friend WithEvents CheckBox149 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button457 As System.Windows.Forms.Button
+    Friend WithEvents Label544 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox151 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox152 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button456 As System.Windows.Forms.Button
+    Friend WithEvents Button458 As System.Windows.Forms.Button
+    Friend WithEvents Label545 As System.Windows.Forms.Label
+    Friend WithEvents Button459 As System.Windows.Forms.Button
+    Friend WithEvents Button460 As System.Windows.Forms.Button
+    Friend WithEvents Label546 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox172 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button461 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox187 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button462 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton148 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton147 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label549 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown304 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label548 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown303 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label547 As System.Windows.Forms.Label
+    Friend WithEvents Button463 As System.Windows.Forms.Button
+    Friend WithEvents Button464 As System.Windows.Forms.Button
+    Friend WithEvents Label551 As System.Windows.Forms.Label
+    Friend WithEvents Button465 As System.Windows.Forms.Button
+    Friend WithEvents Label555 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown307 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown306 As System.Windows.Forms.NumericUpDown
+End Class

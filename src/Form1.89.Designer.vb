@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label554 As System.Windows.Forms.Label
+    Friend WithEvents Label553 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown305 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label552 As System.Windows.Forms.Label
+    Friend WithEvents Label556 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown308 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown309 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label557 As System.Windows.Forms.Label
+    Friend WithEvents Label558 As System.Windows.Forms.Label
+    Friend WithEvents Label559 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown310 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown311 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button466 As System.Windows.Forms.Button
+    Friend WithEvents Panel43 As System.Windows.Forms.Panel
+    Friend WithEvents TabPage34 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox140 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv分组容错 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn90 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn91 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button467 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox76 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label560 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox77 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label561 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton153 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton152 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button469 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox141 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox142 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox78 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label564 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox79 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label565 As System.Windows.Forms.Label
+    Friend WithEvents TabPage35 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox142 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button470 As System.Windows.Forms.Button
+    Friend WithEvents Button471 As System.Windows.Forms.Button
+    Friend WithEvents Button472 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox192 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox193 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label566 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown314 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown315 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label567 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox80 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label568 As System.Windows.Forms.Label
+    Friend WithEvents Label569 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown316 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown317 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox148 As System.Windows.Forms.TextBox
+    Friend WithEvents Label570 As System.Windows.Forms.Label
+    Friend WithEvents Label571 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,60 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button473 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView16 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button474 As System.Windows.Forms.Button
+    Friend WithEvents Button475 As System.Windows.Forms.Button
+    Friend WithEvents Button476 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox143 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button477 As System.Windows.Forms.Button
+    Friend WithEvents Button478 As System.Windows.Forms.Button
+    Friend WithEvents Button479 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox195 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox196 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label572 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown318 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown319 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label573 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox81 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label574 As System.Windows.Forms.Label
+    Friend WithEvents Label575 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown320 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown321 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox149 As System.Windows.Forms.TextBox
+    Friend WithEvents Label576 As System.Windows.Forms.Label
+    Friend WithEvents Label577 As System.Windows.Forms.Label
+    Friend WithEvents Button480 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView17 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button481 As System.Windows.Forms.Button
+    Friend WithEvents Button482 As System.Windows.Forms.Button
+    Friend WithEvents Button483 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox144 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button484 As System.Windows.Forms.Button
+    Friend WithEvents Button485 As System.Windows.Forms.Button
+    Friend WithEvents Button486 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox198 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox199 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label578 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown322 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown323 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label579 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox82 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label580 As System.Windows.Forms.Label
+    Friend WithEvents Label581 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown324 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown325 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox150 As System.Windows.Forms.TextBox
+    Friend WithEvents Label582 As System.Windows.Forms.Label
+    Friend WithEvents Label583 As System.Windows.Forms.Label
+    Friend WithEvents Button487 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView18 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button488 As System.Windows.Forms.Button
+    Friend WithEvents Button489 As System.Windows.Forms.Button
+    Friend WithEvents Button490 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox145 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox200 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox83 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox84 As System.Windows.Forms.ComboBox
+
+End Class

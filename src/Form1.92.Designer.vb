@@ -1,0 +1,60 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button516 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox209 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox210 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox90 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox158 As System.Windows.Forms.TextBox
+    Friend WithEvents Label606 As System.Windows.Forms.Label
+    Friend WithEvents TextBox159 As System.Windows.Forms.TextBox
+    Friend WithEvents Label607 As System.Windows.Forms.Label
+    Friend WithEvents Label608 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown334 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown335 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label609 As System.Windows.Forms.Label
+    Friend WithEvents TextBox160 As System.Windows.Forms.TextBox
+    Friend WithEvents Label610 As System.Windows.Forms.Label
+    Friend WithEvents Label611 As System.Windows.Forms.Label
+    Friend WithEvents Button517 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView22 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button518 As System.Windows.Forms.Button
+    Friend WithEvents Button519 As System.Windows.Forms.Button
+    Friend WithEvents Button520 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox147 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox204 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox86 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox87 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button499 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton156 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton157 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label592 As System.Windows.Forms.Label
+    Friend WithEvents Label593 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox148 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button500 As System.Windows.Forms.Button
+    Friend WithEvents Button501 As System.Windows.Forms.Button
+    Friend WithEvents Button502 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox205 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox206 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label594 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown330 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown331 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label595 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox88 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox152 As System.Windows.Forms.TextBox
+    Friend WithEvents Label596 As System.Windows.Forms.Label
+    Friend WithEvents TextBox153 As System.Windows.Forms.TextBox
+    Friend WithEvents Label597 As System.Windows.Forms.Label
+    Friend WithEvents Label598 As System.Windows.Forms.Label
+    Friend WithEvents TextBox154 As System.Windows.Forms.TextBox
+    Friend WithEvents Label599 As System.Windows.Forms.Label
+    Friend WithEvents Button503 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView20 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button504 As System.Windows.Forms.Button
+    Friend WithEvents Button505 As System.Windows.Forms.Button
+    Friend WithEvents Button506 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox149 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button507 As System.Windows.Forms.Button
+    Friend WithEvents Button508 As System.Windows.Forms.Button
+
+End Class

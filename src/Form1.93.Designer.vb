@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label640 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown348 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown349 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label641 As System.Windows.Forms.Label
+    Friend WithEvents TextBox171 As System.Windows.Forms.TextBox
+    Friend WithEvents Label642 As System.Windows.Forms.Label
+    Friend WithEvents Label643 As System.Windows.Forms.Label
+    Friend WithEvents Button553 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView27 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button554 As System.Windows.Forms.Button
+    Friend WithEvents Button555 As System.Windows.Forms.Button
+    Friend WithEvents Button556 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox153 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox216 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox93 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox94 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button535 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton158 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton159 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label624 As System.Windows.Forms.Label
+    Friend WithEvents Label625 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox154 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button536 As System.Windows.Forms.Button
+    Friend WithEvents Button537 As System.Windows.Forms.Button
+    Friend WithEvents Button538 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox218 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox219 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label626 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown342 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown343 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label627 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox95 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label628 As System.Windows.Forms.Label
+    Friend WithEvents Label629 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown344 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown345 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox165 As System.Windows.Forms.TextBox
+    Friend WithEvents Label630 As System.Windows.Forms.Label
+    Friend WithEvents Label631 As System.Windows.Forms.Label
+    Friend WithEvents Button539 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView25 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button540 As System.Windows.Forms.Button
+    Friend WithEvents Button541 As System.Windows.Forms.Button
+    Friend WithEvents Button542 As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn92 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn93 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn39 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn94 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn95 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn40 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn96 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn97 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn41 As System.Windows.Forms.DataGridViewCheckBoxColumn
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn98 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn99 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn42 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn106 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn107 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn46 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn104 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn105 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn45 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn100 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn101 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn43 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn102 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn103 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn44 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn112 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn113 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn49 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn114 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn115 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn50 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn110 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn111 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn48 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents CheckBox191 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox194 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox197 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox201 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox217 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox152 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button528 As System.Windows.Forms.Button
+    Friend WithEvents Button529 As System.Windows.Forms.Button
+    Friend WithEvents Button530 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox213 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox214 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox215 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label618 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown338 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown339 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label619 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox92 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label620 As System.Windows.Forms.Label
+    Friend WithEvents Label621 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown340 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown341 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox164 As System.Windows.Forms.TextBox
+    Friend WithEvents Label622 As System.Windows.Forms.Label
+    Friend WithEvents Label623 As System.Windows.Forms.Label
+    Friend WithEvents Button531 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView24 As System.Windows.Forms.DataGridView
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dgv交集工具 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _0D As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _1D As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _2D As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _3D As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CheckBox226 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage38 As System.Windows.Forms.TabPage
+    Friend WithEvents Button564 As System.Windows.Forms.Button
+    Friend WithEvents Label653 As System.Windows.Forms.Label
+    Friend WithEvents TextBox173 As System.Windows.Forms.TextBox
+    Friend WithEvents Label654 As System.Windows.Forms.Label
+    Friend WithEvents Button565 As System.Windows.Forms.Button
+    Friend WithEvents Button566 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox227 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button568 As System.Windows.Forms.Button
+    Friend WithEvents Button569 As System.Windows.Forms.Button
+    Friend WithEvents Panel47 As System.Windows.Forms.Panel
+    Friend WithEvents Button570 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox228 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button571 As System.Windows.Forms.Button
+    Friend WithEvents Label657 As System.Windows.Forms.Label
+    Friend WithEvents Label658 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown357 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown358 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown359 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label659 As System.Windows.Forms.Label
+    Friend WithEvents Label660 As System.Windows.Forms.Label
+    Friend WithEvents Label661 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown360 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox98 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label663 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox99 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label664 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton151 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton160 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox157 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox174 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox100 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label665 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox158 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv历史过滤 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn116 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn117 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button572 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox101 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label666 As System.Windows.Forms.Label
+    Friend WithEvents Label655 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown312 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox159 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv历史统计 As System.Windows.Forms.DataGridView
+    Friend WithEvents CheckBox229 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown362 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown361 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown313 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DataGridViewTextBoxColumn118 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox160 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox232 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox231 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox230 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel49 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton166 As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDown365 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton165 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel48 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton164 As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDown364 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton163 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel46 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton162 As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDown363 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton161 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton168 As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDown366 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton167 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton169 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox161 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox233 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button567 As System.Windows.Forms.Button
+    Friend WithEvents Button573 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox234 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox102 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button574 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox235 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage39 As System.Windows.Forms.TabPage
+    Friend WithEvents dgv冷热排序 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button575 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox162 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox190 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown367 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label656 As System.Windows.Forms.Label
+    Friend WithEvents dgv冷热历史 As System.Windows.Forms.DataGridView
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button592 As System.Windows.Forms.Button
+    Friend WithEvents Button589 As System.Windows.Forms.Button
+    Friend WithEvents Button590 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox167 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox177 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox166 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox176 As System.Windows.Forms.TextBox
+    Friend WithEvents Button585 As System.Windows.Forms.Button
+    Friend WithEvents Button593 As System.Windows.Forms.Button
+    Friend WithEvents Button594 As System.Windows.Forms.Button
+    Friend WithEvents Button591 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox238 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button595 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox239 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown372 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label674 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown371 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabControl20 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage41 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage42 As System.Windows.Forms.TabPage
+    Friend WithEvents NumericUpDown373 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label675 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown374 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button586 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox240 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button587 As System.Windows.Forms.Button
+    Friend WithEvents Button596 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox241 As System.Windows.Forms.CheckBox
+    Friend WithEvents DataGridViewTextBoxColumn126 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn127 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn128 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn129 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column37 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column40 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label550 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox26 As System.Windows.Forms.ComboBox
+    Friend WithEvents RadioButton150 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton149 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton137 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton174 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label676 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
