@@ -15,7 +15,7 @@ Partial Public Class Form1
 
     Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
     Friend WithEvents dgv多组分解式 As System.Windows.Forms.DataGridView
-    Friend 免费版 As Boolean
+    Friend 免费版 As Boolean = True
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents dgv过滤记录 As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

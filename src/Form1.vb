@@ -25,6 +25,8 @@ Partial Public Class Form1
 
     Public Sub New()
         InitializeComponent()
+        生成直选全集() : 生成组选全集()
+        启动标识 = True
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -17,42 +17,42 @@ Partial Module Module1
             If y.Controls.Count = 0 Then
                 ' The leaf found here sits inside a NumericUpDown, so the value and the element
                 ' name come from its parent.
-                If y.GetType.Name.Contains(字符串表.取字符串(105918)) = True Then
-                    If y.GetType.Name = 字符串表.取字符串(105934) Then
-                        xex = xmlf.CreateElement(y.FindForm.Name & 字符串表.取字符串(101284) & y.Parent.Name)
+                If y.GetType.Name.Contains(vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105918)) = True Then
+                    If y.GetType.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105934) Then
+                        xex = xmlf.CreateElement(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & y.Parent.Name)
                         xex.InnerText = CStr(CType(y.Parent, NumericUpDown).Value)
                         根.AppendChild(xex)
                     End If
-                ElseIf y.GetType.Name = 字符串表.取字符串(105958) Then
-                    If y.Parent.GetType.Name = 字符串表.取字符串(102062) Then
+                ElseIf y.GetType.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105958) Then
+                    If y.Parent.GetType.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(102062) Then
                         Dim dgv As DataGridView = y.Parent
-                        If dgv.Name = 字符串表.取字符串(51672) Then Continue For
+                        If dgv.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(51672) Then Continue For
                         If dgv.Name = "" Then Continue For
                         内容集合.Clear()
-                        xex = xmlf.CreateElement(y.FindForm.Name & 字符串表.取字符串(101284) & dgv.Name)
+                        xex = xmlf.CreateElement(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & dgv.Name)
                         For rowb = 0 To dgv.RowCount - 1
                             item.Clear()
                             For index = 0 To dgv.ColumnCount - 1
                                 item.Add(dgv.Rows(rowb).Cells(index).Value)
                             Next
-                            内容集合.Add(Join(item.ToArray, 字符串表.取字符串(105982)))
+                            内容集合.Add(Join(item.ToArray, vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105982)))
                         Next
                         ' Rows are joined by one separator and cells by another, so cell values
                         ' must not contain either, or loading splits them differently.
-                        xex.InnerText = Join(内容集合.ToArray, 字符串表.取字符串(105990))
+                        xex.InnerText = Join(内容集合.ToArray, vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105990))
                         TryCast(xmlf, Xml.XmlDocument).DocumentElement.AppendChild(xex)
                         dgv = Nothing
                     End If
                 ElseIf TypeOf y Is TextBox Or TypeOf y Is RichTextBox Or TypeOf y Is ComboBox Then
-                    xex = xmlf.CreateElement(y.FindForm.Name & 字符串表.取字符串(101284) & y.Name)
+                    xex = xmlf.CreateElement(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & y.Name)
                     xex.InnerText = y.Text
                     根.AppendChild(xex)
                 ElseIf TypeOf y Is CheckBox Then
-                    xex = xmlf.CreateElement(y.FindForm.Name & 字符串表.取字符串(101284) & y.Name)
+                    xex = xmlf.CreateElement(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & y.Name)
                     xex.InnerText = CStr(CType(y, CheckBox).Checked)
                     根.AppendChild(xex)
                 ElseIf TypeOf y Is RadioButton Then
-                    xex = xmlf.CreateElement(y.FindForm.Name & 字符串表.取字符串(101284) & y.Name)
+                    xex = xmlf.CreateElement(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & y.Name)
                     xex.InnerText = CStr(CType(y, RadioButton).Checked)
                     根.AppendChild(xex)
                 End If
@@ -85,25 +85,25 @@ Partial Module Module1
             ' only that control is left unchanged.
             Try
                 If y.Controls.Count = 0 Then
-                    If y.GetType.Name.Contains(字符串表.取字符串(105918)) = True Then
-                        If y.GetType.Name = 字符串表.取字符串(105934) Then
-                            CType(y.Parent, NumericUpDown).Value = CInt(根.SelectSingleNode(y.FindForm.Name & 字符串表.取字符串(101284) & y.Parent.Name).InnerText)
+                    If y.GetType.Name.Contains(vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105918)) = True Then
+                        If y.GetType.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105934) Then
+                            CType(y.Parent, NumericUpDown).Value = CInt(根.SelectSingleNode(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & y.Parent.Name).InnerText)
                         End If
-                    ElseIf y.GetType.Name = 字符串表.取字符串(105958) Then
-                        If y.Parent.GetType.Name = 字符串表.取字符串(102062) Then
+                    ElseIf y.GetType.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105958) Then
+                        If y.Parent.GetType.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(102062) Then
                             Dim dgv As DataGridView = y.Parent
-                            If dgv.Name = 字符串表.取字符串(51672) Then Continue For
+                            If dgv.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(51672) Then Continue For
                             If dgv.Name = "" Then Continue For
                             ' Rows are cleared before the lookup, so a grid with no saved element
                             ' ends up empty rather than keeping old rows.
                             dgv.Rows.Clear()
-                            Dim 记录 = xmlf.DocumentElement.SelectSingleNode(y.FindForm.Name & 字符串表.取字符串(101284) & dgv.Name).InnerText
-                            Dim 记录集合 = 记录.Split({字符串表.取字符串(105990)}, StringSplitOptions.None)
+                            Dim 记录 = xmlf.DocumentElement.SelectSingleNode(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & dgv.Name).InnerText
+                            Dim 记录集合 = 记录.Split({vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105990)}, StringSplitOptions.None)
                             ' An empty grid saves as empty text, which splits to one empty string;
                             ' this skips adding a blank row for it.
                             If 记录集合.Length = 1 AndAlso 记录集合(0) = "" Then Continue For
                             For ii As Integer = 0 To 记录集合.Length - 1
-                                Dim 记录集合2 = 记录集合(ii).Split({字符串表.取字符串(105982)}, StringSplitOptions.None)
+                                Dim 记录集合2 = 记录集合(ii).Split({vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105982)}, StringSplitOptions.None)
                                 dgv.Rows.Add()
                                 For iii As Integer = 0 To dgv.ColumnCount - 1
                                     ' A saved row with fewer cells than the grid's columns throws
@@ -114,16 +114,16 @@ Partial Module Module1
                             dgv = Nothing
                         End If
                     ElseIf TypeOf y Is TextBox Or TypeOf y Is RichTextBox Or TypeOf y Is ComboBox Then
-                        y.Text = 根.SelectSingleNode(y.FindForm.Name & 字符串表.取字符串(101284) & y.Name).InnerText
+                        y.Text = 根.SelectSingleNode(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & y.Name).InnerText
                     ElseIf TypeOf y Is CheckBox Then
-                        CType(y, CheckBox).Checked = 根.SelectSingleNode(y.FindForm.Name & 字符串表.取字符串(101284) & y.Name).InnerText
+                        CType(y, CheckBox).Checked = 根.SelectSingleNode(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & y.Name).InnerText
                     ElseIf TypeOf y Is RadioButton Then
-                        CType(y, RadioButton).Checked = 根.SelectSingleNode(y.FindForm.Name & 字符串表.取字符串(101284) & y.Name).InnerText
+                        CType(y, RadioButton).Checked = 根.SelectSingleNode(y.FindForm.Name & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101284) & y.Name).InnerText
                     End If
                 Else
                     ' This one container is not descended into when loading from that particular
                     ' file name.
-                    If xmlf.BaseURI.Split("/"c).Last = 字符串表.取字符串(105998) And y.Text = 字符串表.取字符串(45590) Then
+                    If xmlf.BaseURI.Split("/"c).Last = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105998) And y.Text = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(45590) Then
                         Continue For
                     End If
                     导入条件递归(xmlf, y, 只是过滤)
@@ -142,8 +142,8 @@ Partial Module Module1
         For Each y As Control In x.Controls
             Try
                 If y.Controls.Count = 0 Then
-                    If y.GetType.Name = 字符串表.取字符串(105958) Then
-                        If y.Parent.GetType.Name = 字符串表.取字符串(102062) Then
+                    If y.GetType.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(105958) Then
+                        If y.Parent.GetType.Name = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(102062) Then
                             ' Each grid is reached through its inner child control, and errors on
                             ' any one control are ignored.
                             Dim dgv As DataGridView = y.Parent
@@ -162,7 +162,7 @@ Partial Module Module1
         Next
     End Sub
     Friend Function 画字(ByVal c As Control, ByVal 字 As String, ByVal mycolor As Color) As Bitmap
-        Dim ff As New Font(字符串表.取字符串(974), 30, FontStyle.Bold)
+        Dim ff As New Font(vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(974), 30, FontStyle.Bold)
         Dim pp2 As New Pen(mycolor, 3)
         Dim ImgBitmap As Bitmap
         ImgBitmap = New Bitmap(c.Width, c.Height)
@@ -179,8 +179,8 @@ Partial Module Module1
         Dim imn As New List(Of String)
         Dim ii, joe As Integer
         Dim c As String()
-        If 范围.Contains(字符串表.取字符串(4642)) Then
-            c = 范围.Split({字符串表.取字符串(4642)}, StringSplitOptions.RemoveEmptyEntries)
+        If 范围.Contains(vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(4642)) Then
+            c = 范围.Split({vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(4642)}, StringSplitOptions.RemoveEmptyEntries)
             ii = CInt(c(0))
             joe = CInt(c(1))
             For ck As Integer = ii To joe
@@ -197,7 +197,7 @@ Partial Module Module1
     ''' </summary>
     Friend Function 集合范围化(ByVal x As String()) As String
         Dim result, 范围 As String
-        If x.Length = 0 Then Return 字符串表.取字符串(106018)
+        If x.Length = 0 Then Return vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(106018)
         result = ""
         范围 = ""
         Dim a, b As Integer
@@ -212,9 +212,9 @@ Partial Module Module1
             b = CInt(x(ii - 1))
             If Not a = b + 1 Then
                 If f.Count = 1 Then
-                    result = result & 字符串表.取字符串(101872) & f(0).ToString
+                    result = result & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101872) & f(0).ToString
                 Else
-                    范围 = result & 字符串表.取字符串(101872) & f(0).ToString & 字符串表.取字符串(4642) & f(f.Count - 1).ToString
+                    范围 = result & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101872) & f(0).ToString & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(4642) & f(f.Count - 1).ToString
                     result = 范围
                 End If
                 f.Clear()
@@ -225,9 +225,9 @@ Partial Module Module1
 
             If ii = x.Length - 1 Then
                 If f.Count = 1 Then
-                    result = result & 字符串表.取字符串(101872) & f(0).ToString
+                    result = result & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101872) & f(0).ToString
                 Else
-                    范围 = result & 字符串表.取字符串(101872) & f(0).ToString & 字符串表.取字符串(4642) & f(f.Count - 1).ToString
+                    范围 = result & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(101872) & f(0).ToString & vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(4642) & f(f.Count - 1).ToString
                     result = 范围
                 End If
             End If
@@ -258,7 +258,7 @@ Partial Module Module1
     End Function
     Friend Function 中分解式(ByVal 奖号 As String, ByVal 分解式 As String(), ByVal 杀组三 As Boolean) As Boolean
         Dim ay, ii, jj, p As Integer
-        If 杀组三 OrElse 返回组选类型(奖号) = 字符串表.取字符串(102054) Then
+        If 杀组三 OrElse 返回组选类型(奖号) = vJiGl01UUJfXfNWas3.DyyVDbaRvM1YfIq9il.KX0HrYNeb(102054) Then
             ay = 0
         Else
             ay = 1

@@ -133,7 +133,7 @@ Partial Module Module1
     ''' 返回所有数字 分成数组
     ''' </summary>
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Function 返回数字数组(去掉重复 As Boolean, s As String, 类型 As String) As String()
+    Friend Function 返回数字数组(去掉重复 As Boolean, s As String, Optional 类型 As String = "") As String()
         Dim t As New List(Of String), twe As New List(Of String), t2 As New List(Of String)
         ' Any failure, including a group count that does not fit the play type, shows a message
         ' and returns an empty array, the same as empty input.

@@ -1,0 +1,7 @@
+Partial Class Form1
+
+    ' Placeholder until issue 5 writes this layout part.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart24()
+    End Sub
+End Class

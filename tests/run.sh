@@ -1,0 +1,15 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, runs the tests under Mono inside Xvfb, and prints
+# "N passed, N failed". Needs the .NET SDK, mono-complete and xvfb (see .ci/run).
+set -u
+cd "$(dirname "$0")/.."
+dotnet build tests/BRITEREL.Tests.vbproj -nologo -v q || exit 1
+runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe | head -n 1)
+out=$(mktemp)
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1600x1000x24" mono "$runner" tests/bin/Debug/net48/BRITEREL.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
+line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$out" | tail -n 1)
+rm -f "$out"
+if [ -z "$line" ]; then echo "0 passed, 1 failed"; exit 1; fi
+read -r total errors failed skipped < <(echo "$line" | sed -E 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+), Skipped: ([0-9]+).*/\1 \2 \3 \4/')
+echo "$((total - failed - errors - skipped)) passed, $((failed + errors)) failed"
+[ "$((failed + errors))" -eq 0 ] && [ "$total" -gt 0 ]
