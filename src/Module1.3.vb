@@ -133,7 +133,7 @@ Partial Module Module1
     ''' 返回所有数字 分成数组
     ''' </summary>
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Function 返回数字数组(去掉重复 As Boolean, s As String, Optional 类型 As String = "") As String()
+    Friend Function 返回数字数组(去掉重复 As Boolean, s As String, Optional 类型 As String = "", Optional 排序 As Boolean = True) As String()
         Dim t As New List(Of String), twe As New List(Of String), t2 As New List(Of String)
         ' Any failure, including a group count that does not fit the play type, shows a message
         ' and returns an empty array, the same as empty input.
@@ -160,7 +160,7 @@ Partial Module Module1
                         End If
                     Next
                     ' The default string sort is not numeric: "10" comes before "9".
-                    t.Sort()
+                    If 排序 Then t.Sort()
                 Case "单式"
                     Dim i As Integer
                     For i = 0 To s.Length - 1
@@ -184,7 +184,7 @@ Partial Module Module1
                             t.Add(New String(s1))
                         End If
                     Next
-                    t.Sort()
+                    If 排序 Then t.Sort()
                 Case "组选"
                     Dim i As Integer
                     For i = 0 To s.Length - 1
@@ -218,7 +218,7 @@ Partial Module Module1
                                 t.Add(New String(s1))
                             End If
                         Next
-                        t.Sort()
+                        If 排序 Then t.Sort()
                     Else
                         ' Each segment becomes its sorted groups joined by "/", so "12,34/56"
                         ' gives "12/34" and "56"; the outer list keeps input order.
@@ -335,7 +335,7 @@ Partial Module Module1
                             t.Add(s)
                         End If
                     Next
-                    t.Sort()
+                    If 排序 Then t.Sort()
             End Select
         Catch ex As Exception
             MsgBox("函数：返回数字数组，解析遇到错误")

@@ -89,12 +89,11 @@ Partial Module Module1
     End Function
     Private Sub 找控件组递归(容器 As Control, 类型关键字 As String, lst As List(Of Control))
         For Each c As Control In 容器.Controls
-            ' For "CheckBox" a match is a childless "CheckListBox" whose parent's type is
-            ' "CheckBox"; the parent is added, once per such child.
+            ' For "CheckBox" a match is a childless CheckBox.
             If 类型关键字 = "CheckBox" Then
                 If c.Controls.Count = 0 Then
-                    If c.GetType.Name = "CheckListBox" AndAlso c.Parent.GetType.Name = "CheckBox" Then
-                        lst.Add(c.Parent)
+                    If c.GetType.Name = "CheckBox" Then
+                        lst.Add(c)
                     End If
                 ElseIf c.Controls.Count > 0 Then
                     找控件组递归(c, 类型关键字, lst)
@@ -194,14 +193,14 @@ Partial Module Module1
         Dim ms() As String, sz() As String
         Dim sb As New System.Text.StringBuilder
         Dim f2(23) As String
-        f2(0) = "亏7" : f2(1) = "亏8" : f2(2) = "亏9" : f2(3) = "亏71"
-        f2(4) = "大小" : f2(5) = "单双" : f2(6) = "亏4" : f2(7) = "亏41"
-        f2(8) = "亏3" : f2(9) = "亏31" : f2(10) = "亏21" : f2(11) = "亏20"
-        f2(12) = "亏2" : f2(13) = "亏19" : f2(14) = "亏18" : f2(15) = "亏17"
-        f2(16) = "亏16" : f2(17) = "亏15" : f2(18) = "亏14" : f2(19) = "亏13"
-        f2(20) = "亏12" : f2(21) = "亏11" : f2(22) = "亏10" : f2(23) = "一码"
-        ' Entries are split on spaces, CRLF and the label words; empty pieces are dropped.
-        ms = 大底.Split(New String() {" ", "大底", "彩", "计划", "共", "个号码", vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+        f2(0) = "百位" : f2(1) = "十位" : f2(2) = "个位" : f2(3) = "和尾"
+        f2(4) = "大数个数" : f2(5) = "奇数个数" : f2(6) = "跨度" : f2(7) = "最大号"
+        f2(8) = "中间号" : f2(9) = "最小号" : f2(10) = "百十合" : f2(11) = "百个合"
+        f2(12) = "十个合" : f2(13) = "百十差" : f2(14) = "百个差" : f2(15) = "十个差"
+        f2(16) = "积尾" : f2(17) = "合跨合" : f2(18) = "位积合" : f2(19) = "大小合"
+        f2(20) = "012路" : f2(21) = "杀号" : f2(22) = "两码合不去重" : f2(23) = "两码"
+        ' Entries are split on spaces, "|", CRLF and the label words; empty pieces are dropped.
+        ms = 大底.Split(New String() {" ", "|", "大底", "彩", "计划", "共", "个号码", vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
         ' Each name must match a public method of 条件计算 after the prefix and suffix are added, or
         ' rl is Nothing and Invoke fails.
         For i = 0 To f2.Length - 1
@@ -210,9 +209,9 @@ Partial Module Module1
             ElseIf f2(i) = "大小" OrElse f2(i) = "单双" Then
                 rl = GetType(条件计算).GetMethod("亏" & f2(i) & "组")
             Else
-                rl = GetType(条件计算).GetMethod("亏" & f2(i))
+                rl = GetType(条件计算).GetMethod("返回" & f2(i))
             End If
-            If f2(i) = "一码" Then
+            If f2(i) = "两码" Then
                 Dim k() As String = 返回所有两码()
                 ' 55 slots, one per entry of 返回所有两码; every pair the method returns must be in that
                 ' list, or IndexOf gives -1 and the increment throws.

@@ -293,21 +293,21 @@ Partial Module Module1
         Return ss.ToArray()
     End Function
     Friend Sub 生成组六组选全集()
-        组六组选全集 = 组合("123456789".ToCharArray(), 3).ToList()
+        组六组选全集 = 组合("0123456789".ToCharArray(), 3).ToList()
     End Sub
     Friend Sub 生成组三组选全集()
         组三组选全集.Clear()
         Dim temp As New List(Of String)
         Dim i As Integer
         '找混淆数，等同于组六组选全集
-        temp = 混淆("123456789", 3).ToList
+        temp = 混淆("0123456789", 3).ToList
         For i = 0 To temp.Count - 1
             '不含组六组选中的数，对余下组三组选数进行筛选
             If (temp(i)(0) = temp(i)(1) AndAlso temp(i)(1) = temp(i)(2)) = False _
                 AndAlso temp(i)(0) <= temp(i)(1) AndAlso temp(i)(1) <= temp(i)(2) _
                 Then
                 ' Non-decreasing strings that are not triples still include strictly increasing
-                ' ones such as "123". This drops them and leaves the 72 with exactly one pair.
+                ' ones such as "123". This drops them and leaves the 90 with exactly one pair.
                 If 组六组选全集.Contains(temp(i)) = False Then
                     组三组选全集.Add(temp(i))
                 End If
@@ -332,8 +332,8 @@ Partial Module Module1
             组选全集.Add(组三组选全集(i))
         Next
 
-        ' Adds the ten triples "000" to "999", "000" included. With 84 and 72 above, that is 166
-        ' entries, sorted as strings.
+        ' Adds the ten triples "000" to "999". With 120 and 90 above, that is 220 entries, sorted
+        ' as strings.
         For i = 0 To 9
             组选全集.Add(StrDup(3, i.ToString()))
         Next
@@ -343,7 +343,7 @@ Partial Module Module1
 
     Friend Sub 生成组六直选全集()
         Dim kk As String()
-        kk = 混淆("123456789", 3)
+        kk = 混淆("0123456789", 3)
         Dim ss As New List(Of String)
         组六直选全集.Clear()
         For Each j As String In kk
@@ -362,11 +362,11 @@ Partial Module Module1
     End Sub
     Friend Sub 生成组三直选全集()
         Dim kk As String()
-        kk = 混淆("123456789", 3)
+        kk = 混淆("0123456789", 3)
         Dim ss As New List(Of String)
         组三直选全集.Clear()
         For Each j As String In kk
-            ' Triples go, and the next check keeps only strings with a pair. That leaves 216.
+            ' Triples go, and the next check keeps only strings with a pair. That leaves 270.
             If j(0) = j(1) AndAlso j(0) = j(2) AndAlso j(1) = j(2) Then
                 Continue For
             End If
@@ -382,7 +382,7 @@ Partial Module Module1
     Friend Sub 生成直选全集()
         生成组六直选全集()
         生成组三直选全集()
-        直选全集 = 混淆("123456789", 3).ToList
+        直选全集 = 混淆("0123456789", 3).ToList
     End Sub
     Friend Function 大底单码排序(ss As String()) As String
         '用来给底码重新排序，因为底码是要求顺序出的
@@ -399,7 +399,7 @@ Partial Module Module1
             Next
         Next
         Dim chars() As Char '用来存放中间数值
-        chars = "123456789".ToCharArray() '将字符串转成数组
+        chars = "0123456789".ToCharArray() '将字符串转成数组
         '先首位排序
         For j = 0 To chars.Length - 1
             For i = 0 To chars.Length - 2 - j
@@ -415,7 +415,7 @@ Partial Module Module1
                 End If
             Next
         Next
-        ' The Char array is converted to a String of nine characters.
+        ' The Char array is converted to a String of ten characters.
         Return chars
     End Function
     Friend Function 组选化(s As String) As String

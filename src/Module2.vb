@@ -40,9 +40,9 @@ Module Module2
     Friend Function 产生随机大底(ByVal 注数 As Integer) As String()
         Dim n As Integer, list As New List(Of String)
         Dim p As New LinkedList(Of String)
-        p = New LinkedList(Of String)(混淆(",", 3))
-        ' Removes 1000 - 注数 random entries, so the result has 注数 entries only when 混淆 yields 1000;
-        ' with 注数 of 1000 or more nothing is removed.
+        p = New LinkedList(Of String)(混淆("0123456789", 3))
+        ' Removes 1000 - 注数 random entries from 000-999, leaving 注数 entries; with 注数 of 1000 or
+        ' more nothing is removed.
         For x As Integer = 1 To 1000 - 注数
             n = CInt(Rnd() * (p.Count - 1))
             ' p(n) walks the list from the head, so each removal is linear in its length.
