@@ -380,5 +380,66 @@ Partial Module Module1
             Next
             Return 路数.ToString
         End Function
+        ''' <summary>
+        ''' 公式检验按"返回"&amp;类型找到下面的形态；没有该形态时返回"无"，条件串中不会含有它。
+        ''' 对子：恰好出现两次的数字写两遍，如112为"11"
+        ''' </summary>
+        Public Shared Function 返回对子(ByVal 奖号 As String) As String
+            Dim 对 = 奖号.GroupBy(Function(c) c).Where(Function(g) g.Count = 2).Select(Function(g) g.Key & g.Key).FirstOrDefault
+            Return If(对, "无")
+        End Function
+        Public Shared Function 返回豹子(ByVal 奖号 As String) As String
+            Return If(奖号.Length > 0 AndAlso 奖号.Distinct.Count = 1, 奖号, "无")
+        End Function
+        ''' <summary>
+        ''' 各位都不同且连成一串的号码(如534、13524)，返回从小到大的顺子"345"
+        ''' </summary>
+        Public Shared Function 返回5顺(ByVal 奖号 As String) As String
+            Dim 号码 As Char() = 奖号.ToCharArray
+            Array.Sort(号码)
+            If 号码.Length < 3 OrElse 号码.Distinct.Count < 号码.Length OrElse Val(号码.Last) - Val(号码(0)) <> 号码.Length - 1 Then Return "无"
+            Return New String(号码)
+        End Function
+        ''' <summary>
+        ''' 所有恰好出现两次的数字各写两遍，从小到大，如11223为"1122"
+        ''' </summary>
+        Public Shared Function 返回5对子(ByVal 奖号 As String) As String
+            Dim 对 = 奖号.GroupBy(Function(c) c).Where(Function(g) g.Count = 2).Select(Function(g) g.Key & g.Key).OrderBy(Function(x) x).ToArray
+            Return If(对.Length > 0, Join(对, ""), "无")
+        End Function
+        ''' <summary>
+        ''' 出现三次及以上的数字写三遍，如11121为"111"
+        ''' </summary>
+        Public Shared Function 返回5豹子(ByVal 奖号 As String) As String
+            Dim 豹 = 奖号.GroupBy(Function(c) c).Where(Function(g) g.Count >= 3).Select(Function(g) New String(g.Key, 3)).FirstOrDefault
+            Return If(豹, "无")
+        End Function
+        ''' <summary>
+        ''' 同5顺，但9与0相连(包角)，如901、8901；返回从顺子起点开始的各数，如"901"
+        ''' </summary>
+        Public Shared Function 返回5顺包角(ByVal 奖号 As String) As String
+            If 奖号.Length < 3 OrElse 奖号.Distinct.Count < 奖号.Length Then Return "无"
+            For 起点 As Integer = 0 To 9
+                Dim 顺 As String = ""
+                For i As Integer = 0 To 奖号.Length - 1
+                    顺 &= ((起点 + i) Mod 10).ToString
+                Next
+                If 顺.All(Function(c) 奖号.Contains(c)) Then Return 顺
+            Next
+            Return "无"
+        End Function
+        ''' <summary>
+        ''' 牛牛：任取三个数字之和为10的倍数时，其余数字之和的尾数为牛几(0为牛牛)；返回所有可能的牛数，无牛为""
+        ''' </summary>
+        Public Shared Function 返回包牛牛(ByVal 奖号 As String) As String
+            Dim 牛 As New SortedSet(Of Integer)
+            Dim 和 As Integer = 返回和值(奖号)
+            If 奖号.Length < 3 Then Return ""
+            For Each 三 As String In 组合(Enumerable.Range(0, 奖号.Length).Select(Function(i) i.ToString).ToArray, 3)
+                Dim 三和 As Integer = 三.Sum(Function(c) Val(奖号(Val(c))))
+                If 三和 Mod 10 = 0 Then 牛.Add((和 - 三和) Mod 10)
+            Next
+            Return String.Join("", 牛)
+        End Function
     End Class
 End Module

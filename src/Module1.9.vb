@@ -159,7 +159,7 @@ Partial Module Module1
             Next
         Next
         Dim 排名() As String = 位计数.Select(Function(x) Join(按次数排名(单码, x, 小数在前), "")).ToArray
-        Return {Join(排名, "-"), 位计数.ToArray}
+        Return {String.Join("-", 排名), 位计数.ToArray}
     End Function
     ''' <summary>
     ''' 同返回数字数组，但保持号码原来的先后顺序

@@ -132,4 +132,20 @@ Public Class HelperTests
             Assert.All(框, Sub(c) Assert.IsType(Of CheckBox)(c))
         End Using
     End Sub
+
+    ' 公式检验 reaches these 条件计算 forms through "返回" & 类型.
+    <Theory>
+    <InlineData("对子", "121", "00 11 22", "", True)>
+    <InlineData("对子", "123", "00 11 22", "", False)>
+    <InlineData("豹子", "777", "666 777", "", True)>
+    <InlineData("5顺", "534", "345 456", "", True)>
+    <InlineData("5顺", "535", "345 355", "", False)>
+    <InlineData("5对子", "1212", "1122", "", True)>
+    <InlineData("5豹子", "1121", "111", "", True)>
+    <InlineData("5顺包角", "091", "901", "", True)>
+    <InlineData("包牛牛", "145", "0", "1", True)>
+    <InlineData("包牛牛", "146", "0123456789", "0", True)>
+    Public Sub Formula_test_forms(类型 As String, 号码 As String, 条件串 As String, 范围 As String, 中 As Boolean)
+        Assert.Equal(中, 公式检验(类型, 号码, 条件串, 范围, False, False))
+    End Sub
 End Class
