@@ -46,11 +46,10 @@ Public Class HelperTests
         Assert.Equal("0123456789", 大底单码排序({"0", "1"}))
     End Sub
 
-    <Theory>
-    <InlineData("123", 729, 243, 27, 1)>
-    <InlineData("000", 729, 243, 27, 1)>
-    Public Sub Counts_0123D_over_all_numbers(号码 As String, d0 As Integer, d1 As Integer, d2 As Integer, d3 As Integer)
-        Assert.Equal({d0, d1, d2, d3}, 统计0123D(混淆("0123456789", 3), 号码))
+    <Fact>
+    Public Sub Counts_0123D_by_positions_agreeing()
+        Assert.Equal(_0123D理论上限, 统计0123D(混淆("0123456789", 3), "123"))
+        Assert.Equal(_0123D理论上限, 统计0123D(混淆("0123456789", 3), "000"))
         Assert.Equal({1, 1, 1, 0}, 统计0123D({"456", "156", "126"}, "123"))
     End Sub
 
