@@ -15,11 +15,11 @@ Partial Public Class Form1
         For i = 0 To 面板.Length - 1
             面板过滤(lst, 兑奖, TabPage7, 名称(i), 面板(i), False)
         Next
-        '定位：和值类的值框是逗号隔开的和值，三个定位面板从上到下是百位、十位、个位
-        名称 = {"和值", "奇数和", "偶数和", "大数和", "小数和", "质数和", "合数和", "百位", "十位", "个位", "百位", "十位", "个位"}
-        面板 = {Panel和值, Panel奇数和, Panel偶数和, Panel大数和, Panel小数和, Panel质数和, Panel合数和, Panel13, Panel12, Panel11, Panel19, Panel18, Panel17}
+        '定位：值框是逗号隔开的和值
+        名称 = {"和值", "奇数和", "偶数和", "大数和", "小数和", "质数和", "合数和"}
+        面板 = {Panel和值, Panel奇数和, Panel偶数和, Panel大数和, Panel小数和, Panel质数和, Panel合数和}
         For i = 0 To 面板.Length - 1
-            面板过滤(lst, 兑奖, TabPage8, 名称(i), 面板(i), i < 7)
+            面板过滤(lst, 兑奖, TabPage8, 名称(i), 面板(i), True)
         Next
         '定位不定位
         多组过滤(lst, 兑奖, TabPage9, "不定位两码", dgv多组不定位两码, CheckBox119, {NumericUpDown69, NumericUpDown68},
