@@ -1,7 +1,7 @@
 Partial Class Form1
 
-    ' Placeholder until issue 10 writes this layout part.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart63()
+        Me.ComboBox95.Items.AddRange(New Object() {"0", "1", "2", "3", "01", "02", "03", "12", "13", "23", "012", "013", "023", "123"})
     End Sub
 End Class
