@@ -15,7 +15,7 @@ Partial Public Class Form1
             Control.Visible = True
         Next
         For i = 0 To s.Length - 1
-            CType(tb1.GroupBox1.Controls.Find("CheckBox" & CInt(s(i)) + 1, False)(0), CheckBox).Visible = False
+            CType(tb1.GroupBox1.Controls.Find(s(i), False)(0), CheckBox).Visible = False
         Next
         tb1.ShowDialog()
 
@@ -184,7 +184,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub Button36_Click(sender As System.Object, e As System.EventArgs) Handles Button36.Click, Button15.Click, Button32.Click, Button107.Click, Button103.Click, Button125.Click, Button121.Click, Button101.Click, Button141.Click, Button137.Click, Button133.Click, Button129.Click, Button146.Click, Button116.Click, Button159.Click, Button28.Click, Button19.Click, Button163.Click, Button24.Click, Button59.Click, Button63.Click, Button150.Click
+    Private Sub Button36_Click(sender As System.Object, e As System.EventArgs) Handles Button36.Click, Button15.Click, Button32.Click, Button107.Click, Button103.Click, Button125.Click, Button121.Click, Button101.Click, Button141.Click, Button137.Click, Button133.Click, Button129.Click, Button146.Click, Button116.Click, Button159.Click, Button28.Click, Button19.Click, Button163.Click, Button24.Click, Button59.Click, Button63.Click, Button150.Click, Button432.Click, Button433.Click
 
 
         ' Only Cancel aborts. OK clears every row in the sibling grid.

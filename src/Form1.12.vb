@@ -11,7 +11,7 @@ Partial Public Class Form1
     Private Sub Button162_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button162.Click
         Dim btn = CType(sender, Button)
         Dim gb = CType(btn.Parent, GroupBox)
-        Dim dgv = CType(找控件(gb, "dgv_过滤记录"), DataGridView)
+        Dim dgv = CType(找控件(gb, "DataGridView"), DataGridView)
         Dim cb = CType(找控件组(gb, "ComboBox")(0), ComboBox)
 
         With dgv
@@ -166,10 +166,10 @@ Partial Public Class Form1
         ' Clearing on every selection change keeps this grid from holding a selection.
         dgv过滤记录.ClearSelection()
     End Sub
-    Private Sub Button14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+    Private Sub Button14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click, Button436.Click
         Dim btn = CType(sender, Button)
         Dim gb = CType(btn.Parent, GroupBox)
-        Dim dgv = CType(找控件(gb, "dgv_过滤记录"), DataGridView)
+        Dim dgv = CType(找控件(gb, "DataGridView"), DataGridView)
 
         With dgv
             Dim clipText = My.Computer.Clipboard.GetText()
@@ -195,7 +195,7 @@ Partial Public Class Form1
     Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click, Button68.Click, Button67.Click, Button73.Click, Button72.Click, Button71.Click, Button70.Click, Button168.Click, Button167.Click, Button166.Click, Button74.Click, Button170.Click, Button172.Click, Button171.Click, Button169.Click, Button178.Click, Button177.Click, Button175.Click, Button176.Click, Button173.Click, Button174.Click, Button69.Click
         Dim str = New StringBuilder, lst = New List(Of String)
         Dim btn = CType(sender, Button)
-        Dim gb = CType(btn.Parent, GroupBox), dgv = CType(找控件(gb, "dgv_过滤记录"), DataGridView)
+        Dim gb = CType(btn.Parent, GroupBox), dgv = CType(找控件(gb, "DataGridView"), DataGridView)
         With dgv
             For i = 0 To .SelectedRows.Count - 1
                 ' Only the first cell of each selected row is copied, one per line.
@@ -208,7 +208,7 @@ Partial Public Class Form1
     Private Sub Button179_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button179.Click, Button182.Click, Button181.Click, Button180.Click, Button186.Click, Button185.Click, Button184.Click, Button183.Click, Button189.Click, Button190.Click, Button188.Click, Button187.Click, Button192.Click, Button194.Click, Button193.Click, Button191.Click, Button199.Click, Button200.Click, Button198.Click, Button197.Click, Button195.Click
         Dim lst = New List(Of String)
         Dim btn = CType(sender, Button)
-        Dim gb = CType(btn.Parent, GroupBox), cb = CType(找控件组(gb, "ComboBox")(0), ComboBox), dgv = CType(找控件(gb, "dgv_过滤记录"), DataGridView)
+        Dim gb = CType(btn.Parent, GroupBox), cb = CType(找控件组(gb, "ComboBox")(0), ComboBox), dgv = CType(找控件(gb, "DataGridView"), DataGridView)
         With dgv
             For i = 0 To .SelectedRows.Count - 1
                 ' The combo text overwrites the second cell of every selected row.

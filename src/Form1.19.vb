@@ -400,8 +400,8 @@ Partial Public Class Form1
     Private Sub Button419_Click(sender As Object, e As EventArgs) Handles Button419.Click
         Dim bt As Button = CType(sender, Button)
         Dim gp As GroupBox = CType(bt.Parent, GroupBox)
-        Dim dgv As DataGridView = CType(找控件(gp, "DataGridView4"), DataGridView)
-        Dim com As ComboBox = CType(找控件组(gp, "ComboBox15")(0), ComboBox)
+        Dim dgv As DataGridView = CType(找控件(gp, "DataGridView"), DataGridView)
+        Dim com As ComboBox = CType(找控件组(gp, "ComboBox")(0), ComboBox)
 
 
 
@@ -444,11 +444,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button420_Click(sender As Object, e As System.EventArgs) Handles Button422.Click, Button421.Click, Button420.Click, Button434.Click, Button431.Click, Button439.Click, Button440.Click, Button437.Click, Button438.Click, Button435.Click
+    Private Sub Button420_Click(sender As Object, e As System.EventArgs) Handles Button422.Click, Button421.Click, Button420.Click, Button434.Click, Button431.Click, Button439.Click, Button440.Click, Button437.Click, Button438.Click, Button435.Click, Button423.Click, Button424.Click, Button425.Click, Button426.Click, Button427.Click, Button428.Click, Button429.Click, Button430.Click
         Dim bt As Button = CType(sender, Button)
         Dim gp As GroupBox = CType(bt.Parent, GroupBox)
-        Dim dgv As DataGridView = CType(找控件(gp, "DataGridView4"), DataGridView)
-        Dim com As ComboBox = CType(找控件组(gp, "ComboBox15")(0), ComboBox)
+        Dim dgv As DataGridView = CType(找控件(gp, "DataGridView"), DataGridView)
+        Dim com As ComboBox = CType(找控件组(gp, "ComboBox")(0), ComboBox)
         With dgv
             Dim zhantie As String = My.Computer.Clipboard.GetText()
             Dim 数字2() As String = 返回数字数组(True, zhantie, "胆3码5")

@@ -168,7 +168,6 @@ Partial Public Class Form1
             For Each tc As CheckBox In .GroupBox1.Controls
                 tc.Visible = True
             Next
-            CType(.GroupBox1.Controls.Find("CheckBox29", False)(0), CheckBox).Visible = False
             CType(.GroupBox1.Controls.Find("CheckBox25", False)(0), CheckBox).Visible = False
             For n = 23 To 28
                 CType(.GroupBox1.Controls.Find("CheckBox" & n, False)(0), CheckBox).Visible = False
@@ -189,7 +188,7 @@ Partial Public Class Form1
             .ShowDialog()
         End With
     End Sub
-    Private Sub TextBox24_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub TextBox24_Click(sender As System.Object, e As System.EventArgs) Handles TextBox24.DoubleClick
         With 快速输入组选012路
             .tb = CType(sender, TextBox)
             .ShowDialog()

@@ -206,8 +206,8 @@ Partial Public Class Form1
     Private Sub Button35_Click(sender As Object, e As EventArgs) Handles Button43.Click, Button62.Click, Button120.Click, Button100.Click, Button140.Click, Button136.Click, Button132.Click, Button128.Click, Button35.Click, Button124.Click
         Dim bt As Button = sender
         Dim gb As GroupBox = bt.Parent
-        Dim Dgv As DataGridView = 找控件(gb, "datagridview")
-        Dim cbo As ComboBox = 找控件组(gb, "combobox")(0)
+        Dim Dgv As DataGridView = 找控件(gb, "DataGridView")
+        Dim cbo As ComboBox = 找控件组(gb, "ComboBox")(0)
         With Dgv
             Dim s As String = My.Computer.Clipboard.GetText
             Dim arr() As String = 返回数字数组(False, s, "|")
@@ -231,8 +231,8 @@ Partial Public Class Form1
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button149.Click, Button23.Click, Button18.Click, Button27.Click, Button158.Click, Button55.Click, Button31.Click, Button106.Click, Button102.Click, Button145.Click
         Dim bt As Button = sender
         Dim gb As GroupBox = bt.Parent
-        Dim Dgv As DataGridView = 找控件(gb, "datagridview")
-        Dim cbo As ComboBox = 找控件组(gb, "combobox")(0)
+        Dim Dgv As DataGridView = 找控件(gb, "DataGridView")
+        Dim cbo As ComboBox = 找控件组(gb, "ComboBox")(0)
         With Dgv
             Dim s As String = My.Computer.Clipboard.GetText
             Dim arr() As String = 返回数字数组(False, s, "单码")

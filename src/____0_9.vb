@@ -139,7 +139,7 @@ Public Class 快速输入0到9
         Dim strEvenNumber As String = "02468"
         With GroupBox1
             For Each ch As CheckBox In .Controls
-                If strEvenNumber.Contains(ch.Text) Then ch.Checked = True
+                If Not strEvenNumber.Contains(ch.Text) Then ch.Checked = True
             Next
         End With
     End Sub
@@ -148,7 +148,7 @@ Public Class 快速输入0到9
         Dim strEvenNumber As String = "02468"
         With GroupBox1
             For Each ch As CheckBox In .Controls
-                If Not strEvenNumber.Contains(ch.Text) Then ch.Checked = True
+                If strEvenNumber.Contains(ch.Text) Then ch.Checked = True
             Next
         End With
     End Sub

@@ -7,7 +7,7 @@ Public Class 快速输入定位两码
     End Sub
     Private Sub 快速输入两码_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim items As New List(Of String)
-        Dim ss() As String = 混淆("00,01,02,03,04,05,06,07,08,09,10,11,12,13,14,15,16,17,18,19,20,21,22,23,24,25,26,27,28,29,30,31,32,33,34,35,36,37,38,39,40,41,42,43,44,45,46,47,48", 2)
+        Dim ss() As String = "00,01,02,03,04,05,06,07,08,09,10,11,12,13,14,15,16,17,18,19,20,21,22,23,24,25,26,27,28,29,30,31,32,33,34,35,36,37,38,39,40,41,42,43,44,45,46,47,48".Split(","c)
         items = ss.ToList
         摆控件(GroupBox1, 5, 20, 53, 25, items, GroupBox1) : Dim words() As String = tb.Text.Split({" ", "　"}, StringSplitOptions.RemoveEmptyEntries)
         For Each ck As CheckBox In GroupBox1.Controls
