@@ -1,0 +1,93 @@
+' Condition tabs: the multi-group boxes and the quick-input pickers.
+<Collection("Form1")>
+Public Class ConditionTabTests
+    Implements IDisposable
+    ' 启动标识 is module state: a second Form1 in the same process would otherwise run the
+    ' start-guarded handlers while it is still being laid out.
+    Public Sub New()
+        启动标识 = False
+    End Sub
+    Public Sub Dispose() Implements IDisposable.Dispose
+        启动标识 = False
+    End Sub
+
+    ' Calls a private handler of the form, as a double-click would.
+    Private Shared Sub 触发(f As Form, 方法 As String, sender As Object)
+        f.GetType().GetMethod(方法, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {sender, EventArgs.Empty})
+    End Sub
+
+    ' Runs 动作 on the first open form of type T once it shows; 动作 must close it.
+    Private Shared Function 等对话框(Of T As Form)(动作 As Action(Of T)) As Timer
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim dlg = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                If dlg IsNot Nothing AndAlso dlg.Visible Then tm.Stop() : 动作(dlg)
+                            End Sub
+        tm.Start()
+        Return tm
+    End Function
+
+    <Fact>
+    Public Sub 多组不定位匹配2_adds_rows_sets_their_range_and_deletes_them()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage10
+            Application.DoEvents()
+            Dim dgv = f.dgv多组不定位匹配2
+            f.ComboBox28.SelectedIndex = 1
+            f.TextBox25.Text = "123 456"
+            f.Button119.PerformClick()
+            Assert.Equal(2, dgv.RowCount)
+            Assert.Equal({"123", "1", "True"}, dgv.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray())
+            Assert.Equal("", f.TextBox25.Text)
+
+            dgv.ClearSelection()
+            dgv.Rows(1).Selected = True
+            f.ComboBox28.SelectedIndex = 3
+            f.Button184.PerformClick()
+            Assert.Equal("3", dgv.Rows(1).Cells(1).Value)
+            Assert.Equal("1", dgv.Rows(0).Cells(1).Value)
+
+            f.Button118.PerformClick()
+            Assert.Equal(1, dgv.RowCount)
+            Assert.Equal("123", dgv.Rows(0).Cells(0).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 质数和_box_opens_the_sum_picker_without_the_missing_box()
+        Using f As New Form1
+            Dim hidden As String = Nothing
+            Using 等对话框(Of 快速输入和值)(Sub(d)
+                                           hidden = String.Join(",", d.GroupBox1.Controls.Cast(Of CheckBox)().Where(Function(c) Not c.Visible).Select(Function(c) c.Name).OrderBy(Function(n) n))
+                                           d.Close()
+                                       End Sub)
+                触发(f, "TextBox19_doubleClick", f.TextBox19)
+            End Using
+            Assert.Equal("CheckBox23,CheckBox24,CheckBox25,CheckBox26,CheckBox27,CheckBox28", hidden)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 定位两码_picker_offers_the_49_codes_and_ticks_those_in_the_box()
+        Using d As New 快速输入定位两码
+            d.tb = New TextBox With {.Text = "05 12"}
+            d.Show()
+            Dim boxes = d.GroupBox1.Controls.Cast(Of CheckBox)().ToList()
+            Assert.Equal(49, boxes.Count)
+            Assert.Equal({"05", "12"}, boxes.Where(Function(c) c.Checked).Select(Function(c) c.Text).OrderBy(Function(s) s).ToArray())
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("奇", "13579")>
+    <InlineData("偶", "02468")>
+    Public Sub Digit_picker_odd_and_even_buttons_tick_their_digits(按钮 As String, 数字 As String)
+        Using d As New 快速输入0到9
+            d.tb = New TextBox
+            d.Show()
+            If 按钮 = "奇" Then d.Button11.PerformClick() Else d.Button10.PerformClick()
+            Assert.Equal(数字, String.Concat(d.GroupBox1.Controls.Cast(Of CheckBox)().Where(Function(c) c.Checked).Select(Function(c) c.Text).OrderBy(Function(s) s)))
+        End Using
+    End Sub
+End Class
