@@ -55,6 +55,29 @@ Public Class ConditionTabTests
     End Sub
 
     <Fact>
+    Public Sub 多组不定位_picker_returns_unordered_pairs_that_the_group_adds_as_one_row()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage9
+            f.TextBox105.Text = "21"
+            Dim count As Integer
+            Using 等对话框(Of 快速输入不定位两码)(Sub(d)
+                                             Dim boxes = d.GroupBox1.Controls.Cast(Of CheckBox)().ToList()
+                                             count = boxes.Count
+                                             boxes.First(Function(c) c.Text = "34").Checked = True
+                                             d.Button8.PerformClick()
+                                         End Sub)
+                触发(f, "TextBox105_doubleClick", f.TextBox105)
+            End Using
+            Assert.Equal(55, count)
+            Assert.Equal("12 34", f.TextBox105.Text)
+            f.Button165.PerformClick()
+            Assert.Equal("12|34", f.dgv多组不定位两码.Rows(0).Cells(0).Value)
+            Assert.Equal("", f.TextBox105.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 质数和_box_opens_the_sum_picker_without_the_missing_box()
         Using f As New Form1
             Dim hidden As String = Nothing
