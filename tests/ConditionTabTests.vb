@@ -55,6 +55,18 @@ Public Class ConditionTabTests
     End Sub
 
     <Fact>
+    Public Sub 多组不定位匹配3_first_button_pastes_the_clipboard_without_repeats()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage10
+            f.ComboBox30.SelectedIndex = 2
+            Clipboard.SetText("12 34 12")
+            f.Button425.PerformClick()
+            Assert.Equal({"12|2", "34|2"}, f.dgv多组不定位匹配3.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & "|" & r.Cells(1).Value).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 多组不定位_picker_returns_unordered_pairs_that_the_group_adds_as_one_row()
         Using f As New Form1
             f.Show()
