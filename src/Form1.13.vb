@@ -26,7 +26,7 @@ Partial Public Class Form1
         Dim 历史奖号 As String
         Dim 命中率 As Double
 
-        controls = 找控件组(aGroupBox, "匹配ud")
+        controls = 找控件组(aGroupBox, "NumericUpDown")
         Dim 周期 As Integer = CInt(CType(controls(0), NumericUpDown).Value)
         Dim 命中率下限 As Double = CDbl(CType(controls(1), NumericUpDown).Value / 100)
         Dim 命中率上限 As Double = CDbl(CType(controls(2), NumericUpDown).Value / 100)
@@ -47,16 +47,16 @@ Partial Public Class Form1
             选组数(2) = CInt(CType(controls(7), NumericUpDown).Value)
         End If
 
-        controls = 找控件组(aGroupBox, "匹配.")
+        controls = 找控件组(aGroupBox, "ComboBox")
         ' 中间号码 is empty when the group has no matching combo box.
         If controls.Length > 0 Then : 中间号码 = CType(controls(0), ComboBox).Text : Else : 中间号码 = "" : End If
 
-        controls = 找控件组(aGroupBox, "匹配cb")
+        controls = 找控件组(aGroupBox, "CheckBox")
         Dim 包含胆拖 As Boolean = CType(controls(0), CheckBox).Checked
         Dim 定位生成 As Boolean = CType(controls(0), CheckBox).Checked
         Dim 初始包中间 As Boolean = CType(controls.Last, CheckBox).Checked
 
-        Dim aTabControl As TabControl = 找控件组(aTabPage, "匹配.")(0)
+        Dim aTabControl As TabControl = 找控件组(aTabPage, "TabControl")(0)
         If aButton.Text = "停止生成" Then
             aButton.Text = "立即生成"
             aTabControl.TabPages.Clear()
@@ -208,7 +208,7 @@ Partial Public Class Form1
             aButton.Text = "立即生成"
             ' Records the column 0 value of the oldest row in the window.
             aTabControl.Tag = Me.dgv奖号.Item(0, Me.dgv奖号.RowCount - 周期).Value.ToString
-            Dim 第一按钮 As Button = 找控件组(aTabPage, "匹配bt")(1)
+            Dim 第一按钮 As Button = 找控件组(aTabPage, "Button")(1)
             第一按钮.PerformClick()
         End If
     End Sub
@@ -230,21 +230,21 @@ Partial Public Class Form1
         Dim aTabPage As TabPage = Me.TabControl1.SelectedTab
         Dim tab_name As String = aTabPage.Text
 
-        controls = 找控件组(aTabPage, "匹配gb")
+        controls = 找控件组(aTabPage, "GroupBox")
         Dim aGroupBox As GroupBox = controls(0)
-        推荐行数 = CInt(CType(找控件组(aGroupBox, "匹配ud")(3), NumericUpDown).Value)
+        推荐行数 = CInt(CType(找控件组(aGroupBox, "NumericUpDown")(3), NumericUpDown).Value)
 
-        controls = 找控件组(aTabPage, "匹配gb")
-        Dim 控件集() As Control = 找控件组(controls(2), "匹配ud")
+        controls = 找控件组(aTabPage, "GroupBox")
+        Dim 控件集() As Control = 找控件组(controls(2), "NumericUpDown")
         要号起始位 = CInt(CType(控件集(0), NumericUpDown).Value)
         要号终止位 = CInt(CType(控件集(1), NumericUpDown).Value)
         匹配码起始位 = CInt(CType(控件集(2), NumericUpDown).Value)
         匹配码终止位 = CInt(CType(控件集(3), NumericUpDown).Value)
-        包含胆拖 = CType(找控件组(controls(2), "匹配cb")(0), Global.System.Windows.Forms.CheckBox).Checked
+        包含胆拖 = CType(找控件组(controls(2), "CheckBox")(0), Global.System.Windows.Forms.CheckBox).Checked
 
-        总控件 = 找控件组(aTabPage, "匹配.")(0)
+        总控件 = 找控件组(aTabPage, "TabControl")(0)
 
-        controls = 找控件组(aTabPage, "匹配gb")
+        controls = 找控件组(aTabPage, "GroupBox")
         ' No tabs means nothing was generated or a stopped run cleared them.
         If 总控件.TabCount = 0 Then MsgBox("请先生成推荐号码") : Exit Sub
 
@@ -301,7 +301,7 @@ Partial Public Class Form1
 
     Private Sub Button346_Click(sender As Object, e As EventArgs) Handles Button346.Click
         Dim aGroupBox As GroupBox = CType(sender, Button).Parent
-        Dim aDataGridView As DataGridView = 找控件组(aGroupBox, "匹配dv")(0)
+        Dim aDataGridView As DataGridView = 找控件组(aGroupBox, "DataGridView")(0)
         ' Removing from the last selected row back keeps the remaining SelectedRows indexes valid
         ' as the collection shrinks.
         For i As Integer = aDataGridView.SelectedRows.Count - 1 To 0 Step -1
@@ -315,7 +315,7 @@ Partial Public Class Form1
 
     Private Sub Button347_Click(sender As Object, e As EventArgs) Handles Button347.Click
         Dim aGroupBox As GroupBox = CType(sender, Button).Parent
-        Dim aDataGridView As DataGridView = 找控件组(aGroupBox, "匹配dv")(0)
+        Dim aDataGridView As DataGridView = 找控件组(aGroupBox, "DataGridView")(0)
         aDataGridView.Rows.Clear()
     End Sub
 End Class

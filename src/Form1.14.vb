@@ -14,34 +14,35 @@ Partial Public Class Form1
         Dim X As String
         Dim 全包含和值 As Boolean
         Dim tp As TabPage = TabControl1.SelectedTab
-        Dim ctr() As Control = 找控件组(tp, "复选")
+        Dim ctr() As Control = 找控件组(tp, "CheckBox")
 
         Dim gb As GroupBox
         Dim dgv As DataGridView
         Dim s1, s2, s3, s4 As Integer
         '获取 大底方案
         If tp Is TabPage14 Then
-            gb = 找控件组(tp, "dgv大底方案")(4)
+            gb = 找控件组(tp, "GroupBox")(4)
             全包含和值 = CType(ctr(1), CheckBox).Checked
         Else
             T = tp.Text
-            gb = 找控件组(tp, "dgv大底方案")(3)
+            gb = 找控件组(tp, "GroupBox")(3)
             分组标记 = CType(ctr(0), CheckBox).Checked
             全包含和值 = CType(ctr(0), CheckBox).Checked
         End If
 
-        dgv = 找控件组(gb, "大底表格")(0)
-        ctr = 找控件组(gb, "容错范围")
+        dgv = 找控件组(gb, "DataGridView")(0)
+        ctr = 找控件组(gb, "NumericUpDown")
         s1 = CInt(CType(ctr(0), NumericUpDown).Value)
         s2 = CInt(CType(ctr(1), NumericUpDown).Value)
-        ' With only two range controls, s3 and s4 stay 0, so a 组六 combination survives only if it
-        ' failed no tolerated row.
+        ' With only two range controls, 组六 combinations use the same range, as in 综合过滤.
         If ctr.Length > 2 Then
             s3 = CInt(CType(ctr(2), NumericUpDown).Value)
             s4 = CInt(CType(ctr(3), NumericUpDown).Value)
+        Else
+            s3 = s1 : s4 = s2
         End If
         '获取 输出目标
-        Dim t0 As TextBox = 找控件组(tp, "输出\目标")(0)
+        Dim t0 As TextBox = 找控件组(tp, "TextBox")(0)
         '复制全集
         result = New List(Of String)(直选全集)
         '创建序号表
@@ -173,7 +174,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button272_Click(sender As Object, e As EventArgs) Handles Button272.Click
 
-        Dim 信息盒子 As TextBox = 找控件组(TabControl1.SelectedTab, "输出\目标")(0)
+        Dim 信息盒子 As TextBox = 找控件组(TabControl1.SelectedTab, "TextBox")(0)
         Try
             ' An empty text or a busy clipboard makes SetText throw; the exception is ignored.
             My.Computer.Clipboard.SetText(信息盒子.Text)
@@ -182,7 +183,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button276_Click(sender As Object, e As EventArgs) Handles Button276.Click
         Try
-            Dim TC As TabControl = 找控件组(TabControl1.SelectedTab, "选项卡")(0)
+            Dim TC As TabControl = 找控件组(TabControl1.SelectedTab, "TabControl")(0)
             ' The grid is expected to be the first control on the selected inner tab.
             Dim dgv As DataGridView = TC.SelectedTab.Controls(0)
             For i = 0 To dgv.RowCount - 1
@@ -195,7 +196,7 @@ Partial Public Class Form1
 
     Private Sub Button274_Click(sender As Object, e As EventArgs) Handles Button274.Click
         Try
-            Dim TC As TabControl = 找控件组(TabControl1.SelectedTab, "选项卡")(0)
+            Dim TC As TabControl = 找控件组(TabControl1.SelectedTab, "TabControl")(0)
             Dim dgv As DataGridView = TC.SelectedTab.Controls(0)
             For i = 0 To dgv.RowCount - 1
                 ' An unset cell reads as False, so it becomes True.
@@ -212,10 +213,10 @@ Partial Public Class Form1
 
     Private Sub Button206_Click(sender As Object, e As EventArgs) Handles Button206.Click
         Dim ls As New List(Of String)
-        Dim TC As TabControl = 找控件组(TabControl1.SelectedTab, "选项卡")(0)
+        Dim TC As TabControl = 找控件组(TabControl1.SelectedTab, "TabControl")(0)
         Try
             Dim name As String = TabControl1.SelectedTab.Text '记录当前选项卡名称
-            Dim cbb As ComboBox = 找控件组(TabControl1.SelectedTab, "下拉菜单").Last '获取提取方式
+            Dim cbb As ComboBox = 找控件组(TabControl1.SelectedTab, "ComboBox").Last '获取提取方式
             ' "全部" is only a column on the first inner tab, and cbb.Text is used as the column
             ' name below.
             If cbb.Text = "全部" Then TC.SelectedIndex = 0
@@ -253,8 +254,8 @@ Partial Public Class Form1
     Private Sub Button275_Click(sender As Object, e As EventArgs) Handles Button275.Click
         Dim 获取选中方案 As New Text.StringBuilder
         Try
-            Dim TC As TabControl = 找控件组(TabControl1.SelectedTab, "选项卡")(0)
-            Dim cbb As ComboBox = 找控件组(TabControl1.SelectedTab, "下拉菜单").Last '获取提取方式
+            Dim TC As TabControl = 找控件组(TabControl1.SelectedTab, "TabControl")(0)
+            Dim cbb As ComboBox = 找控件组(TabControl1.SelectedTab, "ComboBox").Last '获取提取方式
             If cbb.Text = "全部" Then TC.SelectedIndex = 0
             Dim dgv As DataGridView = TC.SelectedTab.Controls(0)
             For i = 0 To dgv.Rows.Count - 1

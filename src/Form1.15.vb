@@ -373,6 +373,68 @@ Partial Public Class Form1
         Next
     End Sub
 
+    Private Sub Button442_Click(sender As Object, e As EventArgs) Handles Button442.Click
+        Dim 最后页 As Integer = 0
+        ' Tab k of TabControl4 holds the checked formulas of TabControl1 tab k+1 (Button209), taken
+        ' from tab 0 of that page's generated TabControl: seed 段方案, 命中率 and 总数.
+        For p As Integer = 1 To TabControl1.TabCount - 1
+            Dim 公式页 As Control() = 找控件组(TabControl1.TabPages(p), "TabControl")
+            If 公式页.Length > 0 AndAlso CType(公式页(0), TabControl).TabCount > 0 Then 最后页 = p
+        Next
+        For k As Integer = TabControl4.TabCount To 最后页 - 1
+            Dim dgv As New DataGridView
+            dgv.Dock = DockStyle.Fill
+            dgv.AllowUserToAddRows = False
+            dgv.RowHeadersVisible = False
+            dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+            dgv.BackgroundColor = Color.White
+            dgv.Columns.Add("序号", "序号")
+            dgv.Columns.Add("段方案", "段方案")
+            dgv.Columns.Add("命中率", "命中率")
+            dgv.Columns.Add("总数", "总数")
+            TabControl4.TabPages.Add(TabControl1.TabPages(k + 1).Text)
+            TabControl4.TabPages(k).Controls.Add(dgv)
+        Next
+        For k As Integer = 0 To 最后页 - 1
+            Dim 公式页 As Control() = 找控件组(TabControl1.TabPages(k + 1), "TabControl")
+            If 公式页.Length = 0 OrElse CType(公式页(0), TabControl).TabCount = 0 Then Continue For
+            Dim 源 As DataGridView = CType(公式页(0), TabControl).TabPages(0).Controls(0)
+            Dim dgv As DataGridView = TabControl4.TabPages(k).Controls(0)
+            For i As Integer = 0 To 源.RowCount - 1
+                If CBool(源(0, i).Value) Then
+                    dgv.Rows.Add(dgv.RowCount + 1, 源("段方案", i).Value, 源("命中率", i).Value, 源("总数", i).Value)
+                End If
+            Next
+        Next
+    End Sub
+
+    Private Sub Button443_Click(sender As Object, e As EventArgs) Handles Button443.Click
+        Dim 预测 As New StringBuilder
+        Try
+            Dim dgv大底 As DataGridView = TabControl4.SelectedTab.Controls(0)
+            For i As Integer = 0 To dgv大底.RowCount - 1
+                预测.AppendLine(dgv大底(3, i).Value.ToString)
+            Next
+            My.Computer.Clipboard.SetText(预测.ToString)
+        Catch ex As Exception
+            Beep()
+        End Try
+    End Sub
+
+    Private Sub Button196_Click(sender As Object, e As EventArgs) Handles Button196.Click, Button412.Click, Button413.Click
+        Call 保存数据()
+    End Sub
+
+    Private Sub RadioButton149_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton149.CheckedChanged, RadioButton150.CheckedChanged
+        ' Timer2 (every 5 minutes) saves the draw history while 每5分钟保存 is chosen.
+        Timer2.Enabled = RadioButton150.Checked
+    End Sub
+
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        Call 保存数据()
+    End Sub
+
 #Region "0"
 
 

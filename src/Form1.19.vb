@@ -142,14 +142,14 @@ Partial Public Class Form1
         System.Diagnostics.Process.Start("http://tutorial.example")
     End Sub
 
-    Private Sub Button403_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button403_Click(sender As Object, e As System.EventArgs) Handles Button403.Click
         Dim 表头标题 As New List(Of String)
         Dim 开出票数 As New List(Of String)
         Dim 出票 As New List(Of String)
         Dim Column As New DataGridViewTextBoxColumn
         Dim 期号 As String
         Dim 行业 As String
-        Dim 设置 As TabControl = CType(找控件组(TabControl1.SelectedTab, "TabControl2")(0), TabControl)
+        Dim 设置 As TabControl = CType(找控件组(TabControl1.SelectedTab, "TabControl")(0), TabControl)
         Dim 测试 As Boolean
         Dim 出错次数 As Integer
         设置.SelectedIndex = 0
@@ -163,8 +163,8 @@ Partial Public Class Form1
         ' control.
         Dim dgv As DataGridView = 设置.TabPages(0).Controls(0)
         Dim 彩票名称 As String = TabControl1.SelectedTab.Text
-        Dim gp As GroupBox = CType(找控件组(TabControl1.SelectedTab, "GroupBox56")(0), GroupBox)
-        Dim con() As Control = 找控件组(gp, "GroupBox88")
+        Dim gp As GroupBox = CType(找控件组(TabControl1.SelectedTab, "GroupBox")(0), GroupBox)
+        Dim con() As Control = 找控件组(gp, "NumericUpDown")
         Dim 出书周期 As Integer
         Try
             期号 = 设置.Tag.ToString
@@ -185,7 +185,7 @@ Partial Public Class Form1
         人数(0) = CInt(CType(con(5), NumericUpDown).Value)
         有效(0) = CInt(CType(con(5), NumericUpDown).Value)
 
-        ' 人数 and 有效 grow with the number of GroupBox88 controls found. 胆3码5 and 胆3码6 read 人数(2),
+        ' 人数 and 有效 grow with the number of NumericUpDown controls found. 胆3码5 and 胆3码6 read 人数(2),
         ' so they need more than seven of those controls.
         If con.Count > 6 Then
             Array.Resize(人数, 2)
@@ -201,7 +201,7 @@ Partial Public Class Form1
         End If
 
 
-        con = 找控件组(gp, "ComboBox15")
+        con = 找控件组(gp, "ComboBox")
 
         If con.Length > 0 Then
             行业 = CType(con(0), ComboBox).Text
@@ -214,7 +214,7 @@ Partial Public Class Form1
         Dim 中央号码 As Boolean
         Dim 中位数 As Boolean
 
-        con = 找控件组(gp, "CheckBox15")
+        con = 找控件组(gp, "CheckBox")
         中央号码 = CType(con(0), CheckBox).Checked
         中位数 = CType(con(0), CheckBox).Checked
 
@@ -222,7 +222,7 @@ Partial Public Class Form1
         For 行 As Integer = 0 To dgv.Rows.Count - 1
             ' Only checked formula rows become columns. An empty check cell converts to False.
             If CBool(dgv.Item(0, 行).Value) = True Then
-                表头标题.Add(dgv.Rows(行).Cells(3).Value.ToString)
+                表头标题.Add(dgv.Rows(行).Cells(2).Value.ToString)
             End If
         Next
 

@@ -275,6 +275,32 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' Loads the draw file named in TextBox175, one "period,numbers" line per row as 保存数据
+        ' writes it. With 自动更新 on, CheckBox165 restarts the timer to reload it.
+        Timer1.Stop()
+        If TextBox175.Text <> "" AndAlso My.Computer.FileSystem.FileExists(TextBox175.Text) Then
+            dgv奖号.Rows.Clear()
+            For Each 行 As String In My.Computer.FileSystem.ReadAllText(TextBox175.Text, System.Text.Encoding.Default).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                dgv奖号.Rows.Add(行.Split(New String() {",", vbTab}, StringSplitOptions.RemoveEmptyEntries))
+            Next
+            If dgv奖号.RowCount > 0 Then dgv奖号.FirstDisplayedScrollingRowIndex = dgv奖号.RowCount - 1
+        End If
+        Timer1.Interval = 10000
+        CheckBox165_CheckedChanged(CheckBox165, e)
+    End Sub
+
+    Private Sub RadioButton173_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton173.CheckedChanged, RadioButton174.CheckedChanged
+        ' Only the whole-row mode takes a dropped draw file (TextBox175_DragDrop).
+        TextBox175.Enabled = RadioButton173.Checked
+    End Sub
+
+    Private Sub RadioButton137_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton137.CheckedChanged, RadioButton138.CheckedChanged, RadioButton139.CheckedChanged
+        Dim 单选 As RadioButton = sender
+        ' ComboBox26's index is where a five-digit draw is cut to three digits.
+        If 单选.Checked Then ComboBox26.SelectedIndex = ComboBox26.Items.IndexOf(单选.Text)
+    End Sub
+
     Private Sub TextBox175_DragEnter(sender As Object, e As DragEventArgs) Handles TextBox175.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.All

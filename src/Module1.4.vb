@@ -89,12 +89,11 @@ Partial Module Module1
     End Function
     Private Sub 找控件组递归(容器 As Control, 类型关键字 As String, lst As List(Of Control))
         For Each c As Control In 容器.Controls
-            ' For "CheckBox" a match is a childless "CheckListBox" whose parent's type is
-            ' "CheckBox"; the parent is added, once per such child.
+            ' For "CheckBox" a match is a childless CheckBox.
             If 类型关键字 = "CheckBox" Then
                 If c.Controls.Count = 0 Then
-                    If c.GetType.Name = "CheckListBox" AndAlso c.Parent.GetType.Name = "CheckBox" Then
-                        lst.Add(c.Parent)
+                    If c.GetType.Name = "CheckBox" Then
+                        lst.Add(c)
                     End If
                 ElseIf c.Controls.Count > 0 Then
                     找控件组递归(c, 类型关键字, lst)

@@ -1,5 +1,12 @@
-' Placeholder until issue 7 writes this form.
 Public Class 公式历史
-    Inherits System.Windows.Forms.Form
-    Friend WithEvents dgv1 As New System.Windows.Forms.DataGridView
+
+    Private Sub 公式历史_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Icon = Form1.Icon
+    End Sub
+
+    Private Sub 公式历史_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Form1.Button403_Click fills the default instance by row index, starting from the two
+        ' columns 期号 and 奖号, so each back-test gets a fresh form.
+        Me.Dispose()
+    End Sub
 End Class
