@@ -298,7 +298,7 @@ Partial Public Class Form1
     Private Sub RadioButton137_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton137.CheckedChanged, RadioButton138.CheckedChanged, RadioButton139.CheckedChanged
         Dim 单选 As RadioButton = sender
         ' ComboBox26's index is where a five-digit draw is cut to three digits.
-        If 单选.Checked Then ComboBox26.SelectedIndex = ComboBox26.Items.IndexOf(单选.Text)
+        If 单选.Checked Then ComboBox26.SelectedIndex = Array.IndexOf(New RadioButton() {RadioButton137, RadioButton138, RadioButton139}, 单选)
     End Sub
 
     Private Sub TextBox175_DragEnter(sender As Object, e As DragEventArgs) Handles TextBox175.DragEnter

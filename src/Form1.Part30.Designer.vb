@@ -406,13 +406,13 @@ Partial Class Form1
         '
         'ComboBox56
         '
-        Me.ComboBox56.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox56.FormattingEnabled = True
         Me.ComboBox56.Items.AddRange(New Object() {"总数", "命中", "方案"})
         Me.ComboBox56.Location = New System.Drawing.Point(283, 463)
         Me.ComboBox56.Name = "ComboBox56"
         Me.ComboBox56.Size = New System.Drawing.Size(56, 20)
         Me.ComboBox56.TabIndex = 41
+        Me.ComboBox56.Text = "总数"
         '
         'Button278
         '
