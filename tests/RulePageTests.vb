@@ -75,4 +75,61 @@ Public Class RulePageTests
             Directory.Delete(目录, True)
         End Try
     End Sub
+    ' Shows 公式历史 through Button403 and returns the picks of its first formula, one per draw.
+    Private Shared Function 公式历史选号(f As Form1) As List(Of String)
+        Dim 选号 As New List(Of String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each fm As Form In Application.OpenForms
+                                   If TypeOf fm Is 公式历史 Then
+                                       t.Stop()
+                                       Dim dgv As DataGridView = CType(fm, 公式历史).dgv1
+                                       For r As Integer = 0 To dgv.RowCount - 2
+                                           选号.Add(dgv(2, r).Value.ToString)
+                                       Next
+                                       fm.Close()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        f.Button403.PerformClick()
+        t.Dispose()
+        Return 选号
+    End Function
+
+    <Fact>
+    Public Sub Back_test_gives_the_hit_rate_checked_against_the_picks_in_the_formula_history()
+        Using f As New Form1
+            f.免费版 = False
+            显示规则页(f)
+            For i As Integer = 1 To 3
+                f.dgv奖号.Rows.Add("202400" & i, "000")
+            Next
+            f.NumericUpDown125.Value = 3
+            f.NumericUpDown122.Value = 0
+            f.NumericUpDown93.Value = 100
+            f.NumericUpDown92.Value = 1
+            f.NumericUpDown91.Value = 1
+            f.NumericUpDown90.Value = 3
+            f.Button203.PerformClick()
+            ' A formula's picks depend only on its seed: drawing exactly its picks makes it hit 3 of 3.
+            Dim 选号 As List(Of String) = 公式历史选号(f)
+            Assert.Equal(3, 选号.Count)
+            For i As Integer = 0 To 2
+                f.dgv奖号(1, i).Value = 选号(i)
+            Next
+            f.Button203.PerformClick()
+            Dim 公式 As DataGridView = f.TabControl3.TabPages(0).Controls(0)
+            Assert.Equal("1.0000000000", 公式("命中率", 0).Value)
+
+            f.TabControl1.SelectedTab = f.TabPage30
+            f.Button442.PerformClick()
+            f.Button209.PerformClick()
+            Dim 回测 As DataGridView = f.TabControl4.TabPages(0).Controls(0)
+            Assert.Equal(f.TabPage19.Text, f.TabControl4.TabPages(0).Text)
+            Assert.Equal(100.0, 回测(2, 0).Value)
+            Assert.Equal(公式("总数", 0).Value, 回测(3, 0).Value)
+        End Using
+    End Sub
 End Class
