@@ -5,11 +5,11 @@ Partial Public Class Form1
         Dim 赋值值 As New List(Of String)
         Dim bt As Button = CType(sender, Button)
         Dim gp As GroupBox = CType(bt.Parent, GroupBox)
-        Dim num1 As ComboBox = CType(找控件组(gp, "ComboBox15")(0), ComboBox)
-        Dim dgv As DataGridView = CType(找控件(gp, "DataGridView4"), DataGridView)
+        Dim num1 As ComboBox = CType(找控件组(gp, "ComboBox")(0), ComboBox)
+        Dim dgv As DataGridView = CType(找控件(gp, "DataGridView"), DataGridView)
 
         For rw As Integer = 0 To dgv.SelectedRows.Count - 1
-            ' Writes the ComboBox15 choice into the second-to-last column of every selected row.
+            ' Writes the ComboBox choice into the second-to-last column of every selected row.
             dgv.SelectedRows(rw).Cells(dgv.ColumnCount - 2).Value = num1.Text
         Next
 
@@ -107,16 +107,16 @@ Partial Public Class Form1
 
         For ts = 1 To TabControl1.TabCount - 1
 
-            Dim con() As Control = 找控件组(TabControl1.TabPages(ts), "GroupBox56")
+            Dim con() As Control = 找控件组(TabControl1.TabPages(ts), "GroupBox")
 
             For j = 0 To con.Length - 1
 
                 ' Loop starts at tab 1, so groups on the first tab are left untouched.
                 If con(j).Text = "公安局系列3D" OrElse con(j).Text = "秒速3D远程" Then
-                    Dim dgv As DataGridView = 找控件(con(j), "DataGridView4")
+                    Dim dgv As DataGridView = 找控件(con(j), "DataGridView")
                     dgv.Rows.Clear()
                 ElseIf con(j).Text.Contains("六肖") Then
-                    Dim tb As TextBox = 找控件(con(j), "TextBox48")
+                    Dim tb As TextBox = 找控件(con(j), "TextBox")
                     tb.Clear()
                     ' The 六肖 title is matched with Contains, so any extra text is stripped back to
                     ' the plain name.
