@@ -132,4 +132,36 @@ Public Class RulePageTests
             Assert.Equal(公式("总数", 0).Value, 回测(3, 0).Value)
         End Using
     End Sub
+    <Fact>
+    Public Sub Checked_formulas_go_to_the_rule_grid_and_its_rows_can_be_deleted_or_cleared()
+        Using f As New Form1
+            f.免费版 = False
+            显示规则页(f)
+            For i As Integer = 1 To 3
+                f.dgv奖号.Rows.Add("202400" & i, "123")
+            Next
+            f.NumericUpDown125.Value = 3
+            f.NumericUpDown122.Value = 0
+            f.NumericUpDown92.Value = 3
+            f.NumericUpDown90.Value = 3
+            f.Button203.PerformClick()
+            f.TabControl3.SelectedIndex = 0
+            Dim 公式 As DataGridView = f.TabControl3.TabPages(0).Controls(0)
+            Assert.Equal(3, 公式.RowCount)
+            f.Button274.PerformClick()
+            Assert.False(CBool(公式(0, 0).Value))
+            f.Button276.PerformClick()
+            公式(0, 1).Value = False
+            f.Button278.PerformClick()
+            Assert.Equal(2, f.DataGridView1.RowCount)
+            Assert.Equal(公式("总数", 2).Value, f.DataGridView1(1, 1).Value)
+            f.DataGridView1.ClearSelection()
+            f.DataGridView1.Rows(0).Selected = True
+            f.Button346.PerformClick()
+            Assert.Equal(1, f.DataGridView1.RowCount)
+            Assert.Equal(1, f.DataGridView1(0, 0).Value)
+            f.Button347.PerformClick()
+            Assert.Equal(0, f.DataGridView1.RowCount)
+        End Using
+    End Sub
 End Class
