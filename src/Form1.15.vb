@@ -374,12 +374,17 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button442_Click(sender As Object, e As EventArgs) Handles Button442.Click
+        Dim 公式表 As New List(Of DataGridView)
         Dim 最后页 As Integer = 0
         ' Tab k of TabControl4 holds the checked formulas of TabControl1 tab k+1 (Button209), taken
-        ' from tab 0 of that page's generated TabControl: seed 段方案, 命中率 and 总数.
+        ' from the 第00组 grid that Button203 builds on that page: seed 段方案, 命中率 and 总数.
         For p As Integer = 1 To TabControl1.TabCount - 1
+            Dim 源 As DataGridView = Nothing
             Dim 公式页 As Control() = 找控件组(TabControl1.TabPages(p), "TabControl")
-            If 公式页.Length > 0 AndAlso CType(公式页(0), TabControl).TabCount > 0 Then 最后页 = p
+            If 公式页.Length > 0 AndAlso CType(公式页(0), TabControl).TabCount > 0 Then 源 = TryCast(CType(公式页(0), TabControl).TabPages(0).Controls(0), DataGridView)
+            If 源 IsNot Nothing AndAlso Not 源.Columns.Contains("段方案") Then 源 = Nothing
+            公式表.Add(源)
+            If 源 IsNot Nothing Then 最后页 = p
         Next
         For k As Integer = TabControl4.TabCount To 最后页 - 1
             Dim dgv As New DataGridView
@@ -397,13 +402,12 @@ Partial Public Class Form1
             TabControl4.TabPages(k).Controls.Add(dgv)
         Next
         For k As Integer = 0 To 最后页 - 1
-            Dim 公式页 As Control() = 找控件组(TabControl1.TabPages(k + 1), "TabControl")
-            If 公式页.Length = 0 OrElse CType(公式页(0), TabControl).TabCount = 0 Then Continue For
-            Dim 源 As DataGridView = CType(公式页(0), TabControl).TabPages(0).Controls(0)
+            If 公式表(k) Is Nothing Then Continue For
             Dim dgv As DataGridView = TabControl4.TabPages(k).Controls(0)
-            For i As Integer = 0 To 源.RowCount - 1
-                If CBool(源(0, i).Value) Then
-                    dgv.Rows.Add(dgv.RowCount + 1, 源("段方案", i).Value, 源("命中率", i).Value, 源("总数", i).Value)
+            dgv.Rows.Clear()
+            For i As Integer = 0 To 公式表(k).RowCount - 1
+                If CBool(公式表(k)(0, i).Value) Then
+                    dgv.Rows.Add(dgv.RowCount + 1, 公式表(k)("段方案", i).Value, 公式表(k)("命中率", i).Value, 公式表(k)("总数", i).Value)
                 End If
             Next
         Next
