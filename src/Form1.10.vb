@@ -269,11 +269,11 @@ Partial Public Class Form1
                 all = 统计0123D(sx, TextBox41.Text)
                 ' The counter and row number can drift apart. After three pastes and one deletion,
                 ' the next paste is labelled "组4" while .RowCount + 1 gives 3.
-                .Rows.Add(New Object() {"", "", .RowCount + 1, "组" & 粘贴大底数, Join(sx, "|"), sx.Length, all(0), all(1), all(2), all(3), 大底单码排序(sx)})
+                .Rows.Add(New Object() {"", "", .RowCount + 1, "组" & 粘贴大底数, Join(sx, " "), sx.Length, all(0), all(1), all(2), all(3), 大底单码排序(sx)})
             Else
                 ' Without CheckBox226 only six cells are filled and the statistics columns stay
                 ' empty.
-                .Rows.Add(New Object() {"", "", .RowCount + 1, "组" & 粘贴大底数, Join(sx, "|"), sx.Length})
+                .Rows.Add(New Object() {"", "", .RowCount + 1, "组" & 粘贴大底数, Join(sx, " "), sx.Length})
             End If
         End With
     End Sub
@@ -308,6 +308,59 @@ Partial Public Class Form1
         ' SaveFileDialog2 is shared, so the source text box goes in Tag before each showing.
         SaveFileDialog2.Tag = TextBox29
         SaveFileDialog2.ShowDialog()
+    End Sub
+
+    Private Sub Button78_Click(sender As System.Object, e As System.EventArgs) Handles Button78.Click
+        With dgv交集工具
+            For i = 0 To .RowCount - 1
+                .Rows(i).Cells(0).Value = 这人身上兵比我多
+            Next
+        End With
+    End Sub
+
+    Private Sub Button83_Click(sender As System.Object, e As System.EventArgs) Handles Button83.Click
+        With dgv交集工具
+            For i = 0 To .SelectedRows.Count - 1
+                .SelectedRows(i).Cells(0).Value = 这人身上兵比我多
+            Next
+        End With
+    End Sub
+
+    Private Sub Button82_Click(sender As System.Object, e As System.EventArgs) Handles Button82.Click
+        With dgv交集工具
+            For i = 0 To .RowCount - 1
+                .Rows(i).Cells(0).Value = Nothing
+                .Rows(i).Cells(1).Value = Nothing
+            Next
+        End With
+    End Sub
+
+    Private Sub Button56_Click(sender As System.Object, e As System.EventArgs) Handles Button56.Click
+        With dgv交集工具
+            For i = 0 To .RowCount - 1
+                If CStr(.Rows(i).Cells(0).Value) = "" Then
+                    .Rows(i).Cells(0).Value = 这人身上兵比我多
+                Else
+                    .Rows(i).Cells(0).Value = Nothing
+                End If
+            Next
+        End With
+    End Sub
+
+    Private Sub Button441_Click(sender As System.Object, e As System.EventArgs) Handles Button441.Click
+        大底参数统计.ShowDialog()
+    End Sub
+
+    Private Sub TextBox41_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox41.TextChanged
+        Dim all() As Integer
+        With dgv交集工具
+            For i = 0 To .RowCount - 1
+                all = 统计0123D(.Rows(i).Cells(4).Value.ToString.Split(" "c), TextBox41.Text)
+                For j = 0 To 3
+                    .Rows(i).Cells(6 + j).Value = all(j)
+                Next
+            Next
+        End With
     End Sub
 
     Private Sub Button51_Click(sender As System.Object, e As System.EventArgs) Handles Button45.Click, Button46.Click, Button47.Click, Button48.Click, Button52.Click, Button53.Click, Button54.Click

@@ -31,7 +31,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub dgv交集工具_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv交集工具.CellClick
-        If e.ColumnIndex = 0 OrElse e.ColumnIndex = 1 Then
+        If (e.ColumnIndex = 0 OrElse e.ColumnIndex = 1) AndAlso e.RowIndex >= 0 Then
             ' Columns 0 and 1 act as toggles: a click switches the cell between 这人身上兵比我多 and
             ' Nothing.
             If CStr(dgv交集工具(e.ColumnIndex, e.RowIndex).Value) = 这人身上兵比我多 Then

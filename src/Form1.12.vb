@@ -159,6 +159,39 @@ Partial Public Class Form1
         ' Toggling either checkbox re-runs the paste filter so its result follows the new option.
         Button155.PerformClick()
     End Sub
+
+    Private Sub Button155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button155.Click
+        Dim 当前() As String = 返回数字数组(True, TextBox50.Text, "0|1|2|3|4|5|6|7|8|9")
+        Dim 杀() As String = 返回数字数组(True, TextBox30.Text, "0|1|2|3|4|5|6|7|8|9")
+        Dim lst As New List(Of String)
+        ' CheckBox43 kills by 组选 form, CheckBox145 keeps the pasted numbers instead of killing them.
+        If CheckBox43.Checked Then
+            For i = 0 To 杀.Length - 1
+                杀(i) = 组选化(杀(i))
+            Next
+        End If
+        For i = 0 To 当前.Length - 1
+            Dim s As String = 当前(i)
+            If CheckBox43.Checked Then s = 组选化(s)
+            If 杀.Contains(s) = CheckBox145.Checked Then lst.Add(当前(i))
+        Next
+        TextBox31.Text = Join(lst.ToArray, " ")
+        GroupBox47.Text = "当前号码杀号后:" & lst.Count
+    End Sub
+
+    Private Sub Button154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button154.Click
+        TextBox30.Clear()
+        TextBox31.Clear()
+        GroupBox47.Text = "当前号码杀号后"
+    End Sub
+
+    Private Sub Button156_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button156.Click
+        Try
+            My.Computer.Clipboard.SetText(TextBox31.Text)
+        Catch ex As Exception
+
+        End Try
+    End Sub
 #End Region
 #Region "过滤记录"
 

@@ -232,9 +232,9 @@ Partial Public Class Form1
                     ' must return at least four values.
                     If CheckBox226.Checked Then
                         Dim 赔率() As Integer = 统计0123D(lst, TextBox41.Text)
-                        .Rows.Add("=", "=", .RowCount + 1, "粘贴" & 粘贴大底数, Join(lst, "#20#"), lst.Length, 赔率(0), 赔率(1), 赔率(2), 赔率(3), 大底单码排序(lst))
+                        .Rows.Add("=", "=", .RowCount + 1, "粘贴" & 粘贴大底数, Join(lst, " "), lst.Length, 赔率(0), 赔率(1), 赔率(2), 赔率(3), 大底单码排序(lst))
                     Else
-                        .Rows.Add("=", "=", .RowCount + 1, "粘贴" & 粘贴大底数, Join(lst, "#20#"), lst.Length)
+                        .Rows.Add("=", "=", .RowCount + 1, "粘贴" & 粘贴大底数, Join(lst, " "), lst.Length)
                     End If
                 End If
             Next
@@ -351,7 +351,7 @@ Partial Public Class Form1
         ' before the conversion runs.
         Dim lst As String() = 返回数字数组(True, My.Computer.Clipboard.GetText, "#30#")
         Try
-            TextBox176.Text = Join(lst, "#20#")
+            TextBox176.Text = Join(lst, " ")
             GroupBox166.Text = "大底 " & lst.Length
             大底直选组选转换()
         Catch ex As Exception

@@ -51,20 +51,20 @@ Partial Public Class Form1
     Private Sub 过滤结果处理(lst As List(Of String))
         Dim arr() As String
         If RadioButton101.Checked Then
-            TextBox50.Text = Join(lst.ToArray, "|")
+            TextBox50.Text = Join(lst.ToArray, " ")
             GroupBox4.Text = "过滤结果" & lst.Count
             TextBox47.Text = lst.Count.ToString
             arr = 求直选补集(lst.ToArray)
-            TextBox51.Text = Join(arr, "|")
-            GroupBox3.Text = "过滤结果" & arr.Count
+            TextBox51.Text = Join(arr, " ")
+            GroupBox3.Text = "未选号码:" & arr.Count
         Else
             lst = 转组(lst.ToArray)
-            TextBox50.Text = Join(lst.ToArray, "|")
+            TextBox50.Text = Join(lst.ToArray, " ")
             GroupBox4.Text = "过滤结果" & lst.Count
             TextBox47.Text = lst.Count.ToString
             arr = 求组选补集(lst.ToArray)
-            TextBox51.Text = Join(arr, "|")
-            GroupBox3.Text = "过滤结果" & arr.Count
+            TextBox51.Text = Join(arr, " ")
+            GroupBox3.Text = "未选号码:" & arr.Count
         End If
         With TextBox46
             ' The free edition shows only this notice in place of the 去码 plan.
@@ -84,7 +84,7 @@ Partial Public Class Form1
                 .ScrollToCaret()
             End If
         End With
-        ' Runs after the plan because 排序大底 reads the plain "|"-joined text. Afterwards both boxes
+        ' Runs after the plan because 排序大底 reads the plain " "-joined text. Afterwards both boxes
         ' hold three groups separated by ", ".
         If CheckBox67.Checked Then
             TextBox50.Text = 号码分类显示(TextBox50.Text)
@@ -92,12 +92,12 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Sorts "|"-separated numbers into 三星, 六星 and 组选24 groups. Numbers of any other type are
+    ''' Sorts " "-separated numbers into 豹子, 组三 and 组六 groups. Numbers of any other type are
     ''' dropped. The output always has two ", " separators, even for empty groups, e.g. "a|b, , c".
     ''' </summary>
     Private Function 号码分类显示(s As String) As String
         If s = "" Then Return ""
-        Dim arr() As String = s.Split(New String() {"|"}, StringSplitOptions.RemoveEmptyEntries)
+        Dim arr() As String = s.Split(New String() {" "}, StringSplitOptions.RemoveEmptyEntries)
         Dim lst As New List(Of List(Of String))
         For i = 0 To 2
             lst.Add(New List(Of String))
@@ -105,11 +105,11 @@ Partial Public Class Form1
         For i = 0 To arr.Length - 1
             s = arr(i)
             Dim g As String = 返回组选类型(arr(i))
-            If g = "三星" Then
+            If g = "豹子" Then
                 lst(0).Add(s)
-            ElseIf g = "六星" Then
+            ElseIf g = "组三" Then
                 lst(1).Add(s)
-            ElseIf g = "组选24" Then
+            ElseIf g = "组六" Then
                 lst(2).Add(s)
             End If
         Next
@@ -192,9 +192,9 @@ Partial Public Class Form1
                     Dim glf() As Integer = 统计0123D(arr, TextBox41.Text)
                     ' Columns are: two blanks, row number, file name, joined numbers, count, the
                     ' four 统计0123D counts and the sorted single digits.
-                    .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog2.FileNames(i)), Join(arr, "|"), arr.Length, glf(0), glf(1), glf(2), glf(3), 大底单码排序(arr))
+                    .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog2.FileNames(i)), Join(arr, " "), arr.Length, glf(0), glf(1), glf(2), glf(3), 大底单码排序(arr))
                 Else
-                    .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog2.FileNames(i)), Join(arr, "|"), arr.Length)
+                    .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog2.FileNames(i)), Join(arr, " "), arr.Length)
                 End If
             Next
         End With
@@ -259,8 +259,9 @@ Partial Public Class Form1
             Dim path() As String = e.Data.GetData(DataFormats.FileDrop) ' 文件拖拽到窗体效果
             With dgv交集工具
                 For i = 0 To path.Length - 1
-                    If My.Computer.FileSystem.GetFileInfo(path(i)).Extension <> ".wtk" Then
+                    If My.Computer.FileSystem.GetFileInfo(path(i)).Extension <> ".txt" Then
                         MsgBox("此文件已损坏，不能打开！")
+                        Continue For
                     End If
                     Dim s As String = My.Computer.FileSystem.ReadAllText(path(i), System.Text.Encoding.GetEncoding("GB2312"))
                     Dim arr() As String = 返回数字数组(True, s)
@@ -272,9 +273,9 @@ Partial Public Class Form1
                     End If
                     If CheckBox226.Checked Then
                         Dim glf() As Integer = 统计0123D(arr, TextBox41.Text)
-                        .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(path(i)), Join(arr, "|"), arr.Length, glf(0), glf(1), glf(2), glf(3), 大底单码排序(arr))
+                        .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(path(i)), Join(arr, " "), arr.Length, glf(0), glf(1), glf(2), glf(3), 大底单码排序(arr))
                     Else
-                        .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(path(i)), Join(arr, "|"), arr.Length)
+                        .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(path(i)), Join(arr, " "), arr.Length)
                     End If
                 Next
             End With

@@ -1,0 +1,70 @@
+Imports System.Reflection
+
+' The set tools of TabControl2: 交集工具 (TabPage3), the two-list tool (TabPage2), the result
+' page's 粘贴杀 and the PK10 converter (TabPage5).
+<Collection("Form1")>
+Public Class SetToolTests
+    Implements IDisposable
+
+    ' Form1.New sets the module flag 启动标识 once per program run; each test starts as the
+    ' program does, with the flag cleared, and leaves it cleared for the next form.
+    Public Sub New()
+        启动标识 = False
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        启动标识 = False
+    End Sub
+
+    Private Shared Sub 调用(f As Form1, 名称 As String, ParamArray 参数() As Object)
+        GetType(Form1).GetMethod(名称, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, 参数)
+    End Sub
+
+    <Fact>
+    Public Sub Two_list_tool_takes_list_2_from_list_1()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage2
+            f.TextBox42.Text = "123 456 789"
+            f.TextBox44.Text = "456 000"
+            f.ComboBox2.Text = "取交集1"
+            f.Button99.PerformClick()
+            Assert.Equal({"123", "789"}, 返回数字数组(True, f.TextBox45.Text))
+            Assert.Equal(行数 & 2, f.TextBox121.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Paste_kill_removes_the_pasted_numbers_from_the_result_and_reruns_by_group()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage5
+            f.TextBox50.Text = "123 456 789 321"
+            f.TextBox30.Text = "123"
+            f.Button155.PerformClick()
+            Assert.Equal("321 456 789", f.TextBox31.Text)
+            f.CheckBox43.Checked = True
+            Assert.Equal("456 789", f.TextBox31.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Dropped_txt_file_becomes_a_row_that_the_intersections_can_split()
+        Dim 文件 As String = IO.Path.Combine(IO.Path.GetTempPath(), "交集测试.txt")
+        IO.File.WriteAllText(文件, "123,456" & vbCrLf & "789")
+        Using f As New Form1
+            Dim 数据 As New DataObject(DataFormats.FileDrop, New String() {文件})
+            调用(f, "dgv交集工具_DragDrop", f.dgv交集工具, New DragEventArgs(数据, 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
+            Assert.Equal(1, f.dgv交集工具.RowCount)
+            Assert.Equal("123 456 789", f.dgv交集工具.Rows(0).Cells(4).Value)
+        End Using
+        IO.File.Delete(文件)
+    End Sub
+
+    <Fact>
+    Public Sub Clicking_the_mark_column_header_does_not_throw()
+        Using f As New Form1
+            调用(f, "dgv交集工具_CellClick", f.dgv交集工具, New DataGridViewCellEventArgs(0, -1))
+        End Using
+    End Sub
+End Class
