@@ -262,12 +262,12 @@ Partial Class Form1
         'ComboBox2
         '
         Me.ComboBox2.FormattingEnabled = True
-        Me.ComboBox2.Items.AddRange(New Object() {"去交集1", "去交集2", "去交集3", "取交集1", "取交集2"})
+        Me.ComboBox2.Items.AddRange(New Object() {去交集1, 去交集2, 去交集3, 取交集1, 取交集2})
         Me.ComboBox2.Location = New System.Drawing.Point(343, 497)
         Me.ComboBox2.Name = "ComboBox2"
-        Me.ComboBox2.Size = New System.Drawing.Size(90, 20)
+        Me.ComboBox2.Size = New System.Drawing.Size(130, 20)
         Me.ComboBox2.TabIndex = 3
-        Me.ComboBox2.Text = "去交集1"
+        Me.ComboBox2.Text = 去交集1
         '
         'Button92
         '
@@ -334,11 +334,11 @@ Partial Class Form1
         '
         'Button99
         '
-        Me.Button99.Location = New System.Drawing.Point(439, 496)
+        Me.Button99.Location = New System.Drawing.Point(479, 496)
         Me.Button99.Name = "Button99"
-        Me.Button99.Size = New System.Drawing.Size(117, 23)
+        Me.Button99.Size = New System.Drawing.Size(77, 23)
         Me.Button99.TabIndex = 4
-        Me.Button99.Text = "列表1与列表2运算"
+        Me.Button99.Text = "两表运算"
         Me.Button99.UseVisualStyleBackColor = True
         '
         'Button87

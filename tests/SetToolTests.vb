@@ -27,7 +27,7 @@ Public Class SetToolTests
             f.TabControl2.SelectedTab = f.TabPage2
             f.TextBox42.Text = "123 456 789"
             f.TextBox44.Text = "456 000"
-            f.ComboBox2.Text = "取交集1"
+            f.ComboBox2.Text = 取交集1
             f.Button99.PerformClick()
             Assert.Equal({"123", "789"}, 返回数字数组(True, f.TextBox45.Text))
             Assert.Equal(行数 & 2, f.TextBox121.Text)
