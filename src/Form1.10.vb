@@ -335,7 +335,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub Button56_Click(sender As System.Object, e As System.EventArgs) Handles Button56.Click
+    Private Sub Button441_Click(sender As System.Object, e As System.EventArgs) Handles Button441.Click
         With dgv交集工具
             For i = 0 To .RowCount - 1
                 If CStr(.Rows(i).Cells(0).Value) = "" Then
@@ -347,7 +347,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub Button441_Click(sender As System.Object, e As System.EventArgs) Handles Button441.Click
+    Private Sub Button56_Click(sender As System.Object, e As System.EventArgs) Handles Button56.Click
         大底参数统计.ShowDialog()
     End Sub
 

@@ -12,28 +12,28 @@ Partial Class Form1
         '
         'Button83
         '
-        Me.Button83.Location = New System.Drawing.Point(557, 191)
+        Me.Button83.Location = New System.Drawing.Point(557, 214)
         Me.Button83.Name = "Button83"
         Me.Button83.Size = New System.Drawing.Size(86, 23)
-        Me.Button83.TabIndex = 56
+        Me.Button83.TabIndex = 57
         Me.Button83.Text = "标记选中行"
         Me.Button83.UseVisualStyleBackColor = True
         '
         'Button82
         '
-        Me.Button82.Location = New System.Drawing.Point(557, 214)
+        Me.Button82.Location = New System.Drawing.Point(557, 237)
         Me.Button82.Name = "Button82"
         Me.Button82.Size = New System.Drawing.Size(86, 23)
-        Me.Button82.TabIndex = 57
+        Me.Button82.TabIndex = 58
         Me.Button82.Text = "取消全部标记"
         Me.Button82.UseVisualStyleBackColor = True
         '
         'Button78
         '
-        Me.Button78.Location = New System.Drawing.Point(557, 168)
+        Me.Button78.Location = New System.Drawing.Point(557, 191)
         Me.Button78.Name = "Button78"
         Me.Button78.Size = New System.Drawing.Size(86, 23)
-        Me.Button78.TabIndex = 55
+        Me.Button78.TabIndex = 56
         Me.Button78.Text = "全部标记"
         Me.Button78.UseVisualStyleBackColor = True
         '
@@ -93,11 +93,11 @@ Partial Class Form1
         '
         'Button56
         '
-        Me.Button56.Location = New System.Drawing.Point(557, 237)
+        Me.Button56.Location = New System.Drawing.Point(557, 168)
         Me.Button56.Name = "Button56"
         Me.Button56.Size = New System.Drawing.Size(86, 23)
-        Me.Button56.TabIndex = 58
-        Me.Button56.Text = "反选标记"
+        Me.Button56.TabIndex = 55
+        Me.Button56.Text = "大底参数统计"
         Me.Button56.UseVisualStyleBackColor = True
         '
         'TabPage2
@@ -1010,7 +1010,7 @@ Partial Class Form1
         Me.GroupBox166.Size = New System.Drawing.Size(400, 478)
         Me.GroupBox166.TabIndex = 0
         Me.GroupBox166.TabStop = False
-        Me.GroupBox166.Text = "直选号码"
+        Me.GroupBox166.Text = "输入号码"
         '
         'TextBox176
         '
