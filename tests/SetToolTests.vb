@@ -21,6 +21,24 @@ Public Class SetToolTests
     End Sub
 
     <Fact>
+    Public Sub Two_pasted_and_marked_sets_give_their_intersection()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage3
+            For Each 大底 In {"123 456 789", "789,456 000"}
+                Clipboard.SetText(大底)
+                f.Button76.PerformClick()
+            Next
+            f.Button78.PerformClick()
+            f.Button465.PerformClick()
+            Assert.Equal("456 789", f.TextBox29.Text)
+            Assert.Equal("2", f.TextBox123.Text)
+            f.TextBox41.Text = "456"
+            Assert.Equal({2, 0, 0, 1}, Enumerable.Range(6, 4).Select(Function(c) CInt(f.dgv交集工具.Rows(1).Cells(c).Value)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Two_list_tool_takes_list_2_from_list_1()
         Using f As New Form1
             f.Show()
@@ -45,6 +63,31 @@ Public Class SetToolTests
             Assert.Equal("321 456 789", f.TextBox31.Text)
             f.CheckBox43.Checked = True
             Assert.Equal("456 789", f.TextBox31.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PK10_converter_writes_each_digit_as_a_car_number()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage5
+            f.TabControl20.SelectedTab = f.TabPage42
+            f.TextBox176.Text = "305"
+            f.Button590.PerformClick()
+            Assert.Equal("03 10 05", f.TextBox177.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Result_page_group_conversion_shows_the_complement_and_sorts_by_class()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage11
+            f.CheckBox67.Checked = True
+            f.TextBox50.Text = "321 123 112 555"
+            f.Button113.PerformClick()
+            Assert.Equal("555, 112, 123", f.TextBox50.Text)
+            Assert.Equal("未选号码:217", f.GroupBox3.Text)
         End Using
     End Sub
 
