@@ -92,6 +92,18 @@ Public Class SetToolTests
     End Sub
 
     <Fact>
+    Public Sub Result_page_resorts_the_plan_of_current_and_remaining_numbers()
+        Using f As New Form1
+            f.免费版 = False
+            f.TextBox50.Text = "123 456"
+            f.TextBox51.Text = "789"
+            f.CheckBox58.Checked = True
+            Assert.Contains("初始号码[2个]--------百位：14", f.TextBox46.Text)
+            Assert.Contains("剩余号码[1个]", f.TextBox46.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Dropped_txt_file_becomes_a_row_that_the_intersections_can_split()
         Dim 文件 As String = IO.Path.Combine(IO.Path.GetTempPath(), "交集测试.txt")
         IO.File.WriteAllText(文件, "123,456" & vbCrLf & "789")
