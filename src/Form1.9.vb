@@ -56,7 +56,7 @@ Partial Public Class Form1
             TextBox47.Text = lst.Count.ToString
             arr = 求直选补集(lst.ToArray)
             TextBox51.Text = Join(arr, " ")
-            GroupBox3.Text = "未选号码:" & arr.Count
+            GroupBox3.Text = "过滤结果" & arr.Count
         Else
             lst = 转组(lst.ToArray)
             TextBox50.Text = Join(lst.ToArray, " ")
@@ -64,7 +64,7 @@ Partial Public Class Form1
             TextBox47.Text = lst.Count.ToString
             arr = 求组选补集(lst.ToArray)
             TextBox51.Text = Join(arr, " ")
-            GroupBox3.Text = "未选号码:" & arr.Count
+            GroupBox3.Text = "过滤结果" & arr.Count
         End If
         With TextBox46
             ' The free edition shows only this notice in place of the 去码 plan.
@@ -84,7 +84,7 @@ Partial Public Class Form1
                 .ScrollToCaret()
             End If
         End With
-        ' Runs after the plan because 排序大底 reads the plain " "-joined text. Afterwards both boxes
+        ' Runs after the plan because 排序大底 reads the plain space-joined text. Afterwards both boxes
         ' hold three groups separated by ", ".
         If CheckBox67.Checked Then
             TextBox50.Text = 号码分类显示(TextBox50.Text)
@@ -92,7 +92,7 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Sorts " "-separated numbers into 豹子, 组三 and 组六 groups. Numbers of any other type are
+    ''' Sorts space-separated numbers into 豹子, 组三 and 组六 groups. Numbers of any other type are
     ''' dropped. The output always has two ", " separators, even for empty groups, e.g. "a|b, , c".
     ''' </summary>
     Private Function 号码分类显示(s As String) As String
