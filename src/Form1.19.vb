@@ -5,11 +5,11 @@ Partial Public Class Form1
         Dim 赋值值 As New List(Of String)
         Dim bt As Button = CType(sender, Button)
         Dim gp As GroupBox = CType(bt.Parent, GroupBox)
-        Dim num1 As ComboBox = CType(找控件组(gp, "ComboBox15")(0), ComboBox)
-        Dim dgv As DataGridView = CType(找控件(gp, "DataGridView4"), DataGridView)
+        Dim num1 As ComboBox = CType(找控件组(gp, "ComboBox")(0), ComboBox)
+        Dim dgv As DataGridView = CType(找控件(gp, "DataGridView"), DataGridView)
 
         For rw As Integer = 0 To dgv.SelectedRows.Count - 1
-            ' Writes the ComboBox15 choice into the second-to-last column of every selected row.
+            ' Writes the ComboBox choice into the second-to-last column of every selected row.
             dgv.SelectedRows(rw).Cells(dgv.ColumnCount - 2).Value = num1.Text
         Next
 
@@ -107,16 +107,16 @@ Partial Public Class Form1
 
         For ts = 1 To TabControl1.TabCount - 1
 
-            Dim con() As Control = 找控件组(TabControl1.TabPages(ts), "GroupBox56")
+            Dim con() As Control = 找控件组(TabControl1.TabPages(ts), "GroupBox")
 
             For j = 0 To con.Length - 1
 
                 ' Loop starts at tab 1, so groups on the first tab are left untouched.
                 If con(j).Text = "公安局系列3D" OrElse con(j).Text = "秒速3D远程" Then
-                    Dim dgv As DataGridView = 找控件(con(j), "DataGridView4")
+                    Dim dgv As DataGridView = 找控件(con(j), "DataGridView")
                     dgv.Rows.Clear()
                 ElseIf con(j).Text.Contains("六肖") Then
-                    Dim tb As TextBox = 找控件(con(j), "TextBox48")
+                    Dim tb As TextBox = 找控件(con(j), "TextBox")
                     tb.Clear()
                     ' The 六肖 title is matched with Contains, so any extra text is stripped back to
                     ' the plain name.
@@ -142,14 +142,14 @@ Partial Public Class Form1
         System.Diagnostics.Process.Start("http://tutorial.example")
     End Sub
 
-    Private Sub Button403_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button403_Click(sender As Object, e As System.EventArgs) Handles Button403.Click
         Dim 表头标题 As New List(Of String)
         Dim 开出票数 As New List(Of String)
         Dim 出票 As New List(Of String)
         Dim Column As New DataGridViewTextBoxColumn
         Dim 期号 As String
         Dim 行业 As String
-        Dim 设置 As TabControl = CType(找控件组(TabControl1.SelectedTab, "TabControl2")(0), TabControl)
+        Dim 设置 As TabControl = CType(找控件组(TabControl1.SelectedTab, "TabControl")(0), TabControl)
         Dim 测试 As Boolean
         Dim 出错次数 As Integer
         设置.SelectedIndex = 0
@@ -163,8 +163,8 @@ Partial Public Class Form1
         ' control.
         Dim dgv As DataGridView = 设置.TabPages(0).Controls(0)
         Dim 彩票名称 As String = TabControl1.SelectedTab.Text
-        Dim gp As GroupBox = CType(找控件组(TabControl1.SelectedTab, "GroupBox56")(0), GroupBox)
-        Dim con() As Control = 找控件组(gp, "GroupBox88")
+        Dim gp As GroupBox = CType(找控件组(TabControl1.SelectedTab, "GroupBox")(0), GroupBox)
+        Dim con() As Control = 找控件组(gp, "NumericUpDown")
         Dim 出书周期 As Integer
         Try
             期号 = 设置.Tag.ToString
@@ -185,7 +185,7 @@ Partial Public Class Form1
         人数(0) = CInt(CType(con(5), NumericUpDown).Value)
         有效(0) = CInt(CType(con(5), NumericUpDown).Value)
 
-        ' 人数 and 有效 grow with the number of GroupBox88 controls found. 胆3码5 and 胆3码6 read 人数(2),
+        ' 人数 and 有效 grow with the number of NumericUpDown controls found. 胆3码5 and 胆3码6 read 人数(2),
         ' so they need more than seven of those controls.
         If con.Count > 6 Then
             Array.Resize(人数, 2)
@@ -201,7 +201,7 @@ Partial Public Class Form1
         End If
 
 
-        con = 找控件组(gp, "ComboBox15")
+        con = 找控件组(gp, "ComboBox")
 
         If con.Length > 0 Then
             行业 = CType(con(0), ComboBox).Text
@@ -214,7 +214,7 @@ Partial Public Class Form1
         Dim 中央号码 As Boolean
         Dim 中位数 As Boolean
 
-        con = 找控件组(gp, "CheckBox15")
+        con = 找控件组(gp, "CheckBox")
         中央号码 = CType(con(0), CheckBox).Checked
         中位数 = CType(con(0), CheckBox).Checked
 
@@ -222,7 +222,7 @@ Partial Public Class Form1
         For 行 As Integer = 0 To dgv.Rows.Count - 1
             ' Only checked formula rows become columns. An empty check cell converts to False.
             If CBool(dgv.Item(0, 行).Value) = True Then
-                表头标题.Add(dgv.Rows(行).Cells(3).Value.ToString)
+                表头标题.Add(dgv.Rows(行).Cells(2).Value.ToString)
             End If
         Next
 

@@ -192,9 +192,9 @@ Partial Public Class Form1
                     Dim glf() As Integer = 统计0123D(arr, TextBox41.Text)
                     ' Columns are: two blanks, row number, file name, joined numbers, count, the
                     ' four 统计0123D counts and the sorted single digits.
-                    .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog2.FileNames(i)), Join(arr, "|"), arr.Length, glf(0), glf(1), glf(2), glf(3), 大底单码排序(arr))
+                    .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog2.FileNames(i)), Join(arr, " "), arr.Length, glf(0), glf(1), glf(2), glf(3), 大底单码排序(arr))
                 Else
-                    .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog2.FileNames(i)), Join(arr, "|"), arr.Length)
+                    .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog2.FileNames(i)), Join(arr, " "), arr.Length)
                 End If
             Next
         End With
@@ -259,8 +259,9 @@ Partial Public Class Form1
             Dim path() As String = e.Data.GetData(DataFormats.FileDrop) ' 文件拖拽到窗体效果
             With dgv交集工具
                 For i = 0 To path.Length - 1
-                    If My.Computer.FileSystem.GetFileInfo(path(i)).Extension <> ".wtk" Then
+                    If My.Computer.FileSystem.GetFileInfo(path(i)).Extension <> ".txt" Then
                         MsgBox("此文件已损坏，不能打开！")
+                        Continue For
                     End If
                     Dim s As String = My.Computer.FileSystem.ReadAllText(path(i), System.Text.Encoding.GetEncoding("GB2312"))
                     Dim arr() As String = 返回数字数组(True, s)
@@ -272,9 +273,9 @@ Partial Public Class Form1
                     End If
                     If CheckBox226.Checked Then
                         Dim glf() As Integer = 统计0123D(arr, TextBox41.Text)
-                        .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(path(i)), Join(arr, "|"), arr.Length, glf(0), glf(1), glf(2), glf(3), 大底单码排序(arr))
+                        .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(path(i)), Join(arr, " "), arr.Length, glf(0), glf(1), glf(2), glf(3), 大底单码排序(arr))
                     Else
-                        .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(path(i)), Join(arr, "|"), arr.Length)
+                        .Rows.Add("", "", .RowCount + 1, My.Computer.FileSystem.GetName(path(i)), Join(arr, " "), arr.Length)
                     End If
                 Next
             End With
