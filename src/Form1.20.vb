@@ -39,8 +39,8 @@ Partial Class Form1
         If 上期结果 <> "" And 周期开始 <> dgv奖号.RowCount Then
 
             If CheckBox148.Checked = False Then
-                lst_显示.Add(上期结果 & "开")
-                lst_显示.Add(StrDup(20, "-") & "开")
+                lst_显示.Add(上期结果 & vbCrLf)
+                lst_显示.Add(StrDup(20, "-") & vbCrLf)
             End If
 
 
@@ -59,7 +59,7 @@ Partial Class Form1
 
                 ' On a hit the entry records the window's first and last period, using their last
                 ' 3 characters. The window is restarted at RowCount, the index of the next row.
-                lst计划历史.Item(lst计划历史.Count - 1) = Strings.Right(strkey, 3) & "-" & Strings.Right(cx.求下N期号(strkey, 计划长度 - 1), 3) & "    " & 计划思路 & 计划类型 & 分析期数 & "    " & Strings.Right(dgv奖号.Item(0, dgv奖号.RowCount - 1).Value.ToString, 3) & "    " & dgv奖号.Item(1, dgv奖号.RowCount - 1).Value.ToString & "     " & 计划中断 & "开"
+                lst计划历史.Item(lst计划历史.Count - 1) = Strings.Right(strkey, 3) & "-" & Strings.Right(cx.求下N期号(strkey, 计划长度 - 1), 3) & "    " & 计划思路 & 计划类型 & 分析期数 & "    " & Strings.Right(dgv奖号.Item(0, dgv奖号.RowCount - 1).Value.ToString, 3) & "    " & dgv奖号.Item(1, dgv奖号.RowCount - 1).Value.ToString & "     " & 计划中断 & vbCrLf
 
 
                 周期开始 = dgv奖号.RowCount
@@ -69,7 +69,7 @@ Partial Class Form1
                 ' No hit, and the newest row is the last period of the window, so the plan is
                 ' closed with 计划中断2. The next window starts at the next row to arrive.
                 If dgv奖号.RowCount - 1 = 周期结束 Then
-                    lst计划历史.Item(lst计划历史.Count - 1) = Strings.Right(dgv奖号.Item(0, 周期开始).Value.ToString, 3) & "-" & Strings.Right(cx.求下N期号(strkey, 计划长度 - 1), 3) & "    " & 计划思路 & 计划类型 & 分析期数 & "    " & Strings.Right(dgv奖号.Item(0, dgv奖号.RowCount - 1).Value.ToString, 3) & "    " & dgv奖号.Item(1, dgv奖号.RowCount - 1).Value.ToString & "     " & 计划中断2 & "开"
+                    lst计划历史.Item(lst计划历史.Count - 1) = Strings.Right(dgv奖号.Item(0, 周期开始).Value.ToString, 3) & "-" & Strings.Right(cx.求下N期号(strkey, 计划长度 - 1), 3) & "    " & 计划思路 & 计划类型 & 分析期数 & "    " & Strings.Right(dgv奖号.Item(0, dgv奖号.RowCount - 1).Value.ToString, 3) & "    " & dgv奖号.Item(1, dgv奖号.RowCount - 1).Value.ToString & "     " & 计划中断2 & vbCrLf
 
 
                     周期开始 = dgv奖号.RowCount
@@ -80,7 +80,7 @@ Partial Class Form1
 
                     ' The window is still open, so only the elapsed count is refreshed. That count
                     ' is RowCount - 周期开始 + 1; start 100 with 102 rows shows 3期.
-                    lst计划历史.Item(lst计划历史.Count - 1) = Strings.Right(strkey, 3) & "-" & Strings.Right(cx.求下N期号(strkey, 计划长度 - 1), 3) & "    " & 计划思路 & 计划类型 & 分析期数 & "    " & dgv奖号.RowCount - 周期开始 + 1 & "期     " & fstr_预测3D & "开"
+                    lst计划历史.Item(lst计划历史.Count - 1) = Strings.Right(strkey, 3) & "-" & Strings.Right(cx.求下N期号(strkey, 计划长度 - 1), 3) & "    " & 计划思路 & 计划类型 & 分析期数 & "    " & dgv奖号.RowCount - 周期开始 + 1 & "期     " & fstr_预测3D & vbCrLf
 
                 End If
 
@@ -102,16 +102,16 @@ Partial Class Form1
             Next
 
             If TextBox147.Text <> "" Then
-                lst_显示.Add(StrDup(20, "-") & "开")
-                lst_显示.Add(TextBox147.Text & "开")
+                lst_显示.Add(StrDup(20, "-") & vbCrLf)
+                lst_显示.Add(TextBox147.Text & vbCrLf)
             End If
 
             If CheckBox148.Checked = True Then
-                lst_显示.Add(StrDup(20, "-") & "开")
-                lst_显示.Add(上期结果 & "开")
+                lst_显示.Add(StrDup(20, "-") & vbCrLf)
+                lst_显示.Add(上期结果 & vbCrLf)
             End If
 
-            ' Every entry already ends in "开", so entries are joined with no separator.
+            ' Every entry already ends in a line break, so entries are joined with no separator.
             phs.Text = Join(lst_显示.ToArray, "")
         End If
 
@@ -165,8 +165,8 @@ Partial Class Form1
 
             If lst计划历史.Count > 0 Then
                 ' A new draw has arrived without settlement, so the last entry is cut at its first
-                ' ")" and marked "未".
-                lst计划历史.Item(lst计划历史.Count - 1) = lst计划历史.Item(lst计划历史.Count - 1).Split(")")(0) & ")未"
+                ' ")", its line break dropped, and marked "未".
+                lst计划历史.Item(lst计划历史.Count - 1) = lst计划历史.Item(lst计划历史.Count - 1).Split(")")(0).TrimEnd() & ")未" & vbCrLf
             End If
 
         Else
@@ -179,7 +179,7 @@ Partial Class Form1
         Dim conq As String = dgv奖号.Item(0, dgv奖号.RowCount - 1).Value.ToString
         ' The window runs from the next period through 计划长度 periods ahead of the newest row, and
         ' the entry starts at 1期.
-        conq = Strings.Right(cx.求下期期号(conq), 3) & "-" & Strings.Right(cx.求下N期号(conq, 计划长度), 3) & "    " & 计划思路 & 计划类型 & 分析期数 & "    " & 1 & "期     " & fstr_预测3D & "开"
+        conq = Strings.Right(cx.求下期期号(conq), 3) & "-" & Strings.Right(cx.求下N期号(conq, 计划长度), 3) & "    " & 计划思路 & 计划类型 & 分析期数 & "    " & 1 & "期     " & fstr_预测3D & vbCrLf
 
 
         If lst计划历史.Count = 0 Then
@@ -199,50 +199,50 @@ Partial Class Form1
 
         If CheckBox148.Checked = False Then
 
-            lst_显示.Add(本期结果 & "开")
-            lst_显示.Add(StrDup(20, "-") & "开")
+            lst_显示.Add(本期结果 & vbCrLf)
+            lst_显示.Add(StrDup(20, "-") & vbCrLf)
 
 
             ' Count - 1 leaves out the newest entry, which is the current plan and not yet
             ' settled. The guard also keeps the divisor above zero: 5 entries with 2 hits show 4
             ' periods, 2 hit, 2 missed, 50.00%.
             If lst_按期.Count > 1 Then
-                lst_显示.Add("上期计划总期数[" & lst_按期.Count - 1 & "]期")
-                lst_显示.Add("上期计划已出期数[" & 中出次数 & "]期")
-                lst_显示.Add("上期计划未开期数[" & lst_按期.Count - 1 - 中出次数 & "]期")
-                lst_显示.Add("上期计划兑奖回报率[" & Format(中出次数 / (lst_按期.Count - 1), "0.00%") & "开")
+                lst_显示.Add("上期计划总期数[" & lst_按期.Count - 1 & "]期" & vbCrLf)
+                lst_显示.Add("上期计划已出期数[" & 中出次数 & "]期" & vbCrLf)
+                lst_显示.Add("上期计划未开期数[" & lst_按期.Count - 1 - 中出次数 & "]期" & vbCrLf)
+                lst_显示.Add("上期计划兑奖回报率[" & Format(中出次数 / (lst_按期.Count - 1), "0.00%") & "]" & vbCrLf)
             End If
 
-            lst_显示.Add(StrDup(20, "-") & "开")
+            lst_显示.Add(StrDup(20, "-") & vbCrLf)
 
             For i = 0 To lst_按期.Count - 1
                 lst_显示.Add(lst_按期.Item(i))
             Next
 
-            lst_显示.Add(StrDup(20, "-") & "开")
+            lst_显示.Add(StrDup(20, "-") & vbCrLf)
 
 
             If TextBox147.Text <> "" Then
-                lst_显示.Add(TextBox147.Text & "开")
+                lst_显示.Add(TextBox147.Text & vbCrLf)
             End If
         Else
             For i = 0 To lst_按期.Count - 1
                 lst_显示.Add(lst_按期.Item(i))
             Next
-            lst_显示.Add(StrDup(20, "-") & "开")
+            lst_显示.Add(StrDup(20, "-") & vbCrLf)
 
             If lst_按期.Count > 1 Then
-                lst_显示.Add("上期计划总期数[" & lst_按期.Count - 1 & "]期")
-                lst_显示.Add("上期计划已出期数[" & 中出次数 & "]期")
-                lst_显示.Add("上期计划未开期数[" & lst_按期.Count - 1 - 中出次数 & "]期")
-                lst_显示.Add("上期计划兑奖回报率[" & Format(中出次数 / (lst_按期.Count - 1), "0.00%") & "开")
+                lst_显示.Add("上期计划总期数[" & lst_按期.Count - 1 & "]期" & vbCrLf)
+                lst_显示.Add("上期计划已出期数[" & 中出次数 & "]期" & vbCrLf)
+                lst_显示.Add("上期计划未开期数[" & lst_按期.Count - 1 - 中出次数 & "]期" & vbCrLf)
+                lst_显示.Add("上期计划兑奖回报率[" & Format(中出次数 / (lst_按期.Count - 1), "0.00%") & "]" & vbCrLf)
             End If
 
-            lst_显示.Add(StrDup(20, "-") & "开")
-            lst_显示.Add(本期结果 & "开")
-            lst_显示.Add(StrDup(20, "-") & "开")
+            lst_显示.Add(StrDup(20, "-") & vbCrLf)
+            lst_显示.Add(本期结果 & vbCrLf)
+            lst_显示.Add(StrDup(20, "-") & vbCrLf)
             If TextBox147.Text <> "" Then
-                lst_显示.Add(TextBox147.Text & "开")
+                lst_显示.Add(TextBox147.Text & vbCrLf)
             End If
 
         End If
@@ -266,30 +266,30 @@ Partial Class Form1
 
         Select Case 计划类型
             Case "前三码"
-                ' The predicted set is split on "----" and must contain the exact slice of the
-                ' drawn number. For 中三码 that slice is characters 1-3. 后三码 and 后二组选 read up to
+                ' The predicted set is split on every non-digit and must contain the exact slice of
+                ' the drawn number. For 中三码 that slice is characters 1-3. 后三码 and 后二组选 read up to
                 ' index 4, so drawn numbers need at least 5 characters.
-                Dim str_arry() As String = 本期结果.Split({"----"}, StringSplitOptions.RemoveEmptyEntries)
+                Dim str_arry() As String = 返回数字数组(False, 本期结果, " ")
                 If str_arry.Contains(检验奖号.Substring(0, 3)) Then
                     Return True
                 End If
             Case "中三码"
-                Dim str_arry() As String = 本期结果.Split({"----"}, StringSplitOptions.RemoveEmptyEntries)
+                Dim str_arry() As String = 返回数字数组(False, 本期结果, " ")
                 If str_arry.Contains(检验奖号.Substring(1, 3)) Then
                     Return True
                 End If
             Case "后三码"
-                Dim str_arry() As String = 本期结果.Split({"----"}, StringSplitOptions.RemoveEmptyEntries)
+                Dim str_arry() As String = 返回数字数组(False, 本期结果, " ")
                 If str_arry.Contains(检验奖号.Substring(2, 3)) Then
                     Return True
                 End If
             Case "前二组选"
-                Dim str_arry() As String = 本期结果.Split({"----"}, StringSplitOptions.RemoveEmptyEntries)
+                Dim str_arry() As String = 返回数字数组(False, 本期结果, " ")
                 If str_arry.Contains(检验奖号.Substring(0, 2)) Then
                     Return True
                 End If
             Case "后二组选"
-                Dim str_arry() As String = 本期结果.Split({"----"}, StringSplitOptions.RemoveEmptyEntries)
+                Dim str_arry() As String = 返回数字数组(False, 本期结果, " ")
                 If str_arry.Contains(检验奖号.Substring(3, 2)) Then
                     Return True
                 End If

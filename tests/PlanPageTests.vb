@@ -1,0 +1,56 @@
+' The plan page (TabPage32) and the condition-extraction page (TabPage33), driven through Form1's handlers.
+<Collection("Form1")>
+Public Class PlanPageTests
+    Implements IDisposable
+
+    ' 启动标识 is set by the first Form1 of the process; a second Form1 runs its start-up handlers
+    ' only while it is False, so each test starts and leaves it as a fresh process would.
+    Public Sub New()
+        启动标识 = False
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        启动标识 = False
+    End Sub
+
+    ' Puts the draws into dgv奖号 as period / numbers rows (the history grid has these two columns).
+    Private Shared Sub 填奖号(f As Form1, ParamArray 奖号 As String())
+        With f.dgv奖号
+            .AllowUserToAddRows = False
+            If .ColumnCount = 0 Then .Columns.Add("期号", "期号") : .Columns.Add("奖号", "奖号")
+            For Each s In 奖号
+                .Rows.Add((2026001 + .RowCount).ToString, s)
+            Next
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub A_plan_whose_number_comes_up_in_the_next_draw_settles_as_a_hit()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage32
+            填奖号(f, "456", "789")
+            f.TextBox146.Text = "123,780"                  ' records this period's plan (前三码)
+            填奖号(f, "123")                                ' the next draw
+            f.Button452.PerformClick()                     ' 上期计划兑奖
+            Assert.Contains("003    123     中" & vbCrLf, f.TextBox141.Text)
+            f.TextBox146.Text = "111 222"                  ' the next plan shows the count
+            Assert.Contains("上期计划已出期数[1]期" & vbCrLf, f.TextBox141.Text)
+            Assert.Contains("上期计划兑奖回报率[100.00%]", f.TextBox141.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_plan_that_misses_for_its_whole_length_closes_with_the_miss_mark()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage32
+            f.NumericUpDown297.Value = 1
+            填奖号(f, "456")
+            f.TextBox146.Text = "123"
+            填奖号(f, "124")
+            f.Button452.PerformClick()
+            Assert.Contains("002    124     挂" & vbCrLf, f.TextBox141.Text)
+        End Using
+    End Sub
+End Class
