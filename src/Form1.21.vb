@@ -90,19 +90,19 @@ Partial Public Class Form1
                 选号 = NumericUpDown370.Value
         End Select
         Select Case ComboBox74.Text
-            Case "位置号", "大底式", "全位置", "前和", "后和", "和数", "跨度", "趋势", "试机号"
+            Case "直选复式", "两码合", "两码差", "两码积", "中大底"
                 txt位置 = ComboBox74.Text
             Case Else
                 ' Entries past the named types line up with TabControl1's pages shifted by one, so
                 ' entry 0 selects page 1. Reordering either list breaks the mapping.
                 iy位置 = ComboBox74.SelectedIndex + 1
                 TPage = TabControl1.TabPages.Item(iy位置)
-                aTx = 找控件组(TPage, "取文本控件组")
+                aTx = 找控件组(TPage, "CheckBox")
                 txt位置 = TPage.Text
                 If TPage Is TabPage14 Then
-                    grp = 找控件组(TPage, "取分组控件组")(4)
+                    grp = 找控件组(TPage, "GroupBox")(4)
                 Else
-                    grp = 找控件组(TPage, "取分组控件组")(3)
+                    grp = 找控件组(TPage, "GroupBox")(3)
                     ' The first text control of every page except TabPage14 must be a CheckBox, or
                     ' this cast throws.
                     bln直复 = CType(aTx(0), CheckBox).Checked
@@ -223,7 +223,7 @@ Partial Public Class Form1
         Dim 位置集 As New List(Of String)
         Dim txt As String
         Select Case ComboBox74.Text
-            Case "全位置", "四码定位", "定位胆", "后四码定位", "五星组合", "前后定位", "奖号"
+            Case "中大底"
             Case Else : ComboBox75.Enabled = True : Exit Sub
         End Select
         ' For these whole-number types the interval choice does not apply.

@@ -26,7 +26,7 @@ Partial Public Class Form1
         Me.Label542.Name = ChrW(76) & ChrW(97) & ChrW(98) & ChrW(101) & ChrW(108) & ChrW(53) & ChrW(52) & ChrW(50)
         Me.Label542.Size = New System.Drawing.Size(53, 12)
         Me.Label542.TabIndex = 8
-        Me.Label542.Text = ChrW(29366) & ChrW(24577)
+        Me.Label542.Text = "中码范围"
         '
         'RadioButton146
         '
@@ -35,7 +35,7 @@ Partial Public Class Form1
         Me.RadioButton146.Name = ChrW(82) & ChrW(97) & ChrW(100) & ChrW(105) & ChrW(111) & ChrW(66) & ChrW(117) & ChrW(116) & ChrW(116) & ChrW(111) & ChrW(110) & ChrW(49) & ChrW(52) & ChrW(54)
         Me.RadioButton146.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton146.TabIndex = 6
-        Me.RadioButton146.Text = ChrW(65)
+        Me.RadioButton146.Text = "全错"
         Me.RadioButton146.UseVisualStyleBackColor = True
         '
         'RadioButton145
@@ -47,7 +47,7 @@ Partial Public Class Form1
         Me.RadioButton145.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton145.TabIndex = 4
         Me.RadioButton145.TabStop = True
-        Me.RadioButton145.Text = ChrW(68)
+        Me.RadioButton145.Text = "全对"
         Me.RadioButton145.UseVisualStyleBackColor = True
         '
         'NumericUpDown301
@@ -65,12 +65,13 @@ Partial Public Class Form1
         Me.Label541.Name = ChrW(76) & ChrW(97) & ChrW(98) & ChrW(101) & ChrW(108) & ChrW(53) & ChrW(52) & ChrW(49)
         Me.Label541.Size = New System.Drawing.Size(17, 12)
         Me.Label541.TabIndex = 2
-        Me.Label541.Text = ChrW(22825)
+        Me.Label541.Text = "期"
         '
         'ComboBox74
         '
         Me.ComboBox74.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox74.FormattingEnabled = True
+        Me.ComboBox74.Items.AddRange(New Object() {"直选复式", "两码合", "两码差", "两码积", "中大底"})
         Me.ComboBox74.Location = New System.Drawing.Point(59, 24)
         Me.ComboBox74.Name = ChrW(67) & ChrW(111) & ChrW(109) & ChrW(98) & ChrW(111) & ChrW(66) & ChrW(111) & ChrW(120) & ChrW(55) & ChrW(52)
         Me.ComboBox74.Size = New System.Drawing.Size(124, 20)
@@ -83,7 +84,7 @@ Partial Public Class Form1
         Me.Label540.Name = ChrW(76) & ChrW(97) & ChrW(98) & ChrW(101) & ChrW(108) & ChrW(53) & ChrW(52) & ChrW(48)
         Me.Label540.Size = New System.Drawing.Size(53, 12)
         Me.Label540.TabIndex = 0
-        Me.Label540.Text = ChrW(25311) & ChrW(21046)
+        Me.Label540.Text = "条件类型"
         '
         'TabPage34
         '

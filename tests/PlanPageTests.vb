@@ -53,4 +53,26 @@ Public Class PlanPageTests
             Assert.Contains("002    124     挂" & vbCrLf, f.TextBox141.Text)
         End Using
     End Sub
+
+    <Theory>
+    <InlineData(True, "1 15")>
+    <InlineData(False, "0")>
+    Public Sub The_condition_check_keeps_the_conditions_that_pass_or_fail_on_every_draw(全对 As Boolean, 留下 As String)
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage33
+            填奖号(f, "123", "145", "167")
+            For Each c In {"1", "2", "0", "15"}
+                f.dgv条件提取.Rows.Add(f.dgv条件提取.RowCount + 1, c)
+            Next
+            f.ComboBox74.Text = "直选复式"
+            f.ComboBox75.Text = "123"                      ' at least one digit of the condition in the draw
+            f.NumericUpDown301.Value = 3
+            f.NumericUpDown302.Value = 3
+            f.RadioButton146.Checked = Not 全对
+            f.Button446.PerformClick()                     ' 条件检测
+            Dim kept = From r As DataGridViewRow In f.dgv提取结果.Rows Select CStr(r.Cells(1).Value)
+            Assert.Equal(留下, Join(kept.ToArray, " "))
+        End Using
+    End Sub
 End Class
