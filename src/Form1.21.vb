@@ -326,4 +326,47 @@ Partial Public Class Form1
         sSD.AppendLine("杀" & dgv奖号.Item(0, dgv奖号.RowCount - 1).Value.ToString & "期" & dgv奖号.Item(1, dgv奖号.RowCount - 1).Value.ToString & "(上期:两码胆一码组)")
         My.Computer.Clipboard.SetText(sSD.ToString)
     End Sub
+
+    Private Sub Button444_Click(sender As Object, e As EventArgs) Handles Button444.Click
+        SaveFileDialog2.Tag = TextBox141
+        SaveFileDialog2.ShowDialog()
+    End Sub
+
+    Private Sub Button445_Click(sender As Object, e As EventArgs) Handles Button445.Click
+        Try
+            My.Computer.Clipboard.SetText(TextBox141.Text)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub QQ_Button1_Click(sender As Object, e As EventArgs) Handles QQ_Button1.Click
+        If TextBox146.Text = "" Then Exit Sub
+        QQ_dgv1.Rows.Add(False, TextBox146.Text)
+    End Sub
+
+    Private Sub QQ_Button2_Click(sender As Object, e As EventArgs) Handles QQ_Button2.Click
+        For Each r As DataGridViewRow In QQ_dgv1.SelectedRows
+            QQ_dgv1.Rows.Remove(r)
+        Next
+    End Sub
+
+    Private Sub QQ_Button3_Click(sender As Object, e As EventArgs) Handles QQ_Button3.Click
+        For Each r As DataGridViewRow In QQ_dgv1.Rows
+            r.Cells(0).Value = True
+        Next
+    End Sub
+
+    Private Sub QQ_Button4_Click(sender As Object, e As EventArgs) Handles QQ_Button4.Click
+        Dim lst As New List(Of String)
+        With QQ_dgv1
+            .EndEdit()
+            For i = 0 To .RowCount - 1
+                If CBool(.Item(0, i).Value) Then lst.Add(.Item(1, i).Value.ToString)
+            Next
+        End With
+        If lst.Count = 0 Then Exit Sub
+        ' Several ticked rows are taken together, each number once.
+        TextBox146.Text = Join(返回数字数组(True, Join(lst.ToArray, " "), " "), " ")
+        GroupBox136.Text = "当前号码[" & 返回数字数组(False, TextBox146.Text, " ").Length & "]个："
+    End Sub
 End Class

@@ -75,4 +75,20 @@ Public Class PlanPageTests
             Assert.Equal(留下, Join(kept.ToArray, " "))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Stored_numbers_come_back_into_the_plan_when_ticked()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage32
+            f.TextBox146.Text = "456 123"
+            f.QQ_Button1.PerformClick()                    ' 存入备选
+            f.TextBox146.Text = "789"
+            f.QQ_Button1.PerformClick()
+            f.QQ_dgv1.Item(0, 0).Value = True
+            f.QQ_Button4.PerformClick()                    ' 取回计划
+            Assert.Equal("123 456", f.TextBox146.Text)
+            Assert.Equal("当前号码[2]个：", f.GroupBox136.Text)
+        End Using
+    End Sub
 End Class
