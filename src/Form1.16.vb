@@ -205,7 +205,7 @@ Partial Public Class Form1
                 If n < 号码组.Count Then 奖号 = 号码组(n)
 
                 位置 = 产生随机大底(首次产生排序组(0))
-                str3 = Join(位置, ",")
+                str3 = Join(位置, " ")
 
                 If n < 号码组.Count AndAlso 位置.Contains(奖号) Then has += 1
 

@@ -57,17 +57,17 @@ Partial Public Class Form1
             ls_所有原码列表结果.Clear()
             ' This loop runs exactly once, so each row is converted on its own.
             For j = i To i
-                r1112 = dgv1("未识别列", j).Value.ToString
+                r1112 = dgv1("前3后4", j).Value.ToString
                 ls_所有原码列表结果.Add(r1112)
             Next
 
-            ' The method name is the type text with "定位" and "两码差" removed and "不含" put in front.
+            ' The method name is the type text with "定位" and "两码差" removed and "返回" put in front.
             ' It is looked up for every row, even when the branch below does not use it. A name
             ' with no public method on 条件计算 leaves rl as Nothing, and the Invoke calls then throw.
-            rl = GetType(条件计算).GetMethod("不含" & Replace(Replace(leixing, "定位", ""), "两码差", ""))
+            rl = GetType(条件计算).GetMethod("返回" & Replace(Replace(leixing, "定位", ""), "两码差", ""))
 
             Select Case leixing
-                Case "不含和值", "不含两码差", "不含乘积"
+                Case "两码合", "两码积"
                     '----------------
                     ls_所有结果.Clear()
                     For k As Integer = 0 To ls_所有原码列表结果.Count - 1
@@ -83,7 +83,7 @@ Partial Public Class Form1
                     Next
                     ls_所有原码列表结果 = New List(Of String)(ls_所有结果)
 
-                Case "定位不含和值"
+                Case "两码差"
                     ls_所有结果.Clear()
                     For k As Integer = 0 To ls_所有原码列表结果.Count - 1
                         z1112 = (ls_所有原码列表结果.Item(k)).Split(" "c)
@@ -97,7 +97,7 @@ Partial Public Class Form1
                     Next
                     ls_所有原码列表结果 = New List(Of String)(ls_所有结果)
 
-                Case "定位不含乘积"
+                Case "两码差0"
                     ls_所有结果.Clear()
                     For k As Integer = 0 To ls_所有原码列表结果.Count - 1
                         z1112 = (ls_所有原码列表结果.Item(k)).Split(" "c)
@@ -122,7 +122,7 @@ Partial Public Class Form1
                     ls_所有原码列表结果 = New List(Of String)(ls_所有结果)
             End Select
             '----------------
-            If leixing = "定位含和值" OrElse leixing = "定位含乘积" OrElse leixing = "定位含两码差" OrElse leixing = "未识别类型2" Then
+            If leixing = "定位含和值" OrElse leixing = "定位含乘积" OrElse leixing = "定位含两码差" OrElse leixing = "定位012路" Then
                 r1112 = 排序定位单码(ls_所有原码列表结果.ToArray, jishu2)
                 z1112 = r1112.Split("-"c)
                 ls_结果.Clear()
@@ -144,17 +144,17 @@ Partial Public Class Form1
 
                 ' Results are written back into the first tab's own rows, and later tabs are built
                 ' from these values.
-                dgv1("玩法", i).Value = r1112
-                dgv1("定位杀", i).Value = r1
-                dgv1("位置杀", i).Value = r2
+                dgv1("直选", i).Value = r1112
+                dgv1("前3", i).Value = r1
+                dgv1("后3", i).Value = r2
             Else
                 r1112 = 排序单码(ls_所有原码列表结果.ToArray, jishu2)
                 r1 = r1112.Substring(kq1 - 1, kq2 - kq1 + 1)
                 r2 = r1112.Substring(qishu - 1, qishu2 - qishu + 1)
 
-                dgv1("玩法", i).Value = r1112
-                dgv1("定位杀", i).Value = r1
-                dgv1("位置杀", i).Value = r2
+                dgv1("直选", i).Value = r1112
+                dgv1("前3", i).Value = r1
+                dgv1("后3", i).Value = r2
             End If
 
             '----------------
@@ -173,11 +173,11 @@ Partial Public Class Form1
             For i As Integer = 0 To dgv1.RowCount - 1 Step zuhe
                 ls_所有原码列表结果.Clear()
                 For j2 As Integer = i To i + zuhe - 1
-                    r1112 = dgv1("定位杀", j2).Value.ToString
+                    r1112 = dgv1("前3", j2).Value.ToString
                     ls_所有原码列表结果.Add(r1112)
                 Next
 
-                If leixing = "定位含和值" OrElse leixing = "定位含乘积" OrElse leixing = "定位含两码差" OrElse leixing = "未识别类型2" Then
+                If leixing = "定位含和值" OrElse leixing = "定位含乘积" OrElse leixing = "定位含两码差" OrElse leixing = "定位012路" Then
                     r1112 = 排序定位单码(ls_所有原码列表结果.ToArray, jishu2)
                     z1112 = r1112.Split("-"c)
                     ls_结果.Clear()
@@ -234,7 +234,7 @@ Partial Public Class Form1
 
             ls_所有原码列表结果.Clear()
             For i = 0 To dgv1.RowCount - 1
-                st1 = dgv1("未识别列", i).Value.ToString
+                st1 = dgv1("前3后4", i).Value.ToString
                 ls_所有原码列表结果.Add(st1)
             Next
 
@@ -274,7 +274,7 @@ Partial Public Class Form1
 
     Private Sub ComboBox53_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox53.SelectedIndexChanged
         Select Case ComboBox53.Text
-            Case "不含和值", "定位不含和值", "定位不含乘积", "不含两码差", "未识别类型1", "不含乘积"
+            Case "两码合", "两码积", "两码差", "两码差0"
                 ' The checkbox is enabled only for the types listed here.
                 CheckBox114.Enabled = True
             Case Else

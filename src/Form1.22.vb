@@ -18,7 +18,7 @@ Partial Public Class Form1
                 For i As Integer = 0 To dgv.Rows.Count - 1
                     ' Column 0 is the tick column. An empty cell counts as unticked.
                     If dgv.Item(0, i).Value Then
-                        选择.Add(dgv.Item("号码", i).Value.ToString)
+                        选择.Add(dgv.Item("前3后4", i).Value.ToString)
                     End If
                 Next
                 Dim 大底号 As String = TabControl1.SelectedTab.Text
@@ -109,7 +109,7 @@ Partial Public Class Form1
                 dgv = .SelectedTab.Controls(0)
                 For i As Integer = 0 To dgv.Rows.Count - 1
                     If dgv.Item(0, i).Value Then
-                        选择.Add(dgv.Item("号码", i).Value.ToString)
+                        选择.Add(dgv.Item("前3后4", i).Value.ToString)
                     End If
                 Next
                 Dim fbd As New FolderBrowserDialog
@@ -119,9 +119,8 @@ Partial Public Class Form1
                     For i As Integer = 0 To 选择.Count - 1
                         Dim 号码 As String = 选择(i)
                         Dim a() As String = 返回数字数组(True, 号码)
-                        ' The file name is read from grid row i, while the content comes from the
-                        ' i-th ticked entry in 选择.
-                        My.Computer.FileSystem.WriteAllText(fbd.SelectedPath & "\期号" & dgv("号码", i).Value.ToString & ".txt", Join(a), False, Encoding.Default)
+                        ' One file per ticked entry, named by the page and the entry's place in 选择.
+                        My.Computer.FileSystem.WriteAllText(fbd.SelectedPath & "\" & 大底号 & (i + 1) & ".txt", Join(a), False, Encoding.Default)
                     Next
                 End If
             Catch

@@ -72,7 +72,7 @@ Partial Class Form1
         '
         Me.ComboBox102.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox102.FormattingEnabled = True
-        Me.ComboBox102.Items.AddRange(New Object() {"相同", "相似", "不同"})
+        Me.ComboBox102.Items.AddRange(New Object() {"粘贴到大底过滤", "粘贴到历史过滤", "粘贴到大底走势"})
         Me.ComboBox102.Location = New System.Drawing.Point(237, 440)
         Me.ComboBox102.Name = "cmb相同似不同"
         Me.ComboBox102.Size = New System.Drawing.Size(78, 20)
@@ -85,7 +85,7 @@ Partial Class Form1
         Me.CheckBox224.Name = "chk相似未出现号码等于特征"
         Me.CheckBox224.Size = New System.Drawing.Size(84, 16)
         Me.CheckBox224.TabIndex = 81
-        Me.CheckBox224.Text = "未出现号码"
+        Me.CheckBox224.Text = "先清空"
         Me.CheckBox224.UseVisualStyleBackColor = True
         '
         'Button460
@@ -94,7 +94,7 @@ Partial Class Form1
         Me.Button460.Name = "btn更新间格分析"
         Me.Button460.Size = New System.Drawing.Size(75, 23)
         Me.Button460.TabIndex = 71
-        Me.Button460.Text = "更新间隔分析"
+        Me.Button460.Text = "导出选中"
         Me.Button460.UseVisualStyleBackColor = True
         '
         'Button459
@@ -103,7 +103,7 @@ Partial Class Form1
         Me.Button459.Name = "btn刷新页面"
         Me.Button459.Size = New System.Drawing.Size(54, 23)
         Me.Button459.TabIndex = 70
-        Me.Button459.Text = "刷新页面"
+        Me.Button459.Text = "发送选中"
         Me.Button459.UseVisualStyleBackColor = True
         '
         'Button267
@@ -567,7 +567,7 @@ Partial Class Form1
         '
         Me.ComboBox53.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox53.FormattingEnabled = True
-        Me.ComboBox53.Items.AddRange(New Object() {"yc", "hm", "dxds", "zhihe", "zhihewnb", "kdanChuanFS", "tzhm", "sumSum", "kdTail", "leftcode", "zhihe手出现", "zhihe_weizhi", "zhihe_daxiao", "zhihe_dansuang", "zhihe_shangxiasan", "zhihe_derange"})
+        Me.ComboBox53.Items.AddRange(New Object() {"两码合", "两码积", "两码差", "两码差0", "两码合不去重", "两码积不去重", "两码合差进位", "进位合差", "合差积", "012路", "定位012路"})
         Me.ComboBox53.Location = New System.Drawing.Point(38, 25)
         Me.ComboBox53.Name = "cmb相同相似不同"
         Me.ComboBox53.Size = New System.Drawing.Size(107, 20)

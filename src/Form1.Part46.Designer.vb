@@ -42,7 +42,7 @@ Partial Class Form1
         Me.CheckBox130.Name = "CheckBox130"
         Me.CheckBox130.Size = New System.Drawing.Size(72, 16)
         Me.CheckBox130.TabIndex = 21
-        Me.CheckBox130.Text = "同次倒序"
+        Me.CheckBox130.Text = "小数在前"
         Me.CheckBox130.UseVisualStyleBackColor = True
         '
         'Label457

@@ -4,7 +4,6 @@ Partial Class Form1
     Private Sub InitializeComponentPart47()
         Dim DataGridViewCellStyle150 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle151 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.TabControl1.Controls.Add(Me.TabPage27)
         '
         'TabPage27
         '
