@@ -48,7 +48,7 @@ Partial Public Class Form1
                 ' With an empty grid this is -1 and throws, and the Catch then skips the count
                 ' label below.
                 .FirstDisplayedScrollingRowIndex = .RowCount - 1
-                GroupBox138.Text = "条-选(" & .RowCount
+                GroupBox138.Text = "条-选(" & .RowCount & ")"
             End With
         Catch ex As Exception
 
@@ -142,7 +142,7 @@ Partial Public Class Form1
                     dgv提取结果.Rows.Add(dgv提取结果.RowCount + 1, mystr)
                 End If
             Next
-            GroupBox139.Text = "结果(" & dgv提取结果.RowCount
+            GroupBox139.Text = "结果(" & dgv提取结果.RowCount & ")"
             Try
                 dgv提取结果.FirstDisplayedScrollingRowIndex = dgv提取结果.RowCount - 1
             Catch ex As Exception

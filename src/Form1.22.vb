@@ -245,7 +245,7 @@ Partial Public Class Form1
             Next
         End With
         ' Clipboard.SetText rejects an empty string, so at least one new number is needed here.
-        My.Computer.Clipboard.SetText(Join(ls待复制.ToArray, "末位"))
+        My.Computer.Clipboard.SetText(Join(ls待复制.ToArray, vbCrLf))
     End Sub
 
     '分组========================================================

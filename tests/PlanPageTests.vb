@@ -73,6 +73,13 @@ Public Class PlanPageTests
             f.Button446.PerformClick()                     ' 条件检测
             Dim kept = From r As DataGridViewRow In f.dgv提取结果.Rows Select CStr(r.Cells(1).Value)
             Assert.Equal(留下, Join(kept.ToArray, " "))
+            Assert.Equal("结果(" & kept.Count & ")", f.GroupBox139.Text)
+            f.Button464.PerformClick()                     ' copies the conditions not kept, one a line
+            Assert.Equal(Join({"1", "2", "0", "15"}.Except(kept).ToArray, vbCrLf), My.Computer.Clipboard.GetText)
+            f.CheckBox151.Checked = True
+            f.Button42.PerformClick()                      ' pastes them as the new conditions
+            Assert.Equal(4 - kept.Count, f.dgv条件提取.RowCount)
+            Assert.Equal("条-选(" & (4 - kept.Count) & ")", f.GroupBox138.Text)
         End Using
     End Sub
 
