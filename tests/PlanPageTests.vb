@@ -98,4 +98,31 @@ Public Class PlanPageTests
             Assert.Equal("当前号码[2]个：", f.GroupBox136.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Numbers_sent_from_the_intersection_tool_become_this_periods_plan()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage3
+            填奖号(f, "456")
+            f.TextBox29.Text = "123 456"
+            f.Button457.PerformClick()
+            Assert.Same(f.TabPage32, f.TabControl2.SelectedTab)
+            Assert.Contains("计划前三码2    1期", f.TextBox141.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Extracted_conditions_go_on_to_the_intersection_tool_and_the_history_filter()
+        Using f As New Form1
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage33
+            f.dgv提取结果.Rows.Add(1, "123 456")
+            f.Button455.PerformClick()
+            Assert.Equal("123 456", f.dgv交集工具.Item(4, f.dgv交集工具.RowCount - 1).Value)
+            f.TabControl2.SelectedTab = f.TabPage33
+            f.Button567.PerformClick()
+            Assert.Equal("123 456", f.dgv历史过滤.Item(1, f.dgv历史过滤.RowCount - 1).Value)
+        End Using
+    End Sub
 End Class
