@@ -139,7 +139,7 @@ Partial Public Class Form1
 
                 If CheckBox236.Checked Then
                     Call 冷热排序()
-                    Call 查看冷热详情(dgv冷热排序.CurrentRow.Cells("号码").Value.ToString)
+                    Call 查看冷热详情(dgv冷热排序.CurrentRow.Cells("方案").Value.ToString)
                 End If
                 Call 统计大底走势()
                 Call 显示大底走势历史详情()

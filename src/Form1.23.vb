@@ -52,9 +52,9 @@ Partial Public Class Form1
 
             If CheckBox226.Checked Then
                 Dim a统计() As Integer = 统计0123D(a号码, TextBox41.Text)
-                .Rows.Add("", "", .RowCount + 1, "数据" & 粘贴大底数, Join(a号码, ","), a号码.Length, a统计(0), a统计(1), a统计(2), a统计(3), 大底单码排序(a号码))
+                .Rows.Add("", "", .RowCount + 1, "数据" & 粘贴大底数, Join(a号码, " "), a号码.Length, a统计(0), a统计(1), a统计(2), a统计(3), 大底单码排序(a号码))
             Else
-                .Rows.Add("", "", .RowCount + 1, "数据" & 粘贴大底数, Join(a号码, ","), a号码.Length)
+                .Rows.Add("", "", .RowCount + 1, "数据" & 粘贴大底数, Join(a号码, " "), a号码.Length)
             End If
 
             TabControl2.SelectedTab = TabPage3
@@ -211,9 +211,9 @@ Partial Public Class Form1
                 粘贴大底数 += 1
                 If CheckBox226.Checked Then
                     a统计 = 统计0123D(s, TextBox41.Text)
-                    .Rows.Add("", "", .RowCount + 1, "数据" & 粘贴大底数, Join(s, ","), s.Length, a统计(0), a统计(1), a统计(2), a统计(3), 大底单码排序(s))
+                    .Rows.Add("", "", .RowCount + 1, "数据" & 粘贴大底数, Join(s, " "), s.Length, a统计(0), a统计(1), a统计(2), a统计(3), 大底单码排序(s))
                 Else
-                    .Rows.Add("", "", .RowCount + 1, "数据" & 粘贴大底数, Join(s, ","), s.Length)
+                    .Rows.Add("", "", .RowCount + 1, "数据" & 粘贴大底数, Join(s, " "), s.Length)
                 End If
 
             Next

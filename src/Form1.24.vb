@@ -1,4 +1,4 @@
-Imports M = System.Math
+﻿Imports M = System.Math
 
 Partial Public Class Form1
     Inherits Form
@@ -156,11 +156,12 @@ Partial Public Class Form1
             判断表达 = "NNNNNNNNNNNNNNNNNNNN" : 判断条件 = ""
         End If
 
-        间隔符 = 混淆("", 3)
+        间隔符 = 混淆("0123456789", 3)
         ' Builds one array per filter row, in grid order, with the 间隔符 entries that pass 公式检验 for
         ' that row.
         For B As Integer = 0 To dgv历史过滤.RowCount - 1
             Shai大底第几期符合.Clear()
+            If 判断表达 = "NNNNNNNNNNNNNNNNNNNN" Then Shai大底62期.Add(返回数字数组(True, dgv历史过滤.Item(1, B).Value.ToString, "-")) : Continue For
             For C As Integer = 0 To 间隔符.Length - 1
                 OKNG = 间隔符(C)
                 If 公式检验(判断表达, OKNG, dgv历史过滤.Item(1, B).Value.ToString, 判断条件, 检验标志, 是否包含相同的数) Then Shai大底第几期符合.Add(OKNG)
@@ -263,7 +264,7 @@ Partial Public Class Form1
                     End If
 
                     ReDim Preserve 统计值(3)
-                    统计值(3) = ",NNNNNNNNNN"
+                    统计值(3) = "0-0"
                     str1 = 大底0123D范围过滤(Shai大底62期(i), 统计值, New Boolean() {CheckBox230.Checked, CheckBox231.Checked, CheckBox232.Checked, False})
                     ' Stores a copy because str1 is reassigned on every pass.
                     Shai大底.Add(CType(str1.Clone, String()))

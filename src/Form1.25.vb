@@ -173,6 +173,6 @@ Partial Public Class Form1
         Call 冷热排序()
         ' Ranking runs first so the details reflect the fresh order for the scheme in the current
         ' row.
-        Call 查看冷热详情(dgv冷热排序.CurrentRow.Cells("方案").Value.ToString)
+        Call 查看冷热详情(CStr(dgv冷热排序.CurrentRow.Cells("方案").Value))
     End Sub
 End Class

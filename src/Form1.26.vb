@@ -40,6 +40,7 @@ Partial Public Class Form1
             End If
 
             For hh = 0 To ww.RowCount - 1
+                If ww.Rows(hh).IsNewRow Then Exit For
                 lx = ww.Rows(hh).Cells("冷热参数").Value.ToString
                 ji = ww.Rows(hh).Cells("期数").Value
                 ' The test span is both spinner values added, capped so the ji draws before it
@@ -73,9 +74,8 @@ Partial Public Class Form1
                 list_line.Clear()
 
                 If lx.Contains("|有坐标") Then
-                    ' The condition method is looked up by name on 条件计算. The unit suffix applies
-                    ' only to this branch.
-                    rl = GetType(条件计算).GetMethod("条件" & Replace(lx, "|有坐标", "") & sxx)
+                    ' The condition method is looked up by name on 条件计算: 返回 plus the condition.
+                    rl = GetType(条件计算).GetMethod("返回" & Replace(lx, "|有坐标", ""))
 
                     For k = dgv奖号.RowCount - skjgc - ji To dgv奖号.RowCount - skjgc - 1
                         str_ = dgv奖号.Rows(k).Cells(1).Value.ToString
@@ -215,11 +215,11 @@ Partial Public Class Form1
                             If 中胆(str_a, str_b, sx) Then
                                 count_ = 0 : count += 1 : t += 1
                                 If cr < count Then cr = count
-                                list_one.Add("?")
+                                list_one.Add("√")
                             Else
                                 count_ += 1 : count = 0
                                 If md < count_ Then md = count_
-                                list_one.Add("̣")
+                                list_one.Add("X")
                             End If
 
                             str_ = dgv奖号.Rows(q - ji).Cells(1).Value.ToString
@@ -244,7 +244,7 @@ Partial Public Class Form1
 
                 Else
                     '[ 没有坐标的冷热
-                    rl = GetType(条件计算).GetMethod("条件" & Replace(lx, "|没有坐标", ""))
+                    rl = GetType(条件计算).GetMethod("返回" & Replace(lx, "|没有坐标", ""))
 
                     For z = 0 To 2
                         listcr(z) = New Integer(9) {}
@@ -510,11 +510,11 @@ Partial Public Class Form1
                                 If sx.Contains(xx2.ToString) Then
                                     count_ = 0 : count += 1 : t += 1
                                     If cr < count Then cr = count
-                                    list_one.Add("?")
+                                    list_one.Add("√")
                                 Else
                                     count_ += 1 : count = 0
                                     If md < count_ Then md = count_
-                                    list_one.Add("̣")
+                                    list_one.Add("X")
                                 End If
 
                             End If

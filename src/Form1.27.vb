@@ -15,7 +15,7 @@ Partial Public Class Form1
         newColumn.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         newColumn2.SortMode = DataGridViewColumnSortMode.NotSortable
         newColumn2.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
-        newColumn2.Width = 1
+        newColumn2.Width = 5
         newColumn2.DefaultCellStyle.BackColor = Color.Gray
         newColumn2.HeaderText = "-"
         GroupBox162.Text = s & "冷热分布详情"
@@ -54,8 +54,8 @@ Partial Public Class Form1
                     End If
                     dgv冷热历史.Columns.Add(newColumn.Clone)
                 Next
-                dgv冷热历史.Columns.Insert(dgv冷热历史.Columns("id").Index, newColumn2.Clone)
-                dgv冷热历史.Columns.Insert(dgv冷热历史.Columns("冷热属性").Index, newColumn2.Clone)
+                dgv冷热历史.Columns.Insert(dgv冷热历史.Columns("位20").Index, newColumn2.Clone)
+                dgv冷热历史.Columns.Insert(dgv冷热历史.Columns("位30").Index, newColumn2.Clone)
             End If
             With dgv冷热历史
                 For i As Integer = 0 To .ColumnCount - 1
@@ -71,7 +71,7 @@ Partial Public Class Form1
                         Case "X"
                             .Columns(i).Width = 21
                         Case "-"
-                            .Columns(i).Width = 1
+                            .Columns(i).Width = 5
                         Case Else
                             .Columns(i).Width = 18
                     End Select
@@ -109,15 +109,15 @@ Partial Public Class Form1
                 Next
             Else
                 For i As Integer = 0 To oldList.Count - 1
-                    ' In position mode the strings hold three groups separated by "*", one per
+                    ' In position mode the strings hold three groups separated by "|", one per
                     ' position. bw0(j) is compared with position j+1.
-                    If i < oldList.Count - 1 Then pre = oldList(i).Item(1) : baseCenter = oldList(i).Item(4) : bw0 = baseCenter.Split("*")
+                    If i < oldList.Count - 1 Then pre = oldList(i).Item(1) : baseCenter = oldList(i).Item(4) : bw0 = baseCenter.Split("|")
                     del = oldList(i).Item(5)
                     lqy = oldList(i).Item(2)
                     base = oldList(i).Item(3)
                     With dgv冷热历史
                         .Rows.Add(oldList(i).Item(0), oldList(i).Item(1))
-                        ad = lqy.Split("*")
+                        ad = lqy.Split("|")
                         For j As Integer = 0 To ad.Length - 1
                             For k As Integer = 0 To ad(j).Length - 1
                                 .Rows(.RowCount - 1).Cells("位" & (j + 1) & k.ToString).Value = ad(j)(k)
@@ -148,7 +148,7 @@ Partial Public Class Form1
         If dgv冷热排序.CurrentRow.Index = -1 Then
             Exit Sub
         End If
-        查看冷热详情(dgv冷热排序.CurrentRow.Cells("排序名称").Value.ToString)
+        查看冷热详情(CStr(dgv冷热排序.CurrentRow.Cells("方案").Value))
     End Sub
     Private Sub dgv冷热历史_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs) Handles dgv冷热历史.CellPainting
         Dim lst As New List(Of String)

@@ -26,7 +26,7 @@ Partial Public Class Form1
                 col.HeaderText = dgv大底走势导入.Rows(i).Cells("大底").Value.ToString
                 col.Name = col.HeaderText
                 .Columns.Add(col.Clone)
-                .Columns(i + 1).Tag = dgv大底走势导入.Rows(i).Cells("大底01").Value.ToString
+                .Columns(i + 1).Tag = dgv大底走势导入.Rows(i).Cells("data").Value.ToString
             Next
             Try
                 ' With no imported rows, Rows(0) throws, and the grid is left with only its
@@ -68,11 +68,10 @@ Partial Public Class Form1
             For i = 0 To dgv大底走势导入.RowCount - 1
                 lst = CType(dgv大底走势导入.Rows(i).Tag, List(Of String))
                 行数 = 0
-                ' An empty entry resets the count. A non-empty entry shows the length of the
-                ' current run and is painted red. For example, "", x, x, "", x shows "", 1, 2, "",
-                ' 1.
+                ' A miss ("X") resets the count. A hit shows the length of the current run and is
+                ' painted red. For example, X, √, √, X, √ shows X, 1, 2, X, 1.
                 For rowin = 0 To lst.Count - 1
-                    If lst(rowin) = "" Then
+                    If lst(rowin) = "X" Then
                         行数 = 0
                         .Rows(rowin).Cells(i + 1).Value = lst(rowin)
                     Else
@@ -125,7 +124,7 @@ Partial Public Class Form1
                 End If
                 ' The columns are serial number, file name, the joined numbers and the count of
                 ' numbers.
-                .Rows.Add(.RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog4.FileNames(i)), Join(lst, "#20#"), lst.Length)
+                .Rows.Add(.RowCount + 1, My.Computer.FileSystem.GetName(OpenFileDialog4.FileNames(i)), Join(lst, " "), lst.Length)
             Next
         End With
     End Sub
@@ -232,9 +231,9 @@ Partial Public Class Form1
                     ' must return at least four values.
                     If CheckBox226.Checked Then
                         Dim 赔率() As Integer = 统计0123D(lst, TextBox41.Text)
-                        .Rows.Add("=", "=", .RowCount + 1, "粘贴" & 粘贴大底数, Join(lst, "#20#"), lst.Length, 赔率(0), 赔率(1), 赔率(2), 赔率(3), 大底单码排序(lst))
+                        .Rows.Add("=", "=", .RowCount + 1, "粘贴" & 粘贴大底数, Join(lst, " "), lst.Length, 赔率(0), 赔率(1), 赔率(2), 赔率(3), 大底单码排序(lst))
                     Else
-                        .Rows.Add("=", "=", .RowCount + 1, "粘贴" & 粘贴大底数, Join(lst, "#20#"), lst.Length)
+                        .Rows.Add("=", "=", .RowCount + 1, "粘贴" & 粘贴大底数, Join(lst, " "), lst.Length)
                     End If
                 End If
             Next
@@ -304,7 +303,7 @@ Partial Public Class Form1
                         MsgBox("免费版只能导入5个以内的文件。", , )
                         Exit Sub
                     End If
-                    .Rows.Add(.RowCount + 1, My.Computer.FileSystem.GetName(s(i)), Join(lst, "#20#"), lst.Length)
+                    .Rows.Add(.RowCount + 1, My.Computer.FileSystem.GetName(s(i)), Join(lst, " "), lst.Length)
                 Next
             End With
         End If

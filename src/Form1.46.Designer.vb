@@ -161,36 +161,42 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn126.Width = 35
         Me.DataGridViewTextBoxColumn127.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.DataGridViewTextBoxColumn127.FillWeight = 76.36552!
-        Me.DataGridViewTextBoxColumn127.HeaderText = "开奖号"
-        Me.DataGridViewTextBoxColumn127.Name = "DataGridViewTextBoxColumn127"
+        Me.DataGridViewTextBoxColumn127.HeaderText = "名称"
+        Me.DataGridViewTextBoxColumn127.Name = "大底"
         Me.DataGridViewTextBoxColumn127.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.DataGridViewTextBoxColumn128.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.DataGridViewTextBoxColumn128.FillWeight = 76.36552!
-        Me.DataGridViewTextBoxColumn128.HeaderText = "之前开奖号"
-        Me.DataGridViewTextBoxColumn128.Name = "DataGridViewTextBoxColumn128"
+        Me.DataGridViewTextBoxColumn128.HeaderText = "大底"
+        Me.DataGridViewTextBoxColumn128.Name = "data"
         Me.DataGridViewTextBoxColumn129.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         Me.DataGridViewTextBoxColumn129.FillWeight = 76.36552!
-        Me.DataGridViewTextBoxColumn129.HeaderText = "走势"
-        Me.DataGridViewTextBoxColumn129.Name = "DataGridViewTextBoxColumn129"
+        Me.DataGridViewTextBoxColumn129.HeaderText = "注数"
+        Me.DataGridViewTextBoxColumn129.Name = "注数"
         Me.DataGridViewTextBoxColumn129.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.DataGridViewTextBoxColumn129.Width = 40
-        Me.Column34.HeaderText = "XY"
-        Me.Column34.Name = "Column34"
+        Me.Column34.HeaderText = "连不中"
+        Me.Column34.Name = "连不中"
         Me.Column34.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.Column36.HeaderText = "间距"
-        Me.Column36.Name = "Column36"
+        Me.Column36.HeaderText = "最长连不中"
+        Me.Column36.Name = "最长连不中"
         Me.Column36.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.Column37.HeaderText = "数字"
-        Me.Column37.Name = "Column37"
+        Me.Column37.HeaderText = "连中"
+        Me.Column37.Name = "连中"
         Me.Column37.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.Column38.HeaderText = "类型"
-        Me.Column38.Name = "Column38"
+        Me.Column38.HeaderText = "最长连中"
+        Me.Column38.Name = "最长连中"
         Me.Column38.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.Column40.HeaderText = "大底"
-        Me.Column40.Name = "Column40"
-        Me.Column39.HeaderText = "趋势"
-        Me.Column39.Name = "Column39"
+        Me.Column40.HeaderText = "已中%"
+        Me.Column40.Name = "已中次数"
+        Me.Column39.HeaderText = "近5次中率"
+        Me.Column39.Name = "近5次中率"
         Me.Column39.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.dgv大底走势导入.Columns.Add("=直选", "=直选")
+        Me.dgv大底走势导入.Columns.Add("=组选", "=组选")
+        Me.dgv大底走势导入.Columns.Add("=胆拖", "=胆拖")
+        Me.dgv大底走势导入.Columns.Add("赔率", "赔率")
+        Me.ComboBox103.Items.AddRange(New Object() {"连不中", "最长连不中", "连中", "最长连中", "已中次数", "近5次中率"})
+        Me.ComboBox103.SelectedIndex = 0
         Me.CheckBox237.AutoSize = True
         Me.CheckBox237.Location = New System.Drawing.Point(726, 247)
         Me.CheckBox237.Name = "CheckBox237"

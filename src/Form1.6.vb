@@ -55,6 +55,7 @@ Partial Public Class Form1
         '
         Me.ComboBox99.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox99.FormattingEnabled = True
+        Me.ComboBox99.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
         Me.ComboBox99.Location = New System.Drawing.Point(157, 32)
         Me.ComboBox99.Name = "ComboBox99"
         Me.ComboBox99.Size = New System.Drawing.Size(124, 20)
@@ -199,6 +200,7 @@ Partial Public Class Form1
         '
         Me.ComboBox101.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox101.FormattingEnabled = True
+        Me.ComboBox101.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
         Me.ComboBox101.Location = New System.Drawing.Point(157, 8)
         Me.ComboBox101.Name = "ComboBox101"
         Me.ComboBox101.Size = New System.Drawing.Size(124, 20)
@@ -336,7 +338,7 @@ Partial Public Class Form1
         '
         'dgv冷热排序
         '
-        Me.dgv冷热排序.AllowUserToAddRows = False
+        Me.dgv冷热排序.AllowUserToAddRows = True
         Me.dgv冷热排序.AllowUserToDeleteRows = False
         Me.dgv冷热排序.AllowUserToResizeColumns = False
         Me.dgv冷热排序.AllowUserToResizeRows = False
@@ -366,79 +368,79 @@ Partial Public Class Form1
         '
         'Column23
         '
-        Me.Column23.HeaderText = "期数"
-        Me.Column23.Name = "Column23"
+        Me.Column23.HeaderText = "方案"
+        Me.Column23.Name = "方案"
         Me.Column23.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column24
         '
         Me.Column24.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
-        Me.Column24.HeaderText = "冷热%"
-        Me.Column24.Name = "Column24"
+        Me.Column24.HeaderText = "冷热参数"
+        Me.Column24.Name = "冷热参数"
         Me.Column24.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column24.Width = 60
         '
         'Column41
         '
         Me.Column41.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
-        Me.Column41.HeaderText = "分段"
-        Me.Column41.Name = "Column41"
+        Me.Column41.HeaderText = "期数"
+        Me.Column41.Name = "期数"
         Me.Column41.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column41.Width = 35
         '
         'Column42
         '
         Me.Column42.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
-        Me.Column42.HeaderText = "%          %"
-        Me.Column42.Name = "Column42"
+        Me.Column42.HeaderText = "计算"
+        Me.Column42.Name = "计算"
         Me.Column42.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column42.Width = 75
         '
         'Column26
         '
-        Me.Column26.HeaderText = "主副码"
-        Me.Column26.Name = "Column26"
+        Me.Column26.HeaderText = "手数"
+        Me.Column26.Name = "手数"
         Me.Column26.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column27
         '
-        Me.Column27.HeaderText = "热"
-        Me.Column27.Name = "Column27"
+        Me.Column27.HeaderText = "和数加减"
+        Me.Column27.Name = "和数加减"
         Me.Column27.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column28
         '
-        Me.Column28.HeaderText = "降"
-        Me.Column28.Name = "Column28"
+        Me.Column28.HeaderText = "冷热参数码"
+        Me.Column28.Name = "冷热参数码"
         Me.Column28.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column35
         '
-        Me.Column35.HeaderText = "冷"
-        Me.Column35.Name = "Column35"
+        Me.Column35.HeaderText = "当前连不中"
+        Me.Column35.Name = "最多不中6"
         '
         'Column29
         '
-        Me.Column29.HeaderText = "冷码"
-        Me.Column29.Name = "Column29"
+        Me.Column29.HeaderText = "最长连不中"
+        Me.Column29.Name = "最多中6"
         Me.Column29.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column31
         '
-        Me.Column31.HeaderText = "主副码"
-        Me.Column31.Name = "Column31"
+        Me.Column31.HeaderText = "当前连中"
+        Me.Column31.Name = "总不中6"
         Me.Column31.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column30
         '
-        Me.Column30.HeaderText = "冷"
-        Me.Column30.Name = "Column30"
+        Me.Column30.HeaderText = "最长连中"
+        Me.Column30.Name = "总中6"
         Me.Column30.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column32
         '
-        Me.Column32.HeaderText = "升"
-        Me.Column32.Name = "Column32"
+        Me.Column32.HeaderText = "中率"
+        Me.Column32.Name = "百分比"
         Me.Column32.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Column33
