@@ -150,6 +150,20 @@ Partial Public Class Form1
         End If
         查看冷热详情(CStr(dgv冷热排序.CurrentRow.Cells("方案").Value))
     End Sub
+    Private Sub dgv冷热排序_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv冷热排序.CellDoubleClick
+        ' The row's history from its Tag: ranking, draw, current miss run, hit rate so far, period and pick.
+        If e.RowIndex < 0 OrElse dgv冷热排序.Rows(e.RowIndex).Tag Is Nothing Then Exit Sub
+        Dim 遗漏, 中 As Integer
+        With 冷热排序历史.dgv1
+            .Rows.Clear()
+            For Each lst As List(Of String) In dgv冷热排序.Rows(e.RowIndex).Tag
+                If lst(5) = "√" Then 中 += 1 : 遗漏 = 0
+                If lst(5) = "X" Then 遗漏 += 1
+                .Rows.Add(lst(2), lst(1), 遗漏, IIf(lst(5) = "???", "", Format(中 / (.RowCount + 1), "0.00%")), lst(0) & ":" & lst(3))
+            Next
+        End With
+        冷热排序历史.ShowDialog()
+    End Sub
     Private Sub dgv冷热历史_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs) Handles dgv冷热历史.CellPainting
         Dim lst As New List(Of String)
         For j As Integer = 1 To 3
