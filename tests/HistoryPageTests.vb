@@ -34,11 +34,73 @@ Public Class HistoryPageTests
     End Sub
 
     <Fact>
+    Public Sub 分组容错_intersects_two_groups_as_by_hand()
+        Using f = 开页(Function(x) x.TabPage34)
+            f.dgv分组容错.Rows.Add(1, "123 456 789")
+            f.dgv分组容错.Rows.Add(2, "123 456 000")
+            f.ComboBox79.Text = "中大底"
+            f.NumericUpDown351.Value = 2
+            f.Button557.PerformClick()
+            Assert.Equal("123 456", f.TextBox142.Text)
+            ' Testing one number against both groups: 789 is only in the first.
+            f.TextBox172.Text = "789"
+            Assert.Equal(System.Drawing.Color.Red, f.dgv分组容错.Rows(1).DefaultCellStyle.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 分组容错_result_sent_to_交集工具_splits_back_into_its_numbers()
         Using f = 开页(Function(x) x.TabPage34)
             f.TextBox142.Text = "123 456"
             f.Button469.PerformClick()
             Assert.Equal({"123", "456"}, f.dgv交集工具.Rows(0).Cells(4).Value.ToString.Split(" "c))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 历史过滤_formula_mode_counts_the_result()
+        Using f = 开页(Function(x) x.TabPage38)
+            填奖号(f, "123", "456")
+            f.RadioButton151.Checked = True
+            f.ComboBox101.Text = "中大底"
+            f.NumericUpDown312.Value = 2
+            f.NumericUpDown358.Value = 2
+            f.dgv历史过滤.Rows.Add(1, "123 456")
+            f.dgv历史过滤.Rows.Add(2, "123 789")
+            f.Button571.PerformClick()
+            ' Draw 123 is in both rows, 456 misses one: the range 0-1 keeps the union.
+            Assert.Equal("123-456-789", f.TextBox174.Text)
+            Assert.Equal("结果数：3", f.GroupBox157.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 历史过滤_169_mode_without_range_checks_keeps_every_number()
+        Using f = 开页(Function(x) x.TabPage38)
+            填奖号(f, "123")
+            f.RadioButton169.Checked = True
+            f.dgv历史过滤.Rows.Add(1, "123-456-789")
+            f.Button571.PerformClick()
+            Assert.Equal("结果数：" & 直选全集.Count, f.GroupBox157.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 冷热转换_ranking_fills_its_columns()
+        Using f = 开页(Function(x) x.TabPage39)
+            填奖号(f, "123", "145", "167", "189", "234")
+            f.dgv冷热排序.Rows.Add("胆码数", "胆码|有坐标", 3, "9", "1", 1)
+            f.dgv冷热排序.CurrentCell = f.dgv冷热排序.Rows(0).Cells(0)
+            f.Button575.PerformClick()
+            ' Hottest digit of the 3 draws before each test draw is 1: 189 hits, 234 misses.
+            With f.dgv冷热排序.Rows(0)
+                Assert.Equal("1", .Cells("冷热参数码").Value)
+                Assert.Equal("50.00%", .Cells("百分比").Value)
+                Assert.Equal(1, .Cells("最多不中6").Value)
+                Assert.Equal(1, .Cells("总中6").Value)
+            End With
+            Assert.Equal(3, f.dgv冷热历史.RowCount)
+            Assert.Equal("√", f.dgv冷热历史.Rows(0).Cells("X").Value)
         End Using
     End Sub
 
