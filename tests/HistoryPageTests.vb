@@ -42,6 +42,9 @@ Public Class HistoryPageTests
             f.NumericUpDown351.Value = 2
             f.Button557.PerformClick()
             Assert.Equal("123 456", f.TextBox142.Text)
+            ' No group may miss a number: the consecutive-error intersection is the same.
+            f.Button558.PerformClick()
+            Assert.Equal("123,456", f.TextBox142.Text)
             ' Testing one number against both groups: 789 is only in the first.
             f.TextBox172.Text = "789"
             Assert.Equal(System.Drawing.Color.Red, f.dgv分组容错.Rows(1).DefaultCellStyle.BackColor)
