@@ -468,7 +468,7 @@ Partial Public Class Form1
         '
         Me.ComboBox79.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox79.FormattingEnabled = True
-        Me.ComboBox79.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
+        Me.ComboBox79.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "对子", "豹子", "包牛牛", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
         Me.ComboBox79.Location = New System.Drawing.Point(165, 31)
         Me.ComboBox79.Name = ChrW(67) & ChrW(111) & ChrW(109) & ChrW(98) & ChrW(111) & ChrW(66) & ChrW(111) & ChrW(120) & ChrW(55) & ChrW(57)
         Me.ComboBox79.Size = New System.Drawing.Size(124, 20)
@@ -614,7 +614,7 @@ Partial Public Class Form1
         '
         Me.ComboBox76.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox76.FormattingEnabled = True
-        Me.ComboBox76.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
+        Me.ComboBox76.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "对子", "豹子", "包牛牛", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
         Me.ComboBox76.Location = New System.Drawing.Point(165, 7)
         Me.ComboBox76.Name = ChrW(67) & ChrW(111) & ChrW(109) & ChrW(98) & ChrW(111) & ChrW(66) & ChrW(111) & ChrW(120) & ChrW(55) & ChrW(54)
         Me.ComboBox76.Size = New System.Drawing.Size(124, 20)

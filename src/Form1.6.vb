@@ -55,7 +55,7 @@ Partial Public Class Form1
         '
         Me.ComboBox99.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox99.FormattingEnabled = True
-        Me.ComboBox99.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
+        Me.ComboBox99.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "对子", "豹子", "包牛牛", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
         Me.ComboBox99.Location = New System.Drawing.Point(157, 32)
         Me.ComboBox99.Name = "ComboBox99"
         Me.ComboBox99.Size = New System.Drawing.Size(124, 20)
@@ -200,7 +200,7 @@ Partial Public Class Form1
         '
         Me.ComboBox101.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox101.FormattingEnabled = True
-        Me.ComboBox101.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
+        Me.ComboBox101.Items.AddRange(New Object() {"直选复式", "组选复式", "顺子", "对子", "豹子", "包牛牛", "两码合", "两码差", "两码差0", "两码合差", "两码积", "百十个和差", "百十个积差", "中段组", "中分解式", "中大底", "中定位复式", "百十个和", "进位合差", "同胆码", "同胆码1", "同胆码2", "同胆码3", "同胆码4"})
         Me.ComboBox101.Location = New System.Drawing.Point(157, 8)
         Me.ComboBox101.Name = "ComboBox101"
         Me.ComboBox101.Size = New System.Drawing.Size(124, 20)
