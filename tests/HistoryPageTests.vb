@@ -125,4 +125,16 @@ Public Class HistoryPageTests
             Assert.Equal("X", f.dgv大底走势.Rows(4).Cells("A").Value)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 冷热夹心_imported_file_is_read_back_as_its_numbers()
+        Using f = 开页(Function(x) x.TabPage40)
+            Dim 文件 As String = IO.Path.GetTempFileName()
+            IO.File.WriteAllText(文件, "123,145")
+            f.OpenFileDialog4.FileName = 文件
+            GetType(Form1).GetMethod("OpenFileDialog4_FileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.OpenFileDialog4, New ComponentModel.CancelEventArgs})
+            IO.File.Delete(文件)
+            Assert.Equal({"123", "145"}, f.dgv大底走势导入.Rows(0).Cells("data").Value.ToString.Split())
+        End Using
+    End Sub
 End Class
