@@ -2,7 +2,14 @@
 ' (run the filter) or a number typed into TextBox94 (the one-number check).
 <Collection("Form1")>
 Public Class FilterTests
-    ' 启动标识 is a module flag set by each Form1; a fresh start begins with it False.
+    Implements IDisposable
+
+    ' 启动标识 is a module flag set by each Form1; a fresh start begins with it False, and so does
+    ' the next test's window.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        启动标识 = False
+    End Sub
+
     Private Shared Function 新窗口() As Form1
         启动标识 = False
         Dim f As New Form1
@@ -30,7 +37,6 @@ Public Class FilterTests
             Assert.Equal("过滤结果999", f.GroupBox3.Text)
             Assert.Equal({"跨度", "和值", "多组胆码"}, f.dgv过滤记录.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value.ToString))
         End Using
-        启动标识 = False
     End Sub
 
     <Fact>
@@ -44,7 +50,6 @@ Public Class FilterTests
             Assert.Equal({Drawing.Color.Red, Drawing.Color.Empty, Drawing.Color.Empty}, 行.Select(Function(r) r.DefaultCellStyle.BackColor))
             Assert.Equal("111", f.TextBox50.Text)
         End Using
-        启动标识 = False
     End Sub
 
     <Fact>
@@ -56,7 +61,6 @@ Public Class FilterTests
             Assert.Equal("过滤结果1000", f.GroupBox4.Text)
             Assert.Equal(0, f.dgv过滤记录.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         End Using
-        启动标识 = False
     End Sub
 
     ' Two 胆码 groups "1" and "2" over the ten 豹子: 111 and 222 miss one group, the other eight
@@ -76,7 +80,6 @@ Public Class FilterTests
             f.Button22.PerformClick()
             Assert.Equal(结果, f.TextBox50.Text)
         End Using
-        启动标识 = False
     End Sub
 
     <Fact>
@@ -88,6 +91,5 @@ Public Class FilterTests
             f.Button22.PerformClick()
             Assert.Equal(", 001|010|100, ", f.TextBox50.Text)
         End Using
-        启动标识 = False
     End Sub
 End Class
