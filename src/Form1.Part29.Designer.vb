@@ -759,7 +759,7 @@ Partial Class Form1
         Me.dgv过滤记录.Name = "dgv过滤记录"
         Me.dgv过滤记录.ReadOnly = True
         Me.dgv过滤记录.RowHeadersVisible = False
-        Me.dgv过滤记录.RowTemplate.Height = 18
+        Me.dgv过滤记录.RowTemplate.Height = 23
         Me.dgv过滤记录.Size = New System.Drawing.Size(302, 310)
         Me.dgv过滤记录.TabIndex = 0
         '
