@@ -48,7 +48,7 @@ Partial Public Class Form1
                 ' With an empty grid this is -1 and throws, and the Catch then skips the count
                 ' label below.
                 .FirstDisplayedScrollingRowIndex = .RowCount - 1
-                GroupBox138.Text = "条-选(" & .RowCount
+                GroupBox138.Text = "条-选(" & .RowCount & ")"
             End With
         Catch ex As Exception
 
@@ -90,19 +90,19 @@ Partial Public Class Form1
                 选号 = NumericUpDown370.Value
         End Select
         Select Case ComboBox74.Text
-            Case "位置号", "大底式", "全位置", "前和", "后和", "和数", "跨度", "趋势", "试机号"
+            Case "直选复式", "两码合", "两码差", "两码积", "中大底"
                 txt位置 = ComboBox74.Text
             Case Else
                 ' Entries past the named types line up with TabControl1's pages shifted by one, so
                 ' entry 0 selects page 1. Reordering either list breaks the mapping.
                 iy位置 = ComboBox74.SelectedIndex + 1
                 TPage = TabControl1.TabPages.Item(iy位置)
-                aTx = 找控件组(TPage, "取文本控件组")
+                aTx = 找控件组(TPage, "CheckBox")
                 txt位置 = TPage.Text
                 If TPage Is TabPage14 Then
-                    grp = 找控件组(TPage, "取分组控件组")(4)
+                    grp = 找控件组(TPage, "GroupBox")(4)
                 Else
-                    grp = 找控件组(TPage, "取分组控件组")(3)
+                    grp = 找控件组(TPage, "GroupBox")(3)
                     ' The first text control of every page except TabPage14 must be a CheckBox, or
                     ' this cast throws.
                     bln直复 = CType(aTx(0), CheckBox).Checked
@@ -142,7 +142,7 @@ Partial Public Class Form1
                     dgv提取结果.Rows.Add(dgv提取结果.RowCount + 1, mystr)
                 End If
             Next
-            GroupBox139.Text = "结果(" & dgv提取结果.RowCount
+            GroupBox139.Text = "结果(" & dgv提取结果.RowCount & ")"
             Try
                 dgv提取结果.FirstDisplayedScrollingRowIndex = dgv提取结果.RowCount - 1
             Catch ex As Exception
@@ -223,7 +223,7 @@ Partial Public Class Form1
         Dim 位置集 As New List(Of String)
         Dim txt As String
         Select Case ComboBox74.Text
-            Case "全位置", "四码定位", "定位胆", "后四码定位", "五星组合", "前后定位", "奖号"
+            Case "中大底"
             Case Else : ComboBox75.Enabled = True : Exit Sub
         End Select
         ' For these whole-number types the interval choice does not apply.
@@ -325,5 +325,48 @@ Partial Public Class Form1
         ' least one row.
         sSD.AppendLine("杀" & dgv奖号.Item(0, dgv奖号.RowCount - 1).Value.ToString & "期" & dgv奖号.Item(1, dgv奖号.RowCount - 1).Value.ToString & "(上期:两码胆一码组)")
         My.Computer.Clipboard.SetText(sSD.ToString)
+    End Sub
+
+    Private Sub Button444_Click(sender As Object, e As EventArgs) Handles Button444.Click
+        SaveFileDialog2.Tag = TextBox141
+        SaveFileDialog2.ShowDialog()
+    End Sub
+
+    Private Sub Button445_Click(sender As Object, e As EventArgs) Handles Button445.Click
+        Try
+            My.Computer.Clipboard.SetText(TextBox141.Text)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub QQ_Button1_Click(sender As Object, e As EventArgs) Handles QQ_Button1.Click
+        If TextBox146.Text = "" Then Exit Sub
+        QQ_dgv1.Rows.Add(False, TextBox146.Text)
+    End Sub
+
+    Private Sub QQ_Button2_Click(sender As Object, e As EventArgs) Handles QQ_Button2.Click
+        For Each r As DataGridViewRow In QQ_dgv1.SelectedRows
+            QQ_dgv1.Rows.Remove(r)
+        Next
+    End Sub
+
+    Private Sub QQ_Button3_Click(sender As Object, e As EventArgs) Handles QQ_Button3.Click
+        For Each r As DataGridViewRow In QQ_dgv1.Rows
+            r.Cells(0).Value = True
+        Next
+    End Sub
+
+    Private Sub QQ_Button4_Click(sender As Object, e As EventArgs) Handles QQ_Button4.Click
+        Dim lst As New List(Of String)
+        With QQ_dgv1
+            .EndEdit()
+            For i = 0 To .RowCount - 1
+                If CBool(.Item(0, i).Value) Then lst.Add(.Item(1, i).Value.ToString)
+            Next
+        End With
+        If lst.Count = 0 Then Exit Sub
+        ' Several ticked rows are taken together, each number once.
+        TextBox146.Text = Join(返回数字数组(True, Join(lst.ToArray, " "), " "), " ")
+        GroupBox136.Text = "当前号码[" & 返回数字数组(False, TextBox146.Text, " ").Length & "]个："
     End Sub
 End Class
