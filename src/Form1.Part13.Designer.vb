@@ -147,7 +147,7 @@ Partial Class Form1
         Me.CheckBox108.Name = "CheckBox108"
         Me.CheckBox108.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox108.TabIndex = 48
-        Me.CheckBox108.Text = "启用"
+        Me.CheckBox108.Text = ""
         Me.CheckBox108.UseVisualStyleBackColor = True
         '
         'ComboBox47
@@ -168,7 +168,7 @@ Partial Class Form1
         Me.CheckBox107.Name = "CheckBox107"
         Me.CheckBox107.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox107.TabIndex = 72
-        Me.CheckBox107.Text = "尾数"
+        Me.CheckBox107.Text = "启用"
         Me.CheckBox107.UseVisualStyleBackColor = True
         '
         'Label186
@@ -432,7 +432,7 @@ Partial Class Form1
         Me.CheckBox106.Name = "CheckBox106"
         Me.CheckBox106.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox106.TabIndex = 48
-        Me.CheckBox106.Text = "启用"
+        Me.CheckBox106.Text = ""
         Me.CheckBox106.UseVisualStyleBackColor = True
         '
         'ComboBox45
@@ -453,7 +453,7 @@ Partial Class Form1
         Me.CheckBox105.Name = "CheckBox105"
         Me.CheckBox105.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox105.TabIndex = 72
-        Me.CheckBox105.Text = "尾数"
+        Me.CheckBox105.Text = "启用"
         Me.CheckBox105.UseVisualStyleBackColor = True
         '
         'Label179
@@ -614,7 +614,7 @@ Partial Class Form1
         Me.CheckBox57.Name = "CheckBox57"
         Me.CheckBox57.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox57.TabIndex = 48
-        Me.CheckBox57.Text = "启用"
+        Me.CheckBox57.Text = ""
         Me.CheckBox57.UseVisualStyleBackColor = True
         '
         'CheckBox104

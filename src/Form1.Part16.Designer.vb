@@ -50,7 +50,7 @@ Partial Class Form1
         Me.CheckBox137.Name = "CheckBox137"
         Me.CheckBox137.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox137.TabIndex = 49
-        Me.CheckBox137.Text = "拖码"
+        Me.CheckBox137.Text = "计重"
         Me.CheckBox137.UseVisualStyleBackColor = True
         '
         'CheckBox138
@@ -70,7 +70,7 @@ Partial Class Form1
         Me.CheckBox139.Name = "CheckBox139"
         Me.CheckBox139.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox139.TabIndex = 47
-        Me.CheckBox139.Text = "拖码"
+        Me.CheckBox139.Text = "启用"
         Me.CheckBox139.UseVisualStyleBackColor = True
         '
         'Label96
@@ -336,7 +336,7 @@ Partial Class Form1
         Me.CheckBox81.Name = "CheckBox81"
         Me.CheckBox81.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox81.TabIndex = 49
-        Me.CheckBox81.Text = "拖码"
+        Me.CheckBox81.Text = "计重"
         Me.CheckBox81.UseVisualStyleBackColor = True
         '
         'CheckBox82
@@ -356,7 +356,7 @@ Partial Class Form1
         Me.CheckBox83.Name = "CheckBox83"
         Me.CheckBox83.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox83.TabIndex = 47
-        Me.CheckBox83.Text = "拖码"
+        Me.CheckBox83.Text = "启用"
         Me.CheckBox83.UseVisualStyleBackColor = True
         '
         'Label137
@@ -622,7 +622,7 @@ Partial Class Form1
         Me.CheckBox78.Name = "CheckBox78"
         Me.CheckBox78.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox78.TabIndex = 49
-        Me.CheckBox78.Text = "拖码"
+        Me.CheckBox78.Text = "计重"
         Me.CheckBox78.UseVisualStyleBackColor = True
         '
         'CheckBox79

@@ -226,7 +226,7 @@ Partial Class Form1
         Me.CheckBox93.Name = "CheckBox93"
         Me.CheckBox93.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox93.TabIndex = 49
-        Me.CheckBox93.Text = "A+B"
+        Me.CheckBox93.Text = "计重"
         Me.CheckBox93.UseVisualStyleBackColor = True
         '
         'CheckBox94
@@ -246,7 +246,7 @@ Partial Class Form1
         Me.CheckBox95.Name = "CheckBox95"
         Me.CheckBox95.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox95.TabIndex = 47
-        Me.CheckBox95.Text = "0和3"
+        Me.CheckBox95.Text = "启用"
         Me.CheckBox95.UseVisualStyleBackColor = True
         '
         'Label165

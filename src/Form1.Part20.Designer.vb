@@ -73,7 +73,7 @@ Partial Class Form1
         Me.CheckBox90.Name = "CheckBox90"
         Me.CheckBox90.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox90.TabIndex = 49
-        Me.CheckBox90.Text = "A+B"
+        Me.CheckBox90.Text = "计重"
         Me.CheckBox90.UseVisualStyleBackColor = True
         '
         'CheckBox91

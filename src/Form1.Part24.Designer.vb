@@ -213,7 +213,7 @@ Partial Class Form1
         Me.CheckBox56.Name = "CheckBox56"
         Me.CheckBox56.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox56.TabIndex = 59
-        Me.CheckBox56.Text = "尾数"
+        Me.CheckBox56.Text = "启用"
         Me.CheckBox56.UseVisualStyleBackColor = True
         '
         'ComboBox17
@@ -584,7 +584,7 @@ Partial Class Form1
         Me.CheckBox133.Name = "CheckBox133"
         Me.CheckBox133.Size = New System.Drawing.Size(48, 16)
         Me.CheckBox133.TabIndex = 55
-        Me.CheckBox133.Text = "单式"
+        Me.CheckBox133.Text = "启用"
         Me.CheckBox133.UseVisualStyleBackColor = True
         '
         'Label196
