@@ -164,4 +164,31 @@ Public Class RulePageTests
             Assert.Equal(0, f.DataGridView1.RowCount)
         End Using
     End Sub
+    <Fact>
+    Public Sub Random_pool_search_lists_the_seeds_whose_pools_hit_within_the_bounds()
+        Using f As New Form1
+            f.免费版 = False
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage1
+            f.TabControl1.SelectedTab = f.TabPage14
+            Application.DoEvents()
+            For i As Integer = 1 To 3
+                f.dgv奖号.Rows.Add("202400" & i, "123")
+            Next
+            f.NumericUpDown243.Value = 3
+            f.NumericUpDown244.Value = 0
+            f.NumericUpDown245.Value = 100
+            f.NumericUpDown246.Value = 2
+            f.NumericUpDown277.Value = 1
+            f.NumericUpDown278.Value = 500
+            f.Button270.PerformClick()
+            Dim 秘笈 As TabPage = f.TabControl19.TabPages(0)
+            Dim 结果 As DataGridView = 秘笈.Controls(0)
+            Assert.Equal("秘笈", 秘笈.Text)
+            Assert.Equal(2, 结果.RowCount)
+            Assert.Equal(1, 结果(2, 0).Value)
+            Assert.Equal(500, 结果(4, 0).Value.ToString.Split(" "c).Length)
+            Assert.Equal("2024001", f.TabControl19.Tag)
+        End Using
+    End Sub
 End Class
