@@ -50,7 +50,7 @@ Public Class RulePageTests
     End Sub
 
     <Fact>
-    Public Sub Dropping_a_draw_file_on_TextBox175_fills_the_draw_history()
+    Public Sub Dropping_a_draw_file_fills_the_draw_history_which_then_loses_its_last_row_and_clears()
         Dim 目录 As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(目录)
         Dim 文件 As String = Path.Combine(目录, "draws.txt")
@@ -70,6 +70,12 @@ Public Class RulePageTests
                 Assert.Equal("2024003", f.dgv奖号(0, 2).Value)
                 Assert.Equal("789", f.dgv奖号(1, 2).Value)
                 Assert.False(f.Timer1.Enabled)
+                f.TabControl2.SelectedTab = f.TabPage1
+                f.TabControl1.SelectedTab = f.TabPage30
+                f.Button202.PerformClick()
+                Assert.Equal("2024002", f.dgv奖号(0, f.dgv奖号.RowCount - 1).Value)
+                f.Button584.PerformClick()
+                Assert.Equal(0, f.dgv奖号.RowCount)
             End Using
         Finally
             Directory.Delete(目录, True)
