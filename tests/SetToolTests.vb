@@ -105,7 +105,9 @@ Public Class SetToolTests
 
     <Fact>
     Public Sub Dropped_txt_file_becomes_a_row_that_the_intersections_can_split()
-        Dim 文件 As String = IO.Path.Combine(IO.Path.GetTempPath(), "交集测试.txt")
+        Dim 目录 As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(目录)
+        Dim 文件 As String = IO.Path.Combine(目录, "交集测试.txt")
         IO.File.WriteAllText(文件, "123,456" & vbCrLf & "789")
         Using f As New Form1
             Dim 数据 As New DataObject(DataFormats.FileDrop, New String() {文件})
@@ -113,7 +115,7 @@ Public Class SetToolTests
             Assert.Equal(1, f.dgv交集工具.RowCount)
             Assert.Equal("123 456 789", f.dgv交集工具.Rows(0).Cells(4).Value)
         End Using
-        IO.File.Delete(文件)
+        IO.Directory.Delete(目录, True)
     End Sub
 
     <Fact>
