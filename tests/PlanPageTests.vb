@@ -125,4 +125,50 @@ Public Class PlanPageTests
             Assert.Equal("123 456", f.dgv历史过滤.Item(1, f.dgv历史过滤.RowCount - 1).Value)
         End Using
     End Sub
+
+    ' 特征规则: the random-pool search fills TabControl19 (its test sets the paid edition in its own call).
+    Private Shared Sub 大底守恒(f As Form1)
+        f.Show()
+        f.TabControl2.SelectedTab = f.TabPage1
+        f.TabControl1.SelectedTab = f.TabPage14
+        填奖号(f, "123", "456", "789")
+        f.NumericUpDown243.Value = 3                       ' 期数
+        f.NumericUpDown244.Value = 0                       ' 命中率 0 % 至 100 %
+        f.NumericUpDown246.Value = 2                       ' 号码集
+        f.NumericUpDown277.Value = 1                       ' 一组数: 2 pools, one group tab
+        f.NumericUpDown278.Value = 20                      ' 大底注数
+        f.免费版 = False
+        f.Button270.PerformClick()
+        f.免费版 = True
+    End Sub
+
+    <Fact>
+    Public Sub The_same_similar_different_ranking_writes_the_ranks_and_their_cuts()
+        Using f As New Form1
+            大底守恒(f)
+            f.ComboBox53.Text = "两码合"
+            f.NumericUpDown242.Value = 2                   ' 杀码名次 1 至 2
+            f.Button397.PerformClick()
+            Dim dgv As DataGridView = f.TabControl19.TabPages(0).Controls(0)
+            Dim pool = dgv("前3后4", 0).Value.ToString.Split(" "c)
+            Dim rank = 排序单码(pool.Select(Function(t) 条件计算.返回两码合(t, True)).ToArray, False)
+            Assert.Equal(rank, dgv("直选", 0).Value)
+            Assert.Equal(rank.Substring(0, 2), dgv("前3", 0).Value)
+            Assert.Equal(1, CType(f.TabControl19.TabPages(1).Controls(0), DataGridView).RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Ticked_pools_are_counted_and_sent_on()
+        Using f As New Form1
+            大底守恒(f)
+            f.Button400.PerformClick()                     ' 次数分类
+            Dim total = Aggregate r As DataGridViewRow In f.dgv次数分类.Rows Into Sum(CInt(r.Cells(2).Value))
+            Assert.Equal(1000, total)
+            f.ComboBox102.Text = "粘贴到历史过滤"
+            f.Button459.PerformClick()
+            Assert.Equal(2, f.dgv历史过滤.RowCount)
+            Assert.Equal(CType(f.TabControl19.TabPages(0).Controls(0), DataGridView)("前3后4", 1).Value, f.dgv历史过滤.Item(1, 1).Value)
+        End Using
+    End Sub
 End Class
