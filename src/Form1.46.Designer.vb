@@ -90,12 +90,11 @@ Partial Class Form1
         Me.dgv大底走势.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle183.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle183.BackColor = System.Drawing.SystemColors.Window
-        DataGridViewCellStyle183.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         DataGridViewCellStyle183.ForeColor = System.Drawing.SystemColors.ControlText
         DataGridViewCellStyle183.SelectionBackColor = System.Drawing.Color.Transparent
         DataGridViewCellStyle183.SelectionForeColor = System.Drawing.Color.Black
         DataGridViewCellStyle183.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.dgv大底走势.DefaultCellStyle = DataGridViewCellStyle183
+        Me.dgv大底走势.RowsDefaultCellStyle = DataGridViewCellStyle183
         Me.dgv大底走势.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgv大底走势.Location = New System.Drawing.Point(3, 17)
         Me.dgv大底走势.Name = "dgv大底走势"
@@ -139,12 +138,11 @@ Partial Class Form1
         Me.dgv大底走势导入.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn126, Me.DataGridViewTextBoxColumn127, Me.DataGridViewTextBoxColumn128, Me.DataGridViewTextBoxColumn129, Me.Column34, Me.Column36, Me.Column37, Me.Column38, Me.Column40, Me.Column39})
         DataGridViewCellStyle184.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle184.BackColor = System.Drawing.SystemColors.Window
-        DataGridViewCellStyle184.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         DataGridViewCellStyle184.ForeColor = System.Drawing.SystemColors.ControlText
         DataGridViewCellStyle184.SelectionBackColor = System.Drawing.Color.Gold
         DataGridViewCellStyle184.SelectionForeColor = System.Drawing.Color.Black
         DataGridViewCellStyle184.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.dgv大底走势导入.DefaultCellStyle = DataGridViewCellStyle184
+        Me.dgv大底走势导入.RowsDefaultCellStyle = DataGridViewCellStyle184
         Me.dgv大底走势导入.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgv大底走势导入.Location = New System.Drawing.Point(3, 17)
         Me.dgv大底走势导入.Name = "dgv大底走势导入"
