@@ -57,6 +57,8 @@ Partial Public Class Form1
                 dgv冷热历史.Columns.Insert(dgv冷热历史.Columns("位20").Index, newColumn2.Clone)
                 dgv冷热历史.Columns.Insert(dgv冷热历史.Columns("位30").Index, newColumn2.Clone)
             End If
+            ' Under Mono a cloned column shares its header cell: each column gets its own, from its name.
+            For Each c As DataGridViewColumn In dgv冷热历史.Columns : c.HeaderCell = New DataGridViewColumnHeaderCell With {.Value = If(c.Name.StartsWith("位"), c.Name.Substring(2), If(c.Name = "", "-", c.Name))} : Next
             With dgv冷热历史
                 For i As Integer = 0 To .ColumnCount - 1
                     ' Widths are chosen by header text, so the single-digit position headers fall

@@ -28,6 +28,8 @@ Partial Public Class Form1
                 .Columns.Add(col.Clone)
                 .Columns(i + 1).Tag = dgv大底走势导入.Rows(i).Cells("data").Value.ToString
             Next
+            ' Under Mono a cloned column shares its header cell: each column gets its own, from its name.
+            For Each c As DataGridViewColumn In .Columns : c.HeaderCell = New DataGridViewColumnHeaderCell With {.Value = c.Name} : Next
             Try
                 ' With no imported rows, Rows(0) throws, and the grid is left with only its
                 ' columns.
