@@ -78,13 +78,16 @@ Public Class HistoryPageTests
     End Sub
 
     <Fact>
-    Public Sub 历史过滤_169_mode_without_range_checks_keeps_every_number()
+    Public Sub 历史过滤_169_mode_keeps_the_0D_range_of_each_row()
         Using f = 开页(Function(x) x.TabPage38)
             填奖号(f, "123")
             f.RadioButton169.Checked = True
-            f.dgv历史过滤.Rows.Add(1, "123-456-789")
+            f.CheckBox230.Checked = True
+            f.dgv历史过滤.Rows.Add(1, "123")
+            f.dgv历史过滤.Rows.Add(2, "456")
             f.Button571.PerformClick()
-            Assert.Equal("结果数：" & 直选全集.Count, f.GroupBox157.Text)
+            ' Sharing a position with 123 and none with 456: 9^3 - 8^3 numbers.
+            Assert.Equal("结果数：217", f.GroupBox157.Text)
         End Using
     End Sub
 
