@@ -50,7 +50,7 @@ Public Class RulePageTests
     End Sub
 
     <Fact>
-    Public Sub Dropping_a_draw_file_on_TextBox175_fills_the_draw_history()
+    Public Sub Dropping_a_draw_file_fills_the_draw_history_which_then_loses_its_last_row_and_clears()
         Dim 目录 As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(目录)
         Dim 文件 As String = Path.Combine(目录, "draws.txt")
@@ -70,6 +70,12 @@ Public Class RulePageTests
                 Assert.Equal("2024003", f.dgv奖号(0, 2).Value)
                 Assert.Equal("789", f.dgv奖号(1, 2).Value)
                 Assert.False(f.Timer1.Enabled)
+                f.TabControl2.SelectedTab = f.TabPage1
+                f.TabControl1.SelectedTab = f.TabPage30
+                f.Button202.PerformClick()
+                Assert.Equal("2024002", f.dgv奖号(0, f.dgv奖号.RowCount - 1).Value)
+                f.Button584.PerformClick()
+                Assert.Equal(0, f.dgv奖号.RowCount)
             End Using
         Finally
             Directory.Delete(目录, True)
@@ -162,6 +168,33 @@ Public Class RulePageTests
             Assert.Equal(1, f.DataGridView1(0, 0).Value)
             f.Button347.PerformClick()
             Assert.Equal(0, f.DataGridView1.RowCount)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub Random_pool_search_lists_the_seeds_whose_pools_hit_within_the_bounds()
+        Using f As New Form1
+            f.免费版 = False
+            f.Show()
+            f.TabControl2.SelectedTab = f.TabPage1
+            f.TabControl1.SelectedTab = f.TabPage14
+            Application.DoEvents()
+            For i As Integer = 1 To 3
+                f.dgv奖号.Rows.Add("202400" & i, "123")
+            Next
+            f.NumericUpDown243.Value = 3
+            f.NumericUpDown244.Value = 0
+            f.NumericUpDown245.Value = 100
+            f.NumericUpDown246.Value = 2
+            f.NumericUpDown277.Value = 1
+            f.NumericUpDown278.Value = 500
+            f.Button270.PerformClick()
+            Dim 秘笈 As TabPage = f.TabControl19.TabPages(0)
+            Dim 结果 As DataGridView = 秘笈.Controls(0)
+            Assert.Equal("秘笈", 秘笈.Text)
+            Assert.Equal(2, 结果.RowCount)
+            Assert.Equal(1, 结果(2, 0).Value)
+            Assert.Equal(500, 结果(4, 0).Value.ToString.Split(" "c).Length)
+            Assert.Equal("2024001", f.TabControl19.Tag)
         End Using
     End Sub
 End Class
