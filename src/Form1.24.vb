@@ -1,4 +1,4 @@
-﻿Imports M = System.Math
+Imports M = System.Math
 
 Partial Public Class Form1
     Inherits Form
