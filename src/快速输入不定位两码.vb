@@ -15,29 +15,10 @@ Public Class 快速输入不定位两码
             Dim cs() As Char = words(i).ToCharArray : Array.Sort(cs) : words(i) = New String(cs)
         Next
         For Each ck As CheckBox In GroupBox1.Controls
+            ck.Font = New Font("SimSun", 13, FontStyle.Bold) : ck.ForeColor = Color.Green
             AddHandler ck.CheckedChanged, AddressOf CheckBox_CheckedChanged
             If words.Contains(ck.Text) Then ck.Checked = True Else ck.Checked = False
         Next
-    End Sub
-    Private Sub 摆控件(ByVal 容器 As GroupBox, ByVal 左边距 As Integer, ByVal 上边距 As Integer, ByVal 宽度 As Integer, ByVal 高度 As Integer, ByVal 文本内容 As List(Of String), ByVal c As Control)
-        Dim 取值 As Integer
-        With 容器
-            Dim 左边距2 As Integer = 左边距
-            Dim ck As CheckBox
-            For index As Integer = 0 To 文本内容.Count - 1
-                ck = New CheckBox
-                ck.Name = 容器.Name & "检查盒" & 取值 : 取值 += 1 : ck.Checked = True
-                ck.Text = 文本内容(index) : ck.Width = 宽度 : ck.Height = 高度 : ck.Left = 左边距 : ck.Top = 上边距
-                ck.Font = New Font("SimSun", 13, FontStyle.Bold) : ck.ForeColor = Color.Green
-                .Controls.Add(ck)
-                If 左边距 + 2 * ck.Width < .Width Then
-                    左边距 = 左边距 + ck.Width
-                Else '第一行满了,便第二行
-                    左边距 = 左边距2
-                    上边距 = 上边距 + ck.Height
-                End If
-            Next
-        End With
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click '全选
         With GroupBox1 : For Each ck As CheckBox In .Controls : ck.Checked = True : Next : End With

@@ -1,20 +1,6 @@
 ' Condition tabs: the multi-group boxes and the quick-input pickers.
-<Collection("Form1")>
 Public Class ConditionTabTests
-    Implements IDisposable
-    ' 启动标识 is module state: a second Form1 in the same process would otherwise run the
-    ' start-guarded handlers while it is still being laid out.
-    Public Sub New()
-        启动标识 = False
-    End Sub
-    Public Sub Dispose() Implements IDisposable.Dispose
-        启动标识 = False
-    End Sub
-
-    ' Calls a private handler of the form, as a double-click would.
-    Private Shared Sub 触发(f As Form, 方法 As String, sender As Object)
-        f.GetType().GetMethod(方法, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {sender, EventArgs.Empty})
-    End Sub
+    Inherits Form1Test
 
     ' Runs 动作 on the first open form of type T once it shows; 动作 must close it.
     Private Shared Function 等对话框(Of T As Form)(动作 As Action(Of T)) As Timer
@@ -79,7 +65,7 @@ Public Class ConditionTabTests
                                              boxes.First(Function(c) c.Text = "34").Checked = True
                                              d.Button8.PerformClick()
                                          End Sub)
-                触发(f, "TextBox105_doubleClick", f.TextBox105)
+                调用(f, "TextBox105_doubleClick", f.TextBox105, EventArgs.Empty)
             End Using
             Assert.Equal(55, count)
             Assert.Equal("12 34", f.TextBox105.Text)
@@ -97,7 +83,7 @@ Public Class ConditionTabTests
                                            hidden = String.Join(",", d.GroupBox1.Controls.Cast(Of CheckBox)().Where(Function(c) Not c.Visible).Select(Function(c) c.Name).OrderBy(Function(n) n))
                                            d.Close()
                                        End Sub)
-                触发(f, "TextBox19_doubleClick", f.TextBox19)
+                调用(f, "TextBox19_doubleClick", f.TextBox19, EventArgs.Empty)
             End Using
             Assert.Equal("CheckBox23,CheckBox24,CheckBox25,CheckBox26,CheckBox27,CheckBox28", hidden)
         End Using

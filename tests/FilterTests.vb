@@ -1,17 +1,9 @@
 ' The full filter (过滤) as the user runs it: conditions set on the condition tabs, then Button22
 ' (run the filter) or a number typed into TextBox94 (the one-number check).
-<Collection("Form1")>
 Public Class FilterTests
-    Implements IDisposable
-
-    ' 启动标识 is a module flag set by each Form1; a fresh start begins with it False, and so does
-    ' the next test's window.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        启动标识 = False
-    End Sub
+    Inherits Form1Test
 
     Private Shared Function 新窗口() As Form1
-        启动标识 = False
         Dim f As New Form1
         f.Show()
         Return f

@@ -1,20 +1,6 @@
-Imports System.Reflection
-
 ' Module helpers (issue 3): the rules the jobs rest on, related cases grouped.
-<Collection("Form1")>
 Public Class HelperTests
-    Implements IDisposable
-    Public Sub Dispose() Implements IDisposable.Dispose
-        启动标识 = False
-    End Sub
-    ' A fresh start, as the program makes it once: 启动标识 is a module flag that the previous window left set.
-    Private Shared Function 新窗口() As Form1
-        启动标识 = False
-        Return New Form1
-    End Function
-    Private Shared Sub 点(f As Form1, 处理 As String)
-        GetType(Form1).GetMethod(处理, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
-    End Sub
+    Inherits Form1Test
 
     ' The two-list tool (Button99) as the program joins it: ComboBox2's operation picks the 求交集 range or a difference.
     <Theory>
@@ -24,12 +10,12 @@ Public Class HelperTests
     <InlineData(取交集1, "001")>
     <InlineData(取交集2, "004")>
     Public Sub Two_list_tool_operations(操作 As String, 结果 As String)
-        Using f As Form1 = 新窗口()
+        Using f As New Form1
             f.TextBox42.Text = "003,001 002"
             f.TextBox44.Text = "002 004 003"
             f.NumericUpDown12.Value = 10
             f.ComboBox2.Text = 操作
-            点(f, "Button99_Click")
+            调用(f, "Button99_Click", Nothing, EventArgs.Empty)
             Assert.Equal(结果, f.TextBox45.Text.Trim)
             Assert.Equal(行数 & 结果.Split(" "c).Length, f.TextBox121.Text)
         End Using
@@ -102,7 +88,7 @@ Public Class HelperTests
     ' The 去码方案 summary (CheckBox58/144 rebuild TextBox46 from TextBox50/51) reaches a 条件计算 feature for every criterion.
     <Fact>
     Public Sub Kill_plan_summary_ranks_each_criterion()
-        Using f As Form1 = 新窗口()
+        Using f As New Form1
             f.免费版 = False
             f.TextBox50.Text = "123|456"
             f.TextBox51.Text = "789"

@@ -1,18 +1,7 @@
 ' The pages 分组容错 (TabPage34), 历史过滤 (TabPage38), 冷热转换 (TabPage39) and 冷热夹心 (TabPage40),
 ' driven through Form1's handlers on a short draw history typed into dgv奖号.
-<Collection("Form1")>
 Public Class HistoryPageTests
-    Implements IDisposable
-
-    ' A second Form1 in one process runs the import radio's handler during its layout, since
-    ' 启动标识 stays True from the first; each test starts and ends with it False.
-    Public Sub New()
-        启动标识 = False
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        启动标识 = False
-    End Sub
+    Inherits Form1Test
 
     ' Buttons click only when the form is shown and their page is selected.
     Private Shared Function 开页(页 As Func(Of Form1, TabPage)) As Form1

@@ -1,17 +1,6 @@
 ' The plan page (TabPage32) and the condition-extraction page (TabPage33), driven through Form1's handlers.
-<Collection("Form1")>
 Public Class PlanPageTests
-    Implements IDisposable
-
-    ' 启动标识 is set by the first Form1 of the process; a second Form1 runs its start-up handlers
-    ' only while it is False, so each test starts and leaves it as a fresh process would.
-    Public Sub New()
-        启动标识 = False
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        启动标识 = False
-    End Sub
+    Inherits Form1Test
 
     ' Puts the draws into dgv奖号 as period / numbers rows (the history grid has these two columns).
     Private Shared Sub 填奖号(f As Form1, ParamArray 奖号 As String())

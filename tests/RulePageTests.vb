@@ -1,20 +1,6 @@
-Imports System.IO
-Imports System.Reflection
-
 ' Rule pages (TabControl1 on TabPage1) and the draw history, driven through Form1's handlers.
-<Collection("Form1")>
 Public Class RulePageTests
-    Implements IDisposable
-
-    ' Form1.New sets the module flag 启动标识 once per program run; each test starts as the
-    ' program does, with the flag cleared.
-    Public Sub New()
-        启动标识 = False
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        启动标识 = False
-    End Sub
+    Inherits Form1Test
 
     Private Shared Sub 显示规则页(f As Form1)
         f.Show()

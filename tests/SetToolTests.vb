@@ -1,24 +1,7 @@
-Imports System.Reflection
-
 ' The set tools of TabControl2: 交集工具 (TabPage3), the two-list tool (TabPage2), the result
 ' page's 粘贴杀 and the PK10 converter (TabPage5).
-<Collection("Form1")>
 Public Class SetToolTests
-    Implements IDisposable
-
-    ' Form1.New sets the module flag 启动标识 once per program run; each test starts as the
-    ' program does, with the flag cleared, and leaves it cleared for the next form.
-    Public Sub New()
-        启动标识 = False
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        启动标识 = False
-    End Sub
-
-    Private Shared Sub 调用(f As Form1, 名称 As String, ParamArray 参数() As Object)
-        GetType(Form1).GetMethod(名称, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, 参数)
-    End Sub
+    Inherits Form1Test
 
     <Fact>
     Public Sub Two_pasted_and_marked_sets_give_their_intersection()

@@ -1,6 +1,6 @@
 ' The program's own start: Form1 as My.Application creates it.
-<Collection("Form1")>
 Public Class StartTests
+    Inherits Form1Test
     <Fact>
     Public Sub Start_builds_the_window_and_the_number_sets_in_the_free_edition()
         Using f As New Form1

@@ -12,7 +12,9 @@ dfile=$(mktemp)
 Xvfb -displayfd 3 -screen 0 1600x1000x24 3>"$dfile" >/dev/null 2>&1 &
 xpid=$!
 for _ in $(seq 100); do [ -s "$dfile" ] && break; sleep 0.1; done
-DISPLAY=:$(cat "$dfile") MONO_IOMAP=all mono "$runner" tests/bin/Debug/net48/BRITEREL.Tests.dll -noshadow -appdomains denied -parallel none 2>&1 | tee "$out"
+# With the default 4 MB nursery, Mono 6.8's collector now and then crashes while the many
+# Form1 windows of the run are built; a larger nursery keeps it from collecting mid-layout.
+DISPLAY=:$(cat "$dfile") MONO_IOMAP=all MONO_GC_PARAMS=nursery-size=256m mono "$runner" tests/bin/Debug/net48/BRITEREL.Tests.dll -noshadow -appdomains denied -parallel none 2>&1 | tee "$out"
 kill "$xpid" 2>/dev/null
 rm -f "$dfile"
 line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$out" | tail -n 1)
