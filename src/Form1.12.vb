@@ -49,8 +49,6 @@ Partial Public Class Form1
         If str.Length <> 3 Or Not IsNumeric(str) Then
             MsgBox("只能添加三个字符,例如XYZ", , ) : Exit Sub
         End If
-        ' The old records are cleared first; the full filter is not run.
-        dgv过滤记录.Rows.Clear()  '清空原记录
         lst.Add(str)
         过滤(lst, True)
     End Sub

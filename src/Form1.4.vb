@@ -26,7 +26,7 @@ Partial Public Class Form1
         Me.Label542.Name = ChrW(76) & ChrW(97) & ChrW(98) & ChrW(101) & ChrW(108) & ChrW(53) & ChrW(52) & ChrW(50)
         Me.Label542.Size = New System.Drawing.Size(53, 12)
         Me.Label542.TabIndex = 8
-        Me.Label542.Text = "中码范围"
+        Me.Label542.Text = ChrW(29366) & ChrW(24577)
         '
         'RadioButton146
         '
@@ -35,7 +35,7 @@ Partial Public Class Form1
         Me.RadioButton146.Name = ChrW(82) & ChrW(97) & ChrW(100) & ChrW(105) & ChrW(111) & ChrW(66) & ChrW(117) & ChrW(116) & ChrW(116) & ChrW(111) & ChrW(110) & ChrW(49) & ChrW(52) & ChrW(54)
         Me.RadioButton146.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton146.TabIndex = 6
-        Me.RadioButton146.Text = "全错"
+        Me.RadioButton146.Text = ChrW(65)
         Me.RadioButton146.UseVisualStyleBackColor = True
         '
         'RadioButton145
@@ -47,7 +47,7 @@ Partial Public Class Form1
         Me.RadioButton145.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton145.TabIndex = 4
         Me.RadioButton145.TabStop = True
-        Me.RadioButton145.Text = "全对"
+        Me.RadioButton145.Text = ChrW(68)
         Me.RadioButton145.UseVisualStyleBackColor = True
         '
         'NumericUpDown301
@@ -65,7 +65,7 @@ Partial Public Class Form1
         Me.Label541.Name = ChrW(76) & ChrW(97) & ChrW(98) & ChrW(101) & ChrW(108) & ChrW(53) & ChrW(52) & ChrW(49)
         Me.Label541.Size = New System.Drawing.Size(17, 12)
         Me.Label541.TabIndex = 2
-        Me.Label541.Text = "期"
+        Me.Label541.Text = ChrW(22825)
         '
         'ComboBox74
         '
@@ -84,7 +84,7 @@ Partial Public Class Form1
         Me.Label540.Name = ChrW(76) & ChrW(97) & ChrW(98) & ChrW(101) & ChrW(108) & ChrW(53) & ChrW(52) & ChrW(48)
         Me.Label540.Size = New System.Drawing.Size(53, 12)
         Me.Label540.TabIndex = 0
-        Me.Label540.Text = "条件类型"
+        Me.Label540.Text = ChrW(25311) & ChrW(21046)
         '
         'TabPage34
         '

@@ -199,8 +199,8 @@ Partial Module Module1
         f2(12) = "十个合" : f2(13) = "百十差" : f2(14) = "百个差" : f2(15) = "十个差"
         f2(16) = "积尾" : f2(17) = "合跨合" : f2(18) = "位积合" : f2(19) = "大小合"
         f2(20) = "012路" : f2(21) = "杀号" : f2(22) = "两码合不去重" : f2(23) = "两码"
-        ' Entries are split on spaces, "|", CRLF and the label words; empty pieces are dropped.
-        ms = 大底.Split(New String() {" ", "|", "大底", "彩", "计划", "共", "个号码", vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+        ' Entries are split on spaces, CRLF and the label words; empty pieces are dropped.
+        ms = 大底.Split(New String() {" ", "大底", "彩", "计划", "共", "个号码", vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
         ' Each name must match a public method of 条件计算 after the prefix and suffix are added, or
         ' rl is Nothing and Invoke fails.
         For i = 0 To f2.Length - 1

@@ -62,10 +62,10 @@ Partial Module Module1
         Return 组码
     End Function
     Friend Function 求直选补集(ByVal ss As String()) As String()
-        Return 混淆("0123456789", 3).Except(ss).ToArray
+        Return 直选全集.Except(ss).ToArray
     End Function
     Friend Function 求组选补集(ByVal ss As String()) As String()
-        Return 转组(混淆("0123456789", 3)).Except(转组(ss)).ToArray
+        Return 组选全集.Except(转组(ss)).ToArray
     End Function
     ''' <summary>
     ''' 各组并集中，不含该号的组数在[下限,上限]内的号码，从小到大。(0,0)为各组都有，(0,组数-1)为并集

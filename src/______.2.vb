@@ -67,9 +67,9 @@ Public Class 大底参数统计
             With Form1.dgv交集工具
                 sltAry.Clear()
                 For i As Integer = 0 To .RowCount - 1
-                    ' Only rows marked for intersection are used. Grid row i is added in step with
+                    ' Only rows marked "交集时使用" are used. Grid row i is added in step with
                     ' sltAry(i), and the later Item(…, i) writes depend on that match.
-                    If CStr(.Rows(i).Cells(0).Value) <> "" Then
+                    If CStr(.Rows(i).Cells(0).Value) = "交集时使用" Then
                         newDgv.Rows.Add(.Rows(i).Cells(3).Value)
                         sltAry.Add(.Rows(i).Cells(4).Value.ToString.Split(New String() {" "}, StringSplitOptions.RemoveEmptyEntries))
                     End If

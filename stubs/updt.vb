@@ -1,7 +1,5 @@
 ' Stand-in for the maker's separate library "updt" (not available here): the game's name,
 ' the following period numbers, and a plain HTTP GET of a page.
-Imports System.Net
-
 Namespace Global.updt
     Public Class Class1
 
@@ -34,7 +32,7 @@ Namespace Global.updt
         Public Class 返回网页源码
             ' Fetches url with an HTTP GET and decodes the body with encoding.
             Public Function 返回网页源码(ByVal url As String, ByVal encoding As System.Text.Encoding) As String
-                Using wc As New WebClient()
+                Using wc As New System.Net.WebClient()
                     wc.Encoding = encoding
                     Return wc.DownloadString(url)
                 End Using

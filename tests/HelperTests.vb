@@ -41,6 +41,7 @@ Public Class HelperTests
 
     <Fact>
     Public Sub Group_forms_and_complements()
+        生成直选全集() : 生成组选全集()
         Assert.Equal({"112", "123"}, 转组({"321", "123", "112", "211"}).ToArray)
         Dim 直补() As String = 求直选补集({"000", "999"})
         Assert.Equal(998, 直补.Length)
@@ -90,7 +91,7 @@ Public Class HelperTests
     Public Sub Kill_plan_summary_ranks_each_criterion()
         Using f As New Form1
             f.免费版 = False
-            f.TextBox50.Text = "123|456"
+            f.TextBox50.Text = "123 456"
             f.TextBox51.Text = "789"
             f.CheckBox58.Checked = Not f.CheckBox58.Checked
             f.CheckBox58.Checked = True
