@@ -74,7 +74,7 @@ Partial Public Class Form1
                         z1112 = (ls_所有原码列表结果.Item(k)).Split(" "c)
                         For k2 As Integer = 0 To z1112.Length - 1
                             r1112 = z1112(k2)
-                            ' These three types pass the code plus a flag, while the Case Else
+                            ' These two types pass the code plus a flag, while the Case Else
                             ' call passes the code alone. The argument count must match the
                             ' looked-up method's signature, or Invoke throws.
                             r1112 = rl.Invoke(dd, New Object() {r1112, Not jishu3}).ToString
@@ -89,8 +89,8 @@ Partial Public Class Form1
                         z1112 = (ls_所有原码列表结果.Item(k)).Split(" "c)
                         For k2 As Integer = 0 To z1112.Length - 1
                             r1112 = z1112(k2)
-                            ' The same routine serves both positional exclusion types, and only
-                            ' the third argument differs between them.
+                            ' The same routine serves 两码差 and 两码差0, and only the third
+                            ' argument differs between them.
                             r1112 = 条件计算.返回两码差(r1112, Not jishu3, True).ToString
                             ls_所有结果.Add(r1112)
                         Next
@@ -283,15 +283,15 @@ Partial Public Class Form1
 
         Select Case ComboBox53.Text
             ' ComboBox54 takes its items and current text from ComboBox41 for these types and from
-            ' ComboBox42 for "定位不含和值". Any other type leaves it unchanged.
-            Case "不含和值", "定位不含乘积", "不含两码差", "未识别类型1", "不含乘积", "定位含和值", "定位含乘积", "定位含两码差"
+            ' ComboBox42 for "两码差". Any other type leaves it unchanged.
+            Case "两码合", "两码差0", "两码积", "定位含和值", "定位含乘积", "定位含两码差"
                 ComboBox54.Items.Clear()
                 For i As Integer = 0 To ComboBox41.Items.Count - 1
                     ComboBox54.Items.Add(ComboBox41.Items.Item(i))
                 Next
                 ComboBox54.Text = ComboBox41.Text
 
-            Case "定位不含和值"
+            Case "两码差"
                 ComboBox54.Items.Clear()
                 For i As Integer = 0 To ComboBox42.Items.Count - 1
                     ComboBox54.Items.Add(ComboBox42.Items.Item(i))

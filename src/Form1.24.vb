@@ -158,7 +158,7 @@ Partial Public Class Form1
 
         间隔符 = 混淆("0123456789", 3)
         ' Builds one array per filter row, in grid order, with the 间隔符 entries that pass 公式检验 for
-        ' that row.
+        ' that row; in the 169 mode a row's own numbers are its array.
         For B As Integer = 0 To dgv历史过滤.RowCount - 1
             Shai大底第几期符合.Clear()
             If 判断表达 = "NNNNNNNNNNNNNNNNNNNN" Then Shai大底62期.Add(返回数字数组(True, dgv历史过滤.Item(1, B).Value.ToString, "-")) : Continue For
