@@ -120,7 +120,7 @@ Public Sub New()
         Me.CheckBox28.Name = "CheckBox28"
         Me.CheckBox28.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox28.TabIndex = 27
-        Me.CheckBox28.Text = "16"
+        Me.CheckBox28.Text = "27"
         Me.CheckBox28.UseVisualStyleBackColor = False
         '
         'CheckBox27
@@ -134,7 +134,7 @@ Public Sub New()
         Me.CheckBox27.Name = "CheckBox27"
         Me.CheckBox27.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox27.TabIndex = 26
-        Me.CheckBox27.Text = "15"
+        Me.CheckBox27.Text = "26"
         Me.CheckBox27.UseVisualStyleBackColor = False
         '
         'CheckBox26
@@ -148,7 +148,7 @@ Public Sub New()
         Me.CheckBox26.Name = "CheckBox26"
         Me.CheckBox26.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox26.TabIndex = 25
-        Me.CheckBox26.Text = "14"
+        Me.CheckBox26.Text = "25"
         Me.CheckBox26.UseVisualStyleBackColor = False
         '
         'CheckBox25
@@ -162,7 +162,7 @@ Public Sub New()
         Me.CheckBox25.Name = "CheckBox25"
         Me.CheckBox25.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox25.TabIndex = 24
-        Me.CheckBox25.Text = "13"
+        Me.CheckBox25.Text = "24"
         Me.CheckBox25.UseVisualStyleBackColor = False
         '
         'CheckBox24
@@ -176,7 +176,7 @@ Public Sub New()
         Me.CheckBox24.Name = "CheckBox24"
         Me.CheckBox24.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox24.TabIndex = 23
-        Me.CheckBox24.Text = "12"
+        Me.CheckBox24.Text = "23"
         Me.CheckBox24.UseVisualStyleBackColor = False
         '
         'CheckBox23
@@ -190,7 +190,7 @@ Public Sub New()
         Me.CheckBox23.Name = "CheckBox23"
         Me.CheckBox23.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox23.TabIndex = 22
-        Me.CheckBox23.Text = "11"
+        Me.CheckBox23.Text = "22"
         Me.CheckBox23.UseVisualStyleBackColor = False
         '
         'CheckBox22
@@ -204,7 +204,7 @@ Public Sub New()
         Me.CheckBox22.Name = "CheckBox22"
         Me.CheckBox22.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox22.TabIndex = 21
-        Me.CheckBox22.Text = "10"
+        Me.CheckBox22.Text = "21"
         Me.CheckBox22.UseVisualStyleBackColor = False
         '
         'CheckBox21
@@ -218,7 +218,7 @@ Public Sub New()
         Me.CheckBox21.Name = "CheckBox21"
         Me.CheckBox21.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox21.TabIndex = 20
-        Me.CheckBox21.Text = "09"
+        Me.CheckBox21.Text = "20"
         Me.CheckBox21.UseVisualStyleBackColor = False
         '
         'CheckBox20
@@ -232,7 +232,7 @@ Public Sub New()
         Me.CheckBox20.Name = "CheckBox20"
         Me.CheckBox20.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox20.TabIndex = 19
-        Me.CheckBox20.Text = "08"
+        Me.CheckBox20.Text = "19"
         Me.CheckBox20.UseVisualStyleBackColor = False
         '
         'CheckBox19
@@ -246,7 +246,7 @@ Public Sub New()
         Me.CheckBox19.Name = "CheckBox19"
         Me.CheckBox19.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox19.TabIndex = 18
-        Me.CheckBox19.Text = "07"
+        Me.CheckBox19.Text = "18"
         Me.CheckBox19.UseVisualStyleBackColor = False
         '
         'CheckBox18
@@ -260,7 +260,7 @@ Public Sub New()
         Me.CheckBox18.Name = "CheckBox18"
         Me.CheckBox18.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox18.TabIndex = 17
-        Me.CheckBox18.Text = "06"
+        Me.CheckBox18.Text = "17"
         Me.CheckBox18.UseVisualStyleBackColor = False
         '
         'CheckBox17
@@ -274,7 +274,7 @@ Public Sub New()
         Me.CheckBox17.Name = "CheckBox17"
         Me.CheckBox17.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox17.TabIndex = 16
-        Me.CheckBox17.Text = "05"
+        Me.CheckBox17.Text = "16"
         Me.CheckBox17.UseVisualStyleBackColor = False
         '
         'CheckBox16
@@ -288,7 +288,7 @@ Public Sub New()
         Me.CheckBox16.Name = "CheckBox16"
         Me.CheckBox16.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox16.TabIndex = 15
-        Me.CheckBox16.Text = "04"
+        Me.CheckBox16.Text = "15"
         Me.CheckBox16.UseVisualStyleBackColor = False
         '
         'CheckBox15
@@ -302,7 +302,7 @@ Public Sub New()
         Me.CheckBox15.Name = "CheckBox15"
         Me.CheckBox15.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox15.TabIndex = 14
-        Me.CheckBox15.Text = "03"
+        Me.CheckBox15.Text = "14"
         Me.CheckBox15.UseVisualStyleBackColor = False
         '
         'CheckBox14
@@ -316,7 +316,7 @@ Public Sub New()
         Me.CheckBox14.Name = "CheckBox14"
         Me.CheckBox14.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox14.TabIndex = 13
-        Me.CheckBox14.Text = "02"
+        Me.CheckBox14.Text = "13"
         Me.CheckBox14.UseVisualStyleBackColor = False
         '
         'CheckBox13
@@ -330,7 +330,7 @@ Public Sub New()
         Me.CheckBox13.Name = "CheckBox13"
         Me.CheckBox13.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox13.TabIndex = 12
-        Me.CheckBox13.Text = "01"
+        Me.CheckBox13.Text = "12"
         Me.CheckBox13.UseVisualStyleBackColor = False
         '
         'CheckBox12
@@ -344,7 +344,7 @@ Public Sub New()
         Me.CheckBox12.Name = "CheckBox12"
         Me.CheckBox12.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox12.TabIndex = 11
-        Me.CheckBox12.Text = "00"
+        Me.CheckBox12.Text = "11"
         Me.CheckBox12.UseVisualStyleBackColor = False
         '
         'CheckBox11
@@ -358,7 +358,7 @@ Public Sub New()
         Me.CheckBox11.Name = "CheckBox11"
         Me.CheckBox11.Size = New System.Drawing.Size(53, 25)
         Me.CheckBox11.TabIndex = 10
-        Me.CheckBox11.Text = "-1"
+        Me.CheckBox11.Text = "10"
         Me.CheckBox11.UseVisualStyleBackColor = False
         '
         'CheckBox10
@@ -372,7 +372,7 @@ Public Sub New()
         Me.CheckBox10.Name = "CheckBox10"
         Me.CheckBox10.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox10.TabIndex = 9
-        Me.CheckBox10.Text = "-2"
+        Me.CheckBox10.Text = "09"
         Me.CheckBox10.UseVisualStyleBackColor = False
         '
         'CheckBox9
@@ -386,7 +386,7 @@ Public Sub New()
         Me.CheckBox9.Name = "CheckBox9"
         Me.CheckBox9.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox9.TabIndex = 8
-        Me.CheckBox9.Text = "-3"
+        Me.CheckBox9.Text = "08"
         Me.CheckBox9.UseVisualStyleBackColor = False
         '
         'CheckBox8
@@ -400,7 +400,7 @@ Public Sub New()
         Me.CheckBox8.Name = "CheckBox8"
         Me.CheckBox8.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox8.TabIndex = 7
-        Me.CheckBox8.Text = "-4"
+        Me.CheckBox8.Text = "07"
         Me.CheckBox8.UseVisualStyleBackColor = False
         '
         'CheckBox7
@@ -414,7 +414,7 @@ Public Sub New()
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox7.TabIndex = 6
-        Me.CheckBox7.Text = "-5"
+        Me.CheckBox7.Text = "06"
         Me.CheckBox7.UseVisualStyleBackColor = False
         '
         'CheckBox6
@@ -428,7 +428,7 @@ Public Sub New()
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox6.TabIndex = 5
-        Me.CheckBox6.Text = "-6"
+        Me.CheckBox6.Text = "05"
         Me.CheckBox6.UseVisualStyleBackColor = False
         '
         'CheckBox5
@@ -442,7 +442,7 @@ Public Sub New()
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox5.TabIndex = 4
-        Me.CheckBox5.Text = "-7"
+        Me.CheckBox5.Text = "04"
         Me.CheckBox5.UseVisualStyleBackColor = False
         '
         'CheckBox4
@@ -456,7 +456,7 @@ Public Sub New()
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox4.TabIndex = 3
-        Me.CheckBox4.Text = "-8"
+        Me.CheckBox4.Text = "03"
         Me.CheckBox4.UseVisualStyleBackColor = False
         '
         'CheckBox3
@@ -470,7 +470,7 @@ Public Sub New()
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox3.TabIndex = 2
-        Me.CheckBox3.Text = "-9"
+        Me.CheckBox3.Text = "02"
         Me.CheckBox3.UseVisualStyleBackColor = False
         '
         'CheckBox2
@@ -484,7 +484,7 @@ Public Sub New()
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox2.TabIndex = 1
-        Me.CheckBox2.Text = "-10"
+        Me.CheckBox2.Text = "01"
         Me.CheckBox2.UseVisualStyleBackColor = False
         '
         'CheckBox1
@@ -498,7 +498,7 @@ Public Sub New()
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(41, 25)
         Me.CheckBox1.TabIndex = 0
-        Me.CheckBox1.Text = "-11"
+        Me.CheckBox1.Text = "00"
         Me.CheckBox1.UseVisualStyleBackColor = False
         '
         'Button8

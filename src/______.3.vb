@@ -47,7 +47,7 @@ Public Class 快速输入和值
     End Sub
     ''' <summary>
     ''' Like the other group buttons, this only adds ticks and never clears any; here it ticks 14 to
-    ''' 16.
+    ''' 27.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         For Each c As CheckBox In GroupBox1.Controls
@@ -65,8 +65,6 @@ Public Class 快速输入和值
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         For Each c As CheckBox In GroupBox1.Controls
-            ' VB Mod keeps the dividend's sign, so -11 Mod 2 is -1 and negative odd values count
-            ' as odd.
             If CInt(c.Text) Mod 2 <> 0 Then
                 c.Checked = True
             End If
@@ -82,8 +80,8 @@ Public Class 快速输入和值
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim str As New Generic.List(Of String)
-        ' The designer added CheckBox28 first, so index 0 is "16". Walking backwards writes the
-        ' values ascending, e.g. "-11,-10,...,16".
+        ' The designer added CheckBox28 first, so index 0 is "27". Walking backwards writes the
+        ' values ascending, e.g. "00,01,...,27".
         For i As Integer = GroupBox1.Controls.Count - 1 To 0 Step -1
             Dim c As CheckBox = GroupBox1.Controls(i)
             If c.Visible And c.Checked Then
