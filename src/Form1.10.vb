@@ -174,11 +174,10 @@ Partial Public Class Form1
 
         With dgv
 
-            ' Walk backwards because each Remove shrinks SelectedRows, and the lower indices stay
-            ' valid.
-            For i = .SelectedRows.Count - 1 To 0 Step -1
+            ' Takes the selected rows first: under Mono, SelectedRows does not follow a removal.
+            For Each r As DataGridViewRow In .SelectedRows.Cast(Of DataGridViewRow).ToList
 
-                .Rows.Remove(.SelectedRows(i))
+                .Rows.Remove(r)
 
             Next
         End With
@@ -280,9 +279,9 @@ Partial Public Class Form1
 
     Private Sub Button77_Click(sender As System.Object, e As System.EventArgs) Handles Button77.Click
         With dgv交集工具
-            For i = .SelectedRows.Count - 1 To 0 Step -1
+            For Each r As DataGridViewRow In .SelectedRows.Cast(Of DataGridViewRow).ToList
 
-                .Rows.Remove(.SelectedRows(i))
+                .Rows.Remove(r)
 
             Next
         End With
@@ -363,7 +362,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub Button51_Click(sender As System.Object, e As System.EventArgs) Handles Button45.Click, Button46.Click, Button47.Click, Button48.Click, Button52.Click, Button53.Click, Button54.Click
+    Private Sub Button51_Click(sender As System.Object, e As System.EventArgs) Handles Button45.Click, Button46.Click, Button47.Click, Button48.Click, Button51.Click, Button52.Click, Button53.Click, Button54.Click
         Dim bt As Button = sender
         ' The button must sit in a container placed directly on a TabPage. A tab titled A loads
         ' from 配置保存\A旧版 under the program folder.

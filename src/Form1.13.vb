@@ -97,6 +97,7 @@ Partial Public Class Form1
                     奖号column.Name = 奖号column.HeaderText
                     dgv.Columns.Add(奖号column.Clone)
                 Next
+                For Each c As DataGridViewColumn In dgv.Columns : c.HeaderCell = New DataGridViewColumnHeaderCell With {.Value = c.Name} : Next ' Mono: a clone shares its header cell
                 aTabControl.TabPages(aTabControl.TabPages.Count - 1).Controls.Add(dgv)
             Next
 
@@ -302,10 +303,9 @@ Partial Public Class Form1
     Private Sub Button346_Click(sender As Object, e As EventArgs) Handles Button346.Click
         Dim aGroupBox As GroupBox = CType(sender, Button).Parent
         Dim aDataGridView As DataGridView = 找控件组(aGroupBox, "DataGridView")(0)
-        ' Removing from the last selected row back keeps the remaining SelectedRows indexes valid
-        ' as the collection shrinks.
-        For i As Integer = aDataGridView.SelectedRows.Count - 1 To 0 Step -1
-            aDataGridView.Rows.Remove(aDataGridView.SelectedRows(i))
+        ' Takes the selected rows first: under Mono, SelectedRows does not follow a removal.
+        For Each r As DataGridViewRow In aDataGridView.SelectedRows.Cast(Of DataGridViewRow).ToList
+            aDataGridView.Rows.Remove(r)
         Next
         ' Renumbers the first column 1 to n so it has no gaps after removal.
         For j As Integer = 0 To aDataGridView.RowCount - 1

@@ -343,10 +343,10 @@ Partial Public Class Form1
         Dim dgv大底 As DataGridView
         dgv大底 = TabControl4.SelectedTab.Controls(0)
 
-        ' Rows are removed from the end backwards because removing a row changes SelectedRows. The
-        ' rows are then renumbered from 1.
-        For i As Integer = dgv大底.SelectedRows.Count - 1 To 0 Step -1
-            dgv大底.Rows.Remove(dgv大底.SelectedRows(i))
+        ' The selected rows are taken first, since under Mono SelectedRows does not follow a removal.
+        ' The rows are then renumbered from 1.
+        For Each r As DataGridViewRow In dgv大底.SelectedRows.Cast(Of DataGridViewRow).ToList
+            dgv大底.Rows.Remove(r)
         Next
 
         For i As Integer = 0 To dgv大底.RowCount - 1

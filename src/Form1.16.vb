@@ -145,6 +145,7 @@ Partial Public Class Form1
                 t1.Name = t1.HeaderText
                 dv.Columns.Add(CType(t1.Clone, DataGridViewColumn))
             Next
+            For Each c As DataGridViewColumn In dv.Columns : c.HeaderCell = New DataGridViewColumnHeaderCell With {.Value = c.Name} : Next ' Mono: a clone shares its header cell
 
             选项卡控件容器.TabPages(选项卡控件容器.TabPages.Count - 1).Controls.Add(dv)
 

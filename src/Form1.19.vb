@@ -246,6 +246,7 @@ Partial Public Class Form1
             ' carries the sort and size settings made above.
             pm.Columns.Add(Column.Clone)
         Next
+        For k = 2 To pm.ColumnCount - 1 : pm.Columns(k).HeaderCell = New DataGridViewColumnHeaderCell With {.Value = pm.Columns(k).Name} : Next ' Mono: a clone shares its header cell
 
         If cx.彩票名称.Contains("少數民族") OrElse cx.彩票名称.Contains("極速老少數") Then
             ' Takes the last 出书周期 rows. For 10 rows and a period of 3, that is rows 7 to 9.

@@ -345,7 +345,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub QQ_Button2_Click(sender As Object, e As EventArgs) Handles QQ_Button2.Click
-        For Each r As DataGridViewRow In QQ_dgv1.SelectedRows
+        For Each r As DataGridViewRow In QQ_dgv1.SelectedRows.Cast(Of DataGridViewRow).ToList
             QQ_dgv1.Rows.Remove(r)
         Next
     End Sub

@@ -193,6 +193,7 @@ Partial Public Class Form1
                     cln.HeaderText = clnID.ToString : cln.Name = cln.HeaderText
                     .Columns.Add(CType(cln.Clone, DataGridViewTextBoxColumn))
                 Next clnID
+                For Each c As DataGridViewColumn In .Columns : c.HeaderCell = New DataGridViewColumnHeaderCell With {.Value = If(c.Name = "", "期数", c.Name)} : Next ' Mono: a clone shares its header cell
                 .Columns(0).Frozen = True
 
                 ' This needs 历史几期内 to be no larger than dgv奖号.RowCount, or the start index goes

@@ -207,10 +207,9 @@ Partial Public Class Form1
     End Sub
     Private Sub Button578_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button578.Click
         With dgv大底走势导入
-            ' Removes from the end, so the earlier indexes of SelectedRows remain valid while rows
-            ' are taken out.
-            For i As Integer = .SelectedRows.Count - 1 To 0 Step -1
-                .Rows.Remove(.SelectedRows(i))
+            ' Takes the selected rows first: under Mono, SelectedRows does not follow a removal.
+            For Each r As DataGridViewRow In .SelectedRows.Cast(Of DataGridViewRow).ToList
+                .Rows.Remove(r)
             Next
         End With
     End Sub

@@ -21,9 +21,9 @@ Public Class ConditionTabTests
             Application.DoEvents()
             Dim dgv = f.dgv多组不定位匹配2
             f.ComboBox28.SelectedIndex = 1
-            f.TextBox25.Text = "123 456"
+            f.TextBox25.Text = "123 456 789"
             f.Button119.PerformClick()
-            Assert.Equal(2, dgv.RowCount)
+            Assert.Equal(3, dgv.RowCount)
             Assert.Equal({"123", "1", "True"}, dgv.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray())
             Assert.Equal("", f.TextBox25.Text)
 
@@ -34,9 +34,12 @@ Public Class ConditionTabTests
             Assert.Equal("3", dgv.Rows(1).Cells(1).Value)
             Assert.Equal("1", dgv.Rows(0).Cells(1).Value)
 
+            dgv.ClearSelection()
+            dgv.Rows(0).Selected = True
+            dgv.Rows(2).Selected = True
             f.Button118.PerformClick()
             Assert.Equal(1, dgv.RowCount)
-            Assert.Equal("123", dgv.Rows(0).Cells(0).Value)
+            Assert.Equal("456", dgv.Rows(0).Cells(0).Value)
         End Using
     End Sub
 
@@ -81,11 +84,15 @@ Public Class ConditionTabTests
             Dim hidden As String = Nothing
             Using 等对话框(Of 快速输入和值)(Sub(d)
                                            hidden = String.Join(",", d.GroupBox1.Controls.Cast(Of CheckBox)().Where(Function(c) Not c.Visible).Select(Function(c) c.Name).OrderBy(Function(n) n))
-                                           d.Close()
+                                           For Each c As CheckBox In d.GroupBox1.Controls
+                                               c.Checked = c.Text = "05" OrElse c.Text = "21"
+                                           Next
+                                           d.Button8.PerformClick()
                                        End Sub)
                 调用(f, "TextBox19_doubleClick", f.TextBox19, EventArgs.Empty)
             End Using
             Assert.Equal("CheckBox23,CheckBox24,CheckBox25,CheckBox26,CheckBox27,CheckBox28", hidden)
+            Assert.Equal("05,21", f.TextBox19.Text)
         End Using
     End Sub
 
