@@ -244,14 +244,9 @@ Partial Module Module1
         Return False
     End Function
     Friend Function 中胆(ByVal 奖号 As String, ByVal 胆码 As String, ByVal 范围 As String) As Boolean
-        Dim n As Integer
-        For ii As Integer = 0 To 胆码.Length - 1
-            ' Each character of 胆码 is counted separately, so a repeated key digit counts twice;
-            ' "123" against "15" gives 1.
-            If 奖号.Contains(胆码(ii)) Then
-                n += 1
-            End If
-        Next
+        ' Each character of 胆码 is counted separately, so a repeated key digit counts twice;
+        ' "123" against "15" gives 1.
+        Dim n As Integer = 返回中胆个数(奖号, 胆码)
         ' Allowed counts are a digit string matched by substring, so "023" accepts 0, 2 or 3.
         If 范围.Contains(n.ToString) Then Return True
         Return False

@@ -7,9 +7,9 @@ Public Class 快速输入定位两码
     End Sub
     Private Sub 快速输入两码_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim items As New List(Of String)
-        Dim ss() As String = "00,01,02,03,04,05,06,07,08,09,10,11,12,13,14,15,16,17,18,19,20,21,22,23,24,25,26,27,28,29,30,31,32,33,34,35,36,37,38,39,40,41,42,43,44,45,46,47,48".Split(","c)
+        Dim ss() As String = 两码表()
         items = ss.ToList
-        摆控件(GroupBox1, 5, 20, 53, 25, items, GroupBox1) : Dim words() As String = tb.Text.Split({" ", "　"}, StringSplitOptions.RemoveEmptyEntries)
+        摆控件(GroupBox1, 5, 20, 53, 25, items, GroupBox1) : Dim words() As String = tb.Text.Split({" ", "　"}, StringSplitOptions.RemoveEmptyEntries).Select(Function(w) 规范(w)).ToArray
         For Each ck As CheckBox In GroupBox1.Controls
             AddHandler ck.CheckedChanged, AddressOf CheckBox_CheckedChanged
             ' The handler must be attached before Checked is set, so that unticking a box that
@@ -18,6 +18,16 @@ Public Class 快速输入定位两码
             If words.Contains(ck.Text) Then ck.Checked = True Else ck.Checked = False
         Next
     End Sub
+    ''' <summary>
+    ''' The codes offered, one box each, and how a code typed in tb reads on its box; 快速输入不定位两码
+    ''' overrides both.
+    ''' </summary>
+    Protected Overridable Function 两码表() As String()
+        Return "00,01,02,03,04,05,06,07,08,09,10,11,12,13,14,15,16,17,18,19,20,21,22,23,24,25,26,27,28,29,30,31,32,33,34,35,36,37,38,39,40,41,42,43,44,45,46,47,48".Split(","c)
+    End Function
+    Protected Overridable Function 规范(ByVal 码 As String) As String
+        Return 码
+    End Function
     Private Sub 摆控件(ByVal 容器 As GroupBox, ByVal 左边距 As Integer, ByVal 上边距 As Integer, ByVal 宽度 As Integer, ByVal 高度 As Integer, ByVal 文本内容 As List(Of String), ByVal c As Control)
         Dim 取值 As Integer
         With 容器
