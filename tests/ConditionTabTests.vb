@@ -2,17 +2,6 @@
 Public Class ConditionTabTests
     Inherits Form1Test
 
-    ' Runs 动作 on the first open form of type T once it shows; 动作 must close it.
-    Private Shared Function 等对话框(Of T As Form)(动作 As Action(Of T)) As Timer
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                Dim dlg = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                If dlg IsNot Nothing AndAlso dlg.Visible Then tm.Stop() : 动作(dlg)
-                            End Sub
-        tm.Start()
-        Return tm
-    End Function
-
     <Fact>
     Public Sub 多组不定位匹配2_adds_rows_sets_their_range_and_deletes_them()
         Using f As New Form1

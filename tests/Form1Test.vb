@@ -13,6 +13,17 @@ Public MustInherit Class Form1Test
         启动标识 = False
     End Sub
 
+    ' Runs 动作 on the first open form of type T once it shows; 动作 must close it.
+    Protected Shared Function 等对话框(Of T As Form)(动作 As Action(Of T)) As Timer
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim dlg = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                If dlg IsNot Nothing AndAlso dlg.Visible Then tm.Stop() : 动作(dlg)
+                            End Sub
+        tm.Start()
+        Return tm
+    End Function
+
     ' Calls a private handler of the form, as its control would.
     Protected Shared Sub 调用(f As Form, 名称 As String, ParamArray 参数() As Object)
         f.GetType().GetMethod(名称, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, 参数)

@@ -70,23 +70,14 @@ Public Class RulePageTests
     ' Shows 公式历史 through Button403 and returns the picks of its first formula, one per draw.
     Private Shared Function 公式历史选号(f As Form1) As List(Of String)
         Dim 选号 As New List(Of String)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each fm As Form In Application.OpenForms
-                                   If TypeOf fm Is 公式历史 Then
-                                       t.Stop()
-                                       Dim dgv As DataGridView = CType(fm, 公式历史).dgv1
-                                       For r As Integer = 0 To dgv.RowCount - 2
-                                           选号.Add(dgv(2, r).Value.ToString)
-                                       Next
-                                       fm.Close()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        f.Button403.PerformClick()
-        t.Dispose()
+        Using 等对话框(Of 公式历史)(Sub(d)
+                                    For r As Integer = 0 To d.dgv1.RowCount - 2
+                                        选号.Add(d.dgv1(2, r).Value.ToString)
+                                    Next
+                                    d.Close()
+                                End Sub)
+            f.Button403.PerformClick()
+        End Using
         Return 选号
     End Function
 
