@@ -13,6 +13,17 @@ Public MustInherit Class Form1Test
         启动标识 = False
     End Sub
 
+    ' Appends the draws to dgv奖号 as period / numbers rows (the history grid has these two columns).
+    Protected Shared Sub 填奖号(f As Form1, ParamArray 奖号 As String())
+        With f.dgv奖号
+            .AllowUserToAddRows = False
+            If .ColumnCount = 0 Then .Columns.Add("期号", "期号") : .Columns.Add("奖号", "奖号")
+            For Each s In 奖号
+                .Rows.Add((2026001 + .RowCount).ToString, s)
+            Next
+        End With
+    End Sub
+
     ' Runs 动作 on the first open form of type T once it shows; 动作 must close it.
     Protected Shared Function 等对话框(Of T As Form)(动作 As Action(Of T)) As Timer
         Dim tm As New Timer With {.Interval = 100}

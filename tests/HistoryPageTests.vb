@@ -11,17 +11,6 @@ Public Class HistoryPageTests
         Return f
     End Function
 
-    Private Shared Sub 填奖号(f As Form1, ParamArray 奖号() As String)
-        With f.dgv奖号
-            .AllowUserToAddRows = False
-            If .ColumnCount = 0 Then .Columns.Add("期号", "期号") : .Columns.Add("奖号", "奖号")
-            .Rows.Clear()
-            For i = 0 To 奖号.Length - 1
-                .Rows.Add((2024001 + i).ToString, 奖号(i))
-            Next
-        End With
-    End Sub
-
     <Fact>
     Public Sub 分组容错_intersects_two_groups_as_by_hand()
         Using f = 开页(Function(x) x.TabPage34)

@@ -2,17 +2,6 @@
 Public Class PlanPageTests
     Inherits Form1Test
 
-    ' Puts the draws into dgv奖号 as period / numbers rows (the history grid has these two columns).
-    Private Shared Sub 填奖号(f As Form1, ParamArray 奖号 As String())
-        With f.dgv奖号
-            .AllowUserToAddRows = False
-            If .ColumnCount = 0 Then .Columns.Add("期号", "期号") : .Columns.Add("奖号", "奖号")
-            For Each s In 奖号
-                .Rows.Add((2026001 + .RowCount).ToString, s)
-            Next
-        End With
-    End Sub
-
     <Fact>
     Public Sub A_plan_whose_number_comes_up_in_the_next_draw_settles_as_a_hit()
         Using f As New Form1
