@@ -231,7 +231,7 @@ Partial Public Class Form1
                 ' Only the first cell of each selected row is copied, one per line.
                 str.AppendLine(.SelectedRows(i).Cells(0).Value)
             Next
-            My.Computer.Clipboard.SetText(str.ToString)
+            If str.Length > 0 Then My.Computer.Clipboard.SetText(str.ToString)
         End With
     End Sub
 
