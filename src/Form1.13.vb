@@ -32,6 +32,7 @@ Partial Public Class Form1
         Dim 命中率上限 As Double = CDbl(CType(controls(2), NumericUpDown).Value / 100)
         ' Checked before the button text or any grid changes.
         If 命中率上限 < 命中率下限 Then MsgBox("命中率上限必须大于或等于命中率下限") : Exit Sub
+        If 周期 > Me.dgv奖号.RowCount Then MsgBox("周期不能大于历史奖号行数") : Exit Sub
         Dim 前 As Integer = CInt(CType(controls(3), NumericUpDown).Value)
         Dim 位数 As Integer = CInt(CType(controls(4), NumericUpDown).Value)
         选组数(0) = CInt(CType(controls(5), NumericUpDown).Value)
@@ -117,8 +118,7 @@ Partial Public Class Form1
                 ' growing.
                 Rnd(-方案数)
                 单组奖号集.Clear()
-                ' The window is the last 周期 rows; a 周期 larger than the row count gives a negative
-                ' index.
+                ' The window is the last 周期 rows.
                 For j As Integer = Me.dgv奖号.RowCount - 周期 To Me.dgv奖号.RowCount - 1
                     历史奖号 = dgv奖号.Item(1, j).Value.ToString
                     单组奖号集.Add(历史奖号)
@@ -256,9 +256,9 @@ Partial Public Class Form1
             Dim 组推dgv As DataGridView = 总控件.TabPages(idx).Controls(0)
             组推dgv.Rows.Clear()
 
-            ' Source rows are taken in chunks of 推荐行数; a row count not divisible by it reads past
-            ' the end. With 推荐行数 3, 9 source rows give 3 rows in group 1 and 1 in group 2.
-            For sno As Integer = 0 To 组源dgv.RowCount - 1 Step 推荐行数
+            ' Source rows are taken in chunks of 推荐行数; only complete chunks are used. With 推荐行数
+            ' 3, 9 source rows give 3 rows in group 1 and 1 in group 2.
+            For sno As Integer = 0 To 组源dgv.RowCount - 推荐行数 Step 推荐行数
                 str至尾.Clear()
                 For rno As Integer = sno To sno + 推荐行数 - 1
 
