@@ -75,7 +75,7 @@ Partial Public Class Form1
                     End Select
 
                 Else
-                    Select Case 彩票名称
+                    Select Case cob.Text
                         Case "第二位", "第三位", "第四位", "万位", "千位", "百位"
                             '组合方向相同
                             For i As Integer = 0 To dgv大底.Rows.Count - 1
@@ -120,7 +120,7 @@ Partial Public Class Form1
             End If
         End If
         If s <> "" Then
-            ' Any failure below is silently swallowed and skips every later step, including the
+            ' Any failure below is reported and skips every later step, including the
             ' trend updates.
             Try
                 dgv奖号.FirstDisplayedScrollingRowIndex = dgv奖号.RowCount - 1
@@ -144,6 +144,7 @@ Partial Public Class Form1
                 Call 统计大底走势()
                 Call 显示大底走势历史详情()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -174,7 +175,7 @@ Partial Public Class Form1
             Dim 是否分组 As String = TabControl4.TabPages(k).Text
 
             Dim 控件组 = 找控件组(g组合, "NumericUpDown")
-            Dim last期数 As Integer = CType(控件组(0), NumericUpDown).Value
+            Dim last期数 As Integer = Math.Min(CType(控件组(0), NumericUpDown).Value, dgv奖号.RowCount)
             Dim 最小金额 As Double = CType(控件组(1), NumericUpDown).Value / 100
             Dim 中就停 As Double = CType(控件组(2), NumericUpDown).Value / 100
             Dim 期数 As Integer = CType(控件组(3), NumericUpDown).Value
@@ -209,7 +210,7 @@ Partial Public Class Form1
 
             gs大底.Clear()
 
-            ' This needs at least last期数 rows in dgv奖号, or the start index goes below zero.
+            ' The last last期数 draws, at most every row of dgv奖号.
             For j As Integer = dgv奖号.RowCount - last期数 To dgv奖号.RowCount - 1
                 Dim ss = dgv奖号(1, j).Value.ToString
                 gs大底.Add(ss)
@@ -318,9 +319,9 @@ Partial Public Class Form1
                 dgv大底(3, 模拟期数).Value = 投注结果
                 ToolStripStatusLabel1.Text = 是否分组 & ": ' "
 
-                ' DoEvents lets the status label repaint during a long run, but it also lets other
-                ' events run, including another click on this button.
-                Application.DoEvents()
+                ' Refresh repaints the status label during a long run without letting other
+                ' events run.
+                ToolStripStatusLabel1.Owner.Refresh()
             Next
 
 
@@ -332,7 +333,7 @@ Partial Public Class Form1
             Next
             ToolStripStatusLabel1.Text = 是否分组 & ": 大底模拟完毕"
 
-            Application.DoEvents()
+            ToolStripStatusLabel1.Owner.Refresh()
 
         Next
     End Sub
