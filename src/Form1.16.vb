@@ -42,6 +42,7 @@ Partial Public Class Form1
         上限 = Convert.ToDouble(CType(cool(2), NumericUpDown).Value / 100)
         ' The controls hold percentages, and the bounds are fractions of 期数.
         If (上限 < 下限) Then MsgBox("上限不能小于下限") : Return
+        If (期数 > dgv奖号.RowCount) Then MsgBox("期数不能大于开奖记录数") : Return
 
 
         Dim 号码集 As Integer = Convert.ToInt32(CType(cool(3), NumericUpDown).Value)
