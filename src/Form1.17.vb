@@ -168,9 +168,9 @@ Partial Public Class Form1
             dgv1 = tab_内码.TabPages(j - 1).Controls(0)
             dgv2 = tab_内码.TabPages(j).Controls(0)
             dgv2.Rows.Clear()
-            ' Rows are taken zuhe at a time. The inner loop always reads zuhe rows, so the
-            ' previous tab's row count has to be a multiple of zuhe.
-            For i As Integer = 0 To dgv1.RowCount - 1 Step zuhe
+            ' Rows are taken zuhe at a time. The inner loop always reads zuhe rows, so only
+            ' complete groups of the previous tab's rows are used.
+            For i As Integer = 0 To dgv1.RowCount - zuhe Step zuhe
                 ls_所有原码列表结果.Clear()
                 For j2 As Integer = i To i + zuhe - 1
                     r1112 = dgv1("前3", j2).Value.ToString
@@ -251,6 +251,7 @@ Partial Public Class Form1
             Next
             dgv2 = Nothing
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
