@@ -45,9 +45,9 @@ Partial Public Class Form1
 
                     .Rows.Add(.RowCount + 1, sNums(i))
                 Next
-                ' With an empty grid this is -1 and throws, and the Catch then skips the count
-                ' label below.
-                .FirstDisplayedScrollingRowIndex = .RowCount - 1
+                ' With an empty grid there is no row to scroll to, so scrolling is skipped and the
+                ' count label below is still updated.
+                If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
                 GroupBox138.Text = "条-选(" & .RowCount & ")"
             End With
         Catch ex As Exception
@@ -110,6 +110,7 @@ Partial Public Class Form1
                 ' Only set for page-based types; for the named types it stays False.
                 bln需间隔 = CheckBox240.Checked
         End Select
+        选号 = Math.Min(选号, dgv奖号.RowCount)
         Dim txt间隔 As String = ComboBox75.Text
         With dgv条件提取
             Con.Clear()
