@@ -23,7 +23,7 @@ Partial Public Class Form1
                     ' after the existing groups.
                     .Rows.Add(.RowCount + 1, a号码(i))
                 Next
-                .FirstDisplayedScrollingRowIndex = .RowCount - 1
+                If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
                 GroupBox140.Text = "分组数据 共计" & .RowCount
             End With
         Catch ex As Exception
