@@ -65,7 +65,7 @@ Partial Public Class Form1
                         ' counting up from the rows already there.
                         .Rows.Add(.RowCount + 1, Join(CCC2, "-"))
                     Next colID
-                    .FirstDisplayedScrollingRowIndex = .RowCount - 1
+                    If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
                     GroupBox158.Text = "历史过滤：" & CStr(.RowCount)
                 End With
             Else
@@ -73,7 +73,7 @@ Partial Public Class Form1
                     For colID As Integer = 0 To CCC1.Length - 1
                         .Rows.Add(.RowCount + 1, CCC1(colID))
                     Next colID
-                    .FirstDisplayedScrollingRowIndex = .RowCount - 1
+                    If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
                     GroupBox158.Text = "历史过滤：" & CStr(.RowCount)
                 End With
             End If
@@ -145,7 +145,7 @@ Partial Public Class Form1
         Dim Val012Max() As Integer = {729, 243, 27}
 
         Dim Shai大底 As New List(Of String()), Shai大底第几期符合 As New List(Of String), Shai大底62期 As New List(Of String()), Dic大底 As New List(Of String()), Shai大底组合 As New List(Of List(Of String()))
-        Dim 历史几期内 As Integer = CInt(NumericUpDown312.Value), 中出 As Integer = CInt(NumericUpDown359.Value), 排除 As Integer = CInt(NumericUpDown357.Value)
+        Dim 历史几期内 As Integer = CInt(M.Min(NumericUpDown312.Value, dgv奖号.RowCount)), 中出 As Integer = CInt(NumericUpDown359.Value), 排除 As Integer = CInt(NumericUpDown357.Value)
         Dim OKNG, 间隔符(), str1() As String, 判断条件, 判断表达 As String
         Dim 是否包含相同的数 As Boolean = CheckBox227.Checked
         If RadioButton151.Checked = True Then
@@ -187,7 +187,7 @@ Partial Public Class Form1
                 cln.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
                 cln.HeaderText = "期数" : cln.FillWeight = 1
                 .Columns.Add(CType(cln.Clone, DataGridViewTextBoxColumn))
-                For clnID As Integer = 1 To Shai大底组合.Count
+                For clnID As Integer = 1 To If(判断表达 = "NNNNNNNNNNNNNNNNNNNN", Shai大底62期.Count, Shai大底组合.Count)
                     ' Columns are named by their 1-based group index, and cells are later looked
                     ' up by (i + 1).ToString.
                     cln.HeaderText = clnID.ToString : cln.Name = cln.HeaderText
@@ -196,8 +196,7 @@ Partial Public Class Form1
                 For Each c As DataGridViewColumn In .Columns : c.HeaderCell = New DataGridViewColumnHeaderCell With {.Value = If(c.Name = "", "期数", c.Name)} : Next ' Mono: a clone shares its header cell
                 .Columns(0).Frozen = True
 
-                ' This needs 历史几期内 to be no larger than dgv奖号.RowCount, or the start index goes
-                ' negative.
+                ' 历史几期内 is at most the row count of dgv奖号, so the start index is not negative.
                 For R As Integer = dgv奖号.RowCount - 历史几期内 To dgv奖号.RowCount - 1
                     .Rows.Add(dgv奖号.Rows(R).Cells(0).Value)
                 Next R
@@ -339,6 +338,7 @@ Partial Public Class Form1
                 Next i
                 .FirstDisplayedScrollingRowIndex = .RowCount - 1
             End If
+            grpht.Dispose()
         End With
 
     End Sub
