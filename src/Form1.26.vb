@@ -552,6 +552,7 @@ Partial Public Class Form1
             ww.FirstDisplayedScrollingRowIndex = ww.RowCount - 1
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
