@@ -324,6 +324,7 @@ Partial Public Class Form1
                 For i As Integer = 0 To s.Length - 1
                     If My.Computer.FileSystem.GetFileInfo(s(i)).Extension <> ".txt" Then
                         MsgBox("跳过了一个非Txt文件。")
+                        Continue For
                     End If
                     str = My.Computer.FileSystem.ReadAllText(s(i), System.Text.Encoding.GetEncoding("gb2312"))
                     lst = 返回数字数组(True, str, "#30#")
