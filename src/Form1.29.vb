@@ -168,7 +168,7 @@ Partial Public Class Form1
     ''' header and name must both stay "CHBL".
     ''' </summary>
     Private Sub dgv冷热排序_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv冷热排序.CellClick
-        If dgv冷热排序.Columns(e.ColumnIndex).HeaderText = "CHBL" Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso dgv冷热排序.Columns(e.ColumnIndex).HeaderText = "CHBL" Then
             If CStr(dgv冷热排序.Item(e.ColumnIndex, e.RowIndex).Value) = "√" Then
                 dgv冷热排序.Item(e.ColumnIndex, e.RowIndex).Value = ""
                 Exit Sub
