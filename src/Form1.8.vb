@@ -32,6 +32,7 @@ Partial Public Class Form1
         Dim tt As New Thread(New ThreadStart(AddressOf gb))
         Dim f As New updt.Class1.返回网页源码
         Try
+            Dim v As String = FileVersionInfo.GetVersionInfo(Application.StartupPath & "\BRITEREL.exe").FileVersion
             With My.Computer.FileSystem
                 If .FileExists(Application.StartupPath & "\BRITEREL.exe") Then
                     Try
@@ -48,8 +49,8 @@ Partial Public Class Form1
             End With
             Try
                 s = f.返回网页源码("http://update.example/版本.txt", Encoding.UTF8)
-                If IsNumeric(s) AndAlso CDbl(s.Substring(0, 3)) > CDbl(FileVersionInfo.GetVersionInfo(Application.StartupPath & "\BRITEREL.exe").FileVersion.Substring(0, 3)) Then
-                    If CDbl(FileVersionInfo.GetVersionInfo(Application.StartupPath & "\BRITEREL.exe").FileVersion.Substring(0, 3)) <= 1.6 Then
+                If IsNumeric(s) AndAlso Version.Parse(If(s.Contains("."), s.Trim(), s.Trim() & ".0")) > Version.Parse(v) Then
+                    If Version.Parse(v) < New Version(1, 7) Then
                         Process.Start("http://www.lotterytool.example/")
                         tt.Start()
                         MsgBox("升级新版本程序！旧版本无法在线直接升级，需要明白下载新的程序，覆盖原所有文件，可以保留下WT彩软RADOM文件。新版本页面已打开，程序将自动退出！")
