@@ -169,6 +169,9 @@ Partial Module Module1
         Dim g As Graphics = Graphics.FromImage(ImgBitmap)
         ' Draws a diagonal from top-left to bottom-right across a bitmap sized to the control.
         g.DrawLine(pp2, 0, 0, ImgBitmap.Width, ImgBitmap.Height)
+        g.Dispose()
+        pp2.Dispose()
+        ff.Dispose()
         Return ImgBitmap
     End Function
     ''' <summary>
