@@ -60,7 +60,7 @@ Partial Module Module1
         Dim 位置 As New List(Of Point)
         找控件组递归(容器, 类型关键字, lst)
         For i = 0 To lst.Count - 1
-            位置.Add(lst.Item(i).PointToScreen(lst.Item(i).Location))
+            位置.Add(lst.Item(i).PointToScreen(Point.Empty))
         Next
         ' Bubble sort that swaps controls and positions together so each position stays paired
         ' with its control; equal positions keep discovery order.
