@@ -23,22 +23,21 @@ Partial Module Module1
                 isEnLarged = True
             End If
             If colNameCollection.Contains(colname) Then
-                ' The span is measured only when the first column listed in the group is painted.
-                ' The other members reuse the module-level ctop, cleft, cwidth and cheight, so
-                ' that column must paint before them.
-                If colNameCollection.IndexOf(colname) = 0 Then
-                    ctop = e.CellBounds.Top
-                    cleft = e.CellBounds.Left
-                    cwidth = e.CellBounds.Width
-                    ' Assigning to an Integer rounds half to even, e.g. a 45-pixel cell gives 22.
-                    cheight = e.CellBounds.Height / 2
-                    For Each str As String In colNameCollection
-                        If str.Equals(colname) Then
-                        Else
-                            cwidth += dgv.Columns(str).Width
-                        End If
-                    Next
-                End If
+                ' The span is measured again for each member, working back from this column's
+                ' bounds to the left edge of the group, and stored in the module-level ctop,
+                ' cleft, cwidth and cheight.
+                ctop = e.CellBounds.Top
+                cleft = e.CellBounds.Left
+                cwidth = e.CellBounds.Width
+                ' Assigning to an Integer rounds half to even, e.g. a 45-pixel cell gives 22.
+                cheight = e.CellBounds.Height / 2
+                For Each str As String In colNameCollection
+                    If str.Equals(colname) Then
+                    Else
+                        cwidth += dgv.Columns(str).Width
+                        If colNameCollection.IndexOf(str) < colNameCollection.IndexOf(colname) Then cleft -= dgv.Columns(str).Width
+                    End If
+                Next
 
                 Dim cr As New Rectangle(cleft, ctop, cwidth, cheight)
 
@@ -81,7 +80,10 @@ Partial Module Module1
                 End Using
 
                 ' The width is measured with a fixed 宋体 9-point font rather than the cell font.
-                Dim headerTextsWidth As SizeF = e.Graphics.MeasureString(dgv.Columns(e.ColumnIndex).HeaderText, New Font("宋体", 9))
+                Dim headerTextsWidth As SizeF
+                Using mf = New Font("宋体", 9)
+                    headerTextsWidth = e.Graphics.MeasureString(dgv.Columns(e.ColumnIndex).HeaderText, mf)
+                End Using
                 Dim textsWidth As Integer = headerTextsWidth.Width
                 Dim w As Integer = e.CellBounds.Width
                 Dim strX As Integer = (w - textsWidth) \ 2
