@@ -343,7 +343,7 @@ Partial Module Module1
                 ' Three consecutive values in any draw order: 534 sorts to 345.
                 If Val(号码(0)) = Val(号码(1)) - 1 AndAlso Val(号码(1)) = Val(号码(2)) - 1 Then
                     Return "三顺"
-                ElseIf New String(号码) = "024" OrElse New String(号码) = "09" + "8" Then
+                ElseIf New String(号码) = "019" OrElse New String(号码) = "089" Then
                     Return "三顺"
                 ElseIf Val(号码(0)) = Val(号码(1)) - 1 OrElse Val(号码(1)) = Val(号码(2)) - 1 Then
                     Return "半顺"
