@@ -371,8 +371,6 @@ Partial Module Module1
                 ' {"a.txt", "b.txt"}. On an empty listing, LastIndexOf returns -1, Remove throws,
                 ' and the method returns Nothing.
                 ss.Remove(ss.ToString().LastIndexOf(ControlChars.Lf), 1)
-                reader.Close()
-                response.Close()
                 Dim fileName As String = ss.ToString()
                 Dim infos As String() = fileName.Split(New [Char]() {ControlChars.Lf})
                 Return infos
@@ -381,6 +379,9 @@ Partial Module Module1
                 ' Any failure returns Nothing rather than an empty array, so callers must check
                 ' for Nothing before using the result.
                 Return Nothing
+            Finally
+                If reader IsNot Nothing Then reader.Close()
+                If response IsNot Nothing Then response.Close()
             End Try
         End Function
 
@@ -423,6 +424,8 @@ Partial Module Module1
                     Exit Do
 
                 Catch ex As Exception
+                    fs.Close()
+                    request.Abort()
                     上传失败次数 += 1
                     ' 上传失败次数 is never reset here, so the limit of three attempts counts failures
                     ' across all calls, not per file. Continue Do rebuilds the request and reopens
@@ -446,6 +449,7 @@ Partial Module Module1
                 listRequest.UsePassive = False
                 Dim listResponse As FtpWebResponse = DirectCast(listRequest.GetResponse(), FtpWebResponse)
                 Dim listStatus = listResponse.StatusDescription
+                listResponse.Close()
             Catch ex As Exception
                 ' Failures reach the caller here, whereas GetFilePath swallows them and returns
                 ' Nothing.
