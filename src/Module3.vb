@@ -47,6 +47,9 @@ Module Module3
         '使用gst需要设置公用cookie和UA
         '公共cookie和UA处理，放到主函数，避免和其他模块重复
         Dim html As String
+        Dim 锁 As New Object
+        Dim 当前线程 As Threading.Thread
+        Dim 当前请求 As HttpWebRequest
         Friend Function GetTheMsg(ByVal RefPageUri As Uri, ByRef Cookies As String, ByVal GetPageUri As Uri) As String
             get参数.RefPageUri = RefPageUri
             get参数.Cookies = Cookies
@@ -54,6 +57,9 @@ Module Module3
             GC.Collect()
             html = ""
             Dim get数据线程 As New Threading.Thread(AddressOf getthemessage)
+            SyncLock 锁
+                当前线程 = get数据线程
+            End SyncLock
             Dim 已用时 As New Stopwatch
             get数据线程.IsBackground = True
             get数据线程.Start()  '开始
@@ -66,8 +72,12 @@ Module Module3
                 Application.DoEvents()
             Loop
             已用时.Stop()
+            SyncLock 锁
+                当前线程 = Nothing
+                当前请求 = Nothing
+            End SyncLock
             ' The worker only starts BeginGetResponse and returns. The callback runs on another
-            ' thread, so a response arriving after the wait can still set html and cookies later.
+            ' thread, so a response arriving after the wait is ignored.
             get数据线程.Abort()
             Return html
         End Function
@@ -90,6 +100,10 @@ Module Module3
                 ' Module3.cookies before calling. The ByRef Cookies argument is never written
                 ' back.
                 newget参数.CookieContainer.SetCookies(get参数.GetPageUri, cookies) '在这里导入get_cookies #####
+                SyncLock 锁
+                    If 当前线程 IsNot Threading.Thread.CurrentThread Then Exit Sub
+                    当前请求 = newget参数
+                End SyncLock
                 newget参数.BeginGetResponse(New AsyncCallback(AddressOf Compleateget), newget参数) '开始异步获取返回值
             Catch ex As Exception
                 logmsg &= "访问" & get参数.GetPageUri.AbsoluteUri & "发生错误：" & ex.Message & vbCrLf
@@ -107,6 +121,9 @@ Module Module3
             html = ""
             ' Resolves to the parameterless PostTheMsg overload, the one matching ThreadStart.
             Dim post数据线程 As New Threading.Thread(AddressOf PostTheMsg)
+            SyncLock 锁
+                当前线程 = post数据线程
+            End SyncLock
             Dim 已用时 As New Stopwatch
             post数据线程.IsBackground = True
             post数据线程.Start()  '开始
@@ -116,6 +133,10 @@ Module Module3
                 Application.DoEvents()
             Loop
             已用时.Stop()
+            SyncLock 锁
+                当前线程 = Nothing
+                当前请求 = Nothing
+            End SyncLock
             post数据线程.Abort()
             Return html
         End Function
@@ -146,6 +167,10 @@ Module Module3
                 Dim newStream As IO.Stream = newpost参数.GetRequestStream() '获得请求流
                 newStream.Write(rq, 0, rq.Length)   ' 写post内容到输入流
                 newStream.Close() '关闭流
+                SyncLock 锁
+                    If 当前线程 IsNot Threading.Thread.CurrentThread Then Exit Sub
+                    当前请求 = newpost参数
+                End SyncLock
                 newpost参数.BeginGetResponse(New AsyncCallback(AddressOf Compleatepost), newpost参数) '开始异步获取返回值
             Catch ex As Exception
                 newpost参数.Abort()
@@ -158,7 +183,7 @@ Module Module3
             Try
                 gethttpWebResponse = TryCast(gethttpWebRequest.EndGetResponse(asyncResult), HttpWebResponse)
             Catch ex As Exception
-                html = ""
+                If gethttpWebRequest Is 当前请求 Then html = ""
                 gethttpWebRequest.Abort()
                 Exit Sub
             End Try
@@ -170,12 +195,17 @@ Module Module3
                 If asyncResult Is Nothing Then
                     Exit Sub
                 Else
-                    html = reader.ReadToEnd '获取html
-                    ' The header holds the cookies sent plus any the server set for this address.
-                    ' They become the module-wide cookies for the next request. Compleatepost does
-                    ' not update cookies.
-                    cookies = gethttpWebRequest.CookieContainer.GetCookieHeader(get参数.GetPageUri) 'get 此地址的cookie
-                    cookies = cookies.Replace("; ", "; ") '获取cookies
+                    Dim 内容 As String = reader.ReadToEnd '获取html
+                    SyncLock 锁
+                        If gethttpWebRequest Is 当前请求 Then
+                            html = 内容
+                            ' The header holds the cookies sent plus any the server set for this address.
+                            ' They become the module-wide cookies for the next request. Compleatepost does
+                            ' not update cookies.
+                            cookies = gethttpWebRequest.CookieContainer.GetCookieHeader(get参数.GetPageUri) 'get 此地址的cookie
+                            cookies = cookies.Replace("; ", "; ") '获取cookies
+                        End If
+                    End SyncLock
                     gethttpWebRequest.Abort()
                     gethttpWebResponse.Close()
                     reader.Close()
@@ -193,7 +223,7 @@ Module Module3
                 posthttpWebResponse = TryCast(posthttpWebRequest.EndGetResponse(asyncResult), HttpWebResponse)
             Catch ex As Exception
                 ' html stays "", so PostTheMsg keeps waiting until its time limit.
-                html = ""
+                If posthttpWebRequest Is 当前请求 Then html = ""
                 posthttpWebRequest.Abort()
                 Exit Sub
             End Try
@@ -203,7 +233,10 @@ Module Module3
                 If asyncResult Is Nothing Then
                     Exit Sub
                 Else
-                    html = reader.ReadToEnd '获取html
+                    Dim 内容 As String = reader.ReadToEnd '获取html
+                    SyncLock 锁
+                        If posthttpWebRequest Is 当前请求 Then html = 内容
+                    End SyncLock
                     posthttpWebRequest.Abort()
                     posthttpWebResponse.Close()
                     reader.Close()
