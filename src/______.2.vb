@@ -335,8 +335,9 @@ Public Class 大底参数统计
         Dim dgv As New DataGridView
         Dim sltAry As New List(Of String)
         Dim rtnAry As New List(Of String)
-        ' The grid is the first control on the tab, added during generation. A table must have
-        ' been generated first, or there is no selected tab.
+        ' The grid is the first control on the tab, added during generation. Before a table is
+        ' generated there is no selected tab, and nothing is copied.
+        If TabControl1.SelectedTab Is Nothing Then Exit Sub
         dgv = TabControl1.SelectedTab.Controls(0)
         With dgv
             For i As Integer = 0 To .RowCount - 1
@@ -355,6 +356,7 @@ Public Class 大底参数统计
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim dgv As New DataGridView
         Dim sltAry As New List(Of String)
+        If TabControl1.SelectedTab Is Nothing Then Exit Sub
         dgv = TabControl1.SelectedTab.Controls(0)
         With dgv
             ' Copies the cut column of every row except the last one, which is the summary row.
@@ -378,6 +380,7 @@ Public Class 大底参数统计
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim dgv As New DataGridView
         Dim sltAry As New List(Of String)
+        If TabControl1.SelectedTab Is Nothing Then Exit Sub
         dgv = TabControl1.SelectedTab.Controls(0)
         With dgv
             ' This loop runs exactly once, copying only the summary row's cut.
