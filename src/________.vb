@@ -3,6 +3,9 @@ Public Class 快速输入定位两码
     Private Sub 快速输入两码_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         ' This runs on both confirm and cancel and leaves the caret at the end of the text.
         tb.SelectionStart = tb.Text.Length: tb.SelectionLength = 0
+        For i As Integer = GroupBox1.Controls.Count - 1 To 0 Step -1
+            Dim f As Font = GroupBox1.Controls(i).Font : GroupBox1.Controls(i).Dispose() : f.Dispose()
+        Next
         GroupBox1.Controls.Clear()
     End Sub
     Private Sub 快速输入两码_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
