@@ -241,7 +241,7 @@ Partial Public Class Form1
                     ' Column 0 holds a running 1-based row number.
                     .Rows.Add(.RowCount + 1, ls(i))
                 Next
-                .FirstDisplayedScrollingRowIndex = .RowCount - 1
+                If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
                 GroupBox138.Text = "方案总数：" & .RowCount
             End With
             TabControl2.SelectedTab = TabPage33

@@ -67,9 +67,8 @@ Partial Public Class Form1
                         For i As Integer = 0 To 选择.Count - 1
                             .Rows.Add(.RowCount + 1, 选择(i))
                         Next
-                        ' With no rows this index is -1, which the grid rejects; the Catch then
-                        ' only beeps.
-                        .FirstDisplayedScrollingRowIndex = .RowCount - 1
+                        ' With no rows there is no row to scroll to, and the count is still shown.
+                        If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
                         GroupBox158.Text = "历史过滤    数量 [" & .RowCount
                     End With
                     TabControl2.SelectedTab = TabPage38
@@ -244,8 +243,8 @@ Partial Public Class Form1
                 End If
             Next
         End With
-        ' Clipboard.SetText rejects an empty string, so at least one new number is needed here.
-        My.Computer.Clipboard.SetText(Join(ls待复制.ToArray, vbCrLf))
+        ' Clipboard.SetText rejects an empty string, so with no new number nothing is copied.
+        If ls待复制.Count > 0 Then My.Computer.Clipboard.SetText(Join(ls待复制.ToArray, vbCrLf))
     End Sub
 
     '分组========================================================

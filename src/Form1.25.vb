@@ -107,7 +107,7 @@ Partial Public Class Form1
                     .Rows.Add(.RowCount + 1, dgv提取结果.Rows(k).Cells(1).Value.ToString)
                 Next
                 ' Scrolls to the last row so the newly appended rows are visible.
-                .FirstDisplayedScrollingRowIndex = .RowCount - 1
+                If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
                 GroupBox158.Text = "历史结果【" & .RowCount
                 TabControl2.SelectedTab = TabPage38
                 Exit Sub
@@ -127,7 +127,7 @@ Partial Public Class Form1
             For k = 0 To dgv提取结果.RowCount - 1
                 .Rows.Add(.RowCount + 1, dgv提取结果.Rows(k).Cells(1).Value.ToString)
             Next
-            .FirstDisplayedScrollingRowIndex = .RowCount - 1
+            If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
             GroupBox158.Text = "干扰结果【" & .RowCount
             TabControl2.SelectedTab = TabPage38
         End With
@@ -163,7 +163,7 @@ Partial Public Class Form1
                 ' Reads the column by its name "历史", not by position.
                 .Rows.Add(.RowCount + 1, dgv交集工具.Rows(j).Cells("历史").Value.ToString)
             Next
-            .FirstDisplayedScrollingRowIndex = .RowCount - 1
+            If .RowCount > 0 Then .FirstDisplayedScrollingRowIndex = .RowCount - 1
             GroupBox158.Text = "历史结果【" & .RowCount
             TabControl2.SelectedTab = TabPage38
         End With
