@@ -178,7 +178,7 @@ Partial Public Class Form1
                 End If
             Next
         Catch e2 As Exception
-            出书周期 = CInt(CType(con(0), NumericUpDown).Value)
+            出书周期 = Math.Min(CInt(CType(con(0), NumericUpDown).Value), dgv奖号.RowCount)
         End Try
         Dim 人数() As Integer = {0}
         Dim 有效 As Integer() = New Integer(0) {}
