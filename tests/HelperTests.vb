@@ -39,6 +39,12 @@ Public Class HelperTests
         Assert.Equal({1, 1, 1, 0}, 统计0123D({"456", "156", "126"}, "123"))
     End Sub
 
+    ' A run that wraps past 9 is three in a row; 0, 2, 4 has no two digits next to each other.
+    <Fact>
+    Public Sub Shape_counts_wrapping_runs_as_three_in_a_row()
+        Assert.Equal({"三顺", "三顺", "杂六"}, {条件计算.返回形态1("890"), 条件计算.返回形态1("901"), 条件计算.返回形态1("024")})
+    End Sub
+
     <Fact>
     Public Sub Group_forms_and_complements()
         生成直选全集() : 生成组选全集()

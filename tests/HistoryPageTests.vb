@@ -66,6 +66,13 @@ Public Class HistoryPageTests
             f.Button571.PerformClick()
             ' Sharing a position with 123 and none with 456: 9^3 - 8^3 numbers.
             Assert.Equal("结果数：217", f.GroupBox157.Text)
+            ' With no mode picked and rows grouped by two, each row still gets its own column.
+            f.RadioButton169.Checked = False
+            f.NumericUpDown358.Value = 2
+            f.CheckBox229.Checked = True
+            f.Button571.PerformClick()
+            Assert.Equal("结果数：217", f.GroupBox157.Text)
+            Assert.Equal(3, f.dgv历史统计.ColumnCount)
         End Using
     End Sub
 

@@ -33,9 +33,10 @@ Public Class PlanPageTests
     End Sub
 
     <Theory>
-    <InlineData(True, "1 15")>
-    <InlineData(False, "0")>
-    Public Sub The_condition_check_keeps_the_conditions_that_pass_or_fail_on_every_draw(全对 As Boolean, 留下 As String)
+    <InlineData(True, "1 15", 3)>
+    <InlineData(False, "0", 3)>
+    <InlineData(True, "1 15", 5)>
+    Public Sub The_condition_check_keeps_the_conditions_that_pass_or_fail_on_every_draw(全对 As Boolean, 留下 As String, 期数 As Integer)
         Using f As New Form1
             f.Show()
             f.TabControl2.SelectedTab = f.TabPage33
@@ -45,8 +46,8 @@ Public Class PlanPageTests
             Next
             f.ComboBox74.Text = "直选复式"
             f.ComboBox75.Text = "123"                      ' at least one digit of the condition in the draw
-            f.NumericUpDown301.Value = 3
-            f.NumericUpDown302.Value = 3
+            f.NumericUpDown301.Value = 期数                ' more than the 3 draws checks every draw
+            f.NumericUpDown302.Value = 期数
             f.RadioButton146.Checked = Not 全对
             f.Button446.PerformClick()                     ' 条件检测
             Dim kept = From r As DataGridViewRow In f.dgv提取结果.Rows Select CStr(r.Cells(1).Value)

@@ -102,9 +102,10 @@ Public Class SetToolTests
     End Sub
 
     <Fact>
-    Public Sub Clicking_the_mark_column_header_does_not_throw()
+    Public Sub Clicking_a_header_of_the_mark_grids_does_not_throw()
         Using f As New Form1
             调用(f, "dgv交集工具_CellClick", f.dgv交集工具, New DataGridViewCellEventArgs(0, -1))
+            调用(f, "dgv冷热排序_CellClick", f.dgv冷热排序, New DataGridViewCellEventArgs(-1, 0))
         End Using
     End Sub
 End Class
