@@ -355,7 +355,8 @@ Partial Public Class Form1
     Private Sub Button564_Click(sender As System.Object, e As System.EventArgs) Handles Button564.Click
         Try
             TextBox146.Text = TextBox174.Text
-            ' The count splits on ",", while TextBox174 is joined with "-".
+            ' "," is no play type, so the count splits on every non-digit, the "-" that joins TextBox174
+            ' included.
             GroupBox136.Text = "7、对话框：共有" & CStr(返回数字数组(False, TextBox146.Text, ",").Length) & "个数字"
             TabControl2.SelectedTab = TabPage32
         Catch ex As Exception

@@ -1,4 +1,4 @@
-' Module helpers (issue 3): the rules the jobs rest on, related cases grouped.
+' Module helpers: the rules the jobs rest on, related cases grouped.
 Public Class HelperTests
     Inherits Form1Test
 
