@@ -1,5 +1,5 @@
 Partial Module Module1
-    '两组号码工具(Form1.11)用的常量
+    '两组号码工具(Form1.两表运算)用的常量
     Friend Const 我没有钱 As String = " " '号码之间、同行各注之间的分隔符
     Friend Const 我身上有些钱 As String = "直选" '返回数字数组的类型：每个号码按原样保留
     Friend Const 我身上有些零钱 As String = "直选单式" '转直前取号，同样按原样保留
