@@ -275,11 +275,11 @@ Partial Public Class Form1
                 GroupBox159.Text = "统计结果："
             End With
         Else
-            Dim a1, 满足次数, 满足次数min, iRowID As Integer
+            Dim a1, 最少未含, 最多未含, iRowID As Integer
             With dgv奖号
                 For i As Integer = 0 To Shai大底组合.Count - 1
-                    满足次数 = range
-                    满足次数min = 0
+                    最少未含 = range
+                    最多未含 = 0
                     iRowID = 0
                     For R As Integer = .RowCount - 历史几期内 To .RowCount - 1
                         Dim 奖号 As String = .Rows(R).Cells(1).Value.ToString
@@ -291,10 +291,10 @@ Partial Public Class Form1
                             ' as an exact element.
                             If Shai大底组合(i)(J).Contains(奖号) = False Then a1 += 1
                         Next J
-                        ' Despite their names, 满足次数 tracks the smallest a1, starting from range,
-                        ' and 满足次数min tracks the largest, starting from 0.
-                        If 满足次数 > a1 Then 满足次数 = a1
-                        If 满足次数min < a1 Then 满足次数min = a1
+                        ' 最少未含 tracks the smallest a1, starting from range, and 最多未含 the largest,
+                        ' starting from 0.
+                        If 最少未含 > a1 Then 最少未含 = a1
+                        If 最多未含 < a1 Then 最多未含 = a1
 
                         If CheckBox229.Checked = True Then
                             dgv历史统计.Rows(iRowID).Cells((i + 1).ToString).Value = a1
@@ -305,11 +305,11 @@ Partial Public Class Form1
                     ' The range is widened by maxx2 and clamped to 0..range. For example, range 5
                     ' with a1 seen between 1 and 3 and maxx2 = 1 gives 0-4.
                     Dim 实际值, 目标范围 As Integer
-                    目标范围 = M.Min(M.Max(满足次数 - maxx2, 0), range)
-                    实际值 = M.Max(M.Min(满足次数min + maxx2, range), 0)
+                    目标范围 = M.Min(M.Max(最少未含 - maxx2, 0), range)
+                    实际值 = M.Max(M.Min(最多未含 + maxx2, range), 0)
 
                     If CheckBox229.Checked = True Then
-                        dgv历史统计.Rows(iRowID).Cells((i + 1).ToString).Value = 满足次数 & "-" & 满足次数min
+                        dgv历史统计.Rows(iRowID).Cells((i + 1).ToString).Value = 最少未含 & "-" & 最多未含
                         iRowID += 1
                         dgv历史统计.Rows(iRowID).Cells((i + 1).ToString).Value = 目标范围 & "-" & 实际值
                         iRowID += 1
