@@ -295,7 +295,9 @@ Partial Public Class Form1
             c.Visible = True
         Next
         For i = 0 To arr.Length - 1
-            CType(快速输入0到9.GroupBox1.Controls.Find("CheckBox" & CInt(arr(i)) + 1, False)(0), CheckBox).Visible = False
+            For Each d As Char In arr(i)
+                CType(快速输入0到9.GroupBox1.Controls.Find("CheckBox" & Val(d) + 1, False)(0), CheckBox).Visible = False
+            Next
         Next
         快速输入0到9.ShowDialog()
     End Sub
